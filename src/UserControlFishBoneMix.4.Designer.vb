@@ -1,0 +1,53 @@
+Partial Class UserControlFishBoneMix
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ButtonInAn3 As System.Windows.Forms.Button
+    Friend WithEvents PanelIn2 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonInComp2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInEq2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInVol2 As System.Windows.Forms.Button
+    Friend WithEvents LabelInName2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonInZp2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn2 As System.Windows.Forms.Button
+    Friend WithEvents PanelOut2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelOutCh2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxOutCh2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonOutVol2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutDelay2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutComp2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutEq2 As System.Windows.Forms.Button
+    Friend WithEvents LabelOutName2 As System.Windows.Forms.Label
+    Friend WithEvents PanelOut1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelOutCh1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxOutCh1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonOutVol1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutDelay1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutComp1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutEq1 As System.Windows.Forms.Button
+    Friend WithEvents LabelOutName1 As System.Windows.Forms.Label
+    Friend WithEvents PanelIn1 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonInComp1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInEq1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInVol1 As System.Windows.Forms.Button
+    Friend WithEvents LabelInName1 As System.Windows.Forms.Label
+    Friend WithEvents ButtonInZp1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp6 As System.Windows.Forms.Button
+    Friend WithEvents LabelInName6 As System.Windows.Forms.Label
+    Friend WithEvents ButtonInVol6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInEq6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInComp6 As System.Windows.Forms.Button
+    Friend WithEvents PanelIn6 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonInGate2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate7 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate8 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInGate6 As System.Windows.Forms.Button
+    Friend WithEvents PictureBoxMatrix As System.Windows.Forms.PictureBox
+    Friend WithEvents ContextMenuEdit As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MenuItemCopy As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ComboBoxTrigger20 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority20 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput20 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo20 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut205 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut204 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut202 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut203 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut201 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut218 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut217 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut216 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut215 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut214 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut213 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut212 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut211 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger21 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority21 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxTrigger18 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority18 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput18 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo18 As System.Windows.Forms.Label
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut328 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut327 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut326 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut325 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut324 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut323 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut322 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut321 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger32 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority32 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput32 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo32 As System.Windows.Forms.Label
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut178 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut177 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut176 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut175 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut174 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut173 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut172 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut171 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger17 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority17 As System.Windows.Forms.Label
+End Class

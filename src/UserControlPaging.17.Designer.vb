@@ -1,0 +1,51 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PictureBoxInOut227 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut226 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut224 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut223 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxInput21 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo21 As System.Windows.Forms.Label
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut208 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut225 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut222 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut221 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger22 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority22 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput22 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo22 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut268 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut267 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut266 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut265 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut273 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut264 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut272 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut271 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut263 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut278 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut277 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut262 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut276 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut275 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut274 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut261 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel39 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxTrigger26 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority26 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput26 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo26 As System.Windows.Forms.Label
+    Friend WithEvents LabelEventNo27 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut288 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxInput27 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxInOut287 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut286 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut285 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut284 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut283 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelPriority27 As System.Windows.Forms.Label
+End Class

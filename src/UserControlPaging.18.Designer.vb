@@ -1,0 +1,56 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents ComboBoxTrigger27 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxInOut282 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut281 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut258 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelLInput As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxLInput As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut257 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut256 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelLTrigger As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxLTrigger As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelLPriority As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxLPriority As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut255 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut254 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut253 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelUParameter As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut252 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut251 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelLParameter As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxUTrigger As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger25 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority25 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput25 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo25 As System.Windows.Forms.Label
+    Friend WithEvents LabelUTrigger As System.Windows.Forms.Label
+    Friend WithEvents LabelUPriority As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxUPriority As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelUInput As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxUInput As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelLOutputCh As System.Windows.Forms.Label
+    Friend WithEvents Panel40 As System.Windows.Forms.Panel
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut318 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut317 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut316 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut315 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut314 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut313 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut312 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut311 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger31 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority31 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput31 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo31 As System.Windows.Forms.Label
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut308 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut307 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut306 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut305 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut304 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut303 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut302 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PictureBoxInOut301 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger30 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority30 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput30 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo30 As System.Windows.Forms.Label
+    Friend WithEvents Panel38 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut298 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut297 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut296 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut295 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel37 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxTrigger28 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority28 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput28 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo28 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut294 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel36 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut293 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut292 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut291 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger29 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority29 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput29 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo29 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut246 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut247 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger3 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority3 As System.Windows.Forms.Label
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut068 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut067 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut066 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut065 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut064 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut063 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut062 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut061 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger6 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput6 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo6 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput3 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo3 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut036 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut035 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut034 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut033 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut032 As System.Windows.Forms.PictureBox
+End Class

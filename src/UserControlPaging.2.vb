@@ -1,0 +1,3 @@
+Partial Public Class UserControlPaging : Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PictureBoxInOut031 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut048 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut047 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut046 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut045 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut044 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut043 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut042 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut041 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger4 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxInOut084 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut058 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut083 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut057 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut056 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut082 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut081 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut055 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut054 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut053 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger8 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput8 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxInOut052 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelEventNo8 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut051 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut085 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger5 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut086 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut087 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxInput5 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo5 As System.Windows.Forms.Label
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut088 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut037 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut038 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelLOutCh8 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut018 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut017 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut016 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut015 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut014 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut013 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PictureBoxInOut128 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut113 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut127 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut126 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut116 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut114 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut125 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut124 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut115 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut123 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut122 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut112 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut111 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger11 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority11 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput11 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo11 As System.Windows.Forms.Label
+    Friend WithEvents LabelEventNo14 As System.Windows.Forms.Label
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut121 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger12 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority12 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput12 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo12 As System.Windows.Forms.Label
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut138 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut137 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut136 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut135 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut134 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut133 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut132 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut131 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger13 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority13 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput13 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo13 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut108 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut248 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut107 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut106 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut105 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut104 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBoxInput9 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo9 As System.Windows.Forms.Label
+End Class

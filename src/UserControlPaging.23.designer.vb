@@ -1,0 +1,52 @@
+Partial Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents PictureBoxInOut103 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut102 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut101 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger10 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority10 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput10 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo10 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput14 As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut168 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut167 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut166 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut165 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut164 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut163 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut162 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut161 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger16 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority16 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput16 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo16 As System.Windows.Forms.Label
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut158 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut157 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut156 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut155 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut154 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut153 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut152 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut151 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger15 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority15 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxInput15 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEventNo15 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut146 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut145 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut144 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut147 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut148 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut142 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut141 As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxTrigger14 As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelPriority14 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInOut143 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Panel42 As System.Windows.Forms.Panel
+    Friend WithEvents Panel41 As System.Windows.Forms.Panel
+End Class

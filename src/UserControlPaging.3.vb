@@ -1,0 +1,4 @@
+Partial Public Class UserControlPaging
+    Inherits System.Windows.Forms.UserControl
+
+End Class
