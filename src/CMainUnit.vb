@@ -1045,8 +1045,6 @@ Public Class CMainUnit
             End Select
         Next
         dest.SubMode = 0
-        ' Runs after all eight slot kinds are written and SubMode is set to 0.
-        dest.DevelopSlotSetModule()
 
         'リモコン接続ジャック1
         m_RemoteVolume1.ToSetData(dest.Remotes(0))
@@ -1088,6 +1086,8 @@ Public Class CMainUnit
                 End Select
             End If
         Next
+        ' Runs after all eight slot kinds are final and SubMode is set to 0.
+        dest.DevelopSlotSetModule()
 
         '! Cin関連
         For i As Integer = 0 To 3

@@ -259,6 +259,28 @@ Public Class CScene
             m_OutputChParams(i).ToSetData(dest.Outputs.Item(i))
         Next
     End Sub
+    ''' <summary>
+    ''' Writes into stored scene idx, name included: the reverse of FromSetData(src, idx).
+    ''' </summary>
+    Public Sub ToSetData(ByRef dest As ClassScenesData, ByVal idx As Integer)
+        Dim i, j As Integer
+        dest(idx) = m_Name
+        With dest.Item(idx)
+            For i = 0 To 3
+                For j = 0 To 7
+                    .PagingZone(i)(j) = (m_Groupings(i, j) <> 0)
+                Next
+            Next
+            For i = 0 To 7
+                m_Duckers(i).ToSetData(.Inputs(i).Ducker)
+                m_InputChannels(i).ToSetData(.Inputs(i))
+                .Output(i).Volume.Level = m_OutputChannels(i).Value
+            Next
+            For i = 0 To 1
+                m_OutputChParams(i).ToSetData(.Output(i))
+            Next
+        End With
+    End Sub
     '----------------------------------------------------
     Public Sub Adjustment()
     End Sub

@@ -75,6 +75,37 @@ Public Class ClassAdjustData
             End If
         End Set
     End Property
+    Public Property Item(ByVal idx As Integer) As Byte
+        Get
+            Return Data(idx)
+        End Get
+        Set(ByVal Value As Byte)
+            Data(idx) = Value
+        End Set
+    End Property
+
+    ' Packet {cmd, len, cls, ch, val...}: Cls and Ch are data bytes 0 and 1, value k is byte 2 + k.
+    Public Property Cls() As Byte
+        Get
+            Return Data(0)
+        End Get
+        Set(ByVal Value As Byte)
+            Data(0) = Value
+        End Set
+    End Property
+
+    Public Property Ch() As Byte
+        Get
+            Return Data(1)
+        End Get
+        Set(ByVal Value As Byte)
+            Data(1) = Value
+        End Set
+    End Property
+
+    Public Sub SetVal(ByVal idx As Integer, ByVal Value As Byte)
+        Data(2 + idx) = Value
+    End Sub
 
     ' Clear :  0クリア
     '

@@ -233,10 +233,10 @@ Public Class ClassCommCmdData
             Or ustemp = CMD_EEPWT_REQ _
             Or ustemp = CMD_EEPWT_REP _
             Then
-                ReDim arbuttemp(uslen + enumDataIdx.DATA_TOP - 1)
+                ReDim arbuttemp(uslen - enumDataIdx.DATA_TOP - 1)
                 Array.Copy(m_data, enumDataIdx.DATA_TOP, arbuttemp, 0, arbuttemp.Length)
             Else
-                ReDim arbuttemp(uslen + enumDataIdx.DATA_SLOT_TOP - 1)
+                ReDim arbuttemp(uslen - enumDataIdx.DATA_SLOT_TOP - 1)
                 Array.Copy(m_data, enumDataIdx.DATA_SLOT_TOP, arbuttemp, 0, arbuttemp.Length)
             End If
 

@@ -38,6 +38,20 @@ Public Class ClassEqData
             End If
         End Set
     End Property
+    ''' <summary>Item and Eqs are other names of Param.</summary>
+    Public Property Item(ByVal idx As Integer) As ClassEqParamData
+        Get
+            Return Param(idx)
+        End Get
+        Set(ByVal value As ClassEqParamData)
+            Param(idx) = value
+        End Set
+    End Property
+    Public ReadOnly Property Eqs(ByVal idx As Integer) As ClassEqParamData
+        Get
+            Return Param(idx)
+        End Get
+    End Property
 
     Public Sub Clear()
         m_OnOff = False

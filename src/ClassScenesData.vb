@@ -37,6 +37,14 @@ Public Class ClassSceneData
             If idx >= LBound(m_Input) And idx <= UBound(m_Input) Then m_Input(idx) = Value
         End Set
     End Property
+    Public Property Inputs(ByVal idx As Integer) As ClassInputData
+        Get
+            Return Input(idx)
+        End Get
+        Set(ByVal Value As ClassInputData)
+            Input(idx) = Value
+        End Set
+    End Property
 
     Public Property Output(ByVal idx As Integer) As ClassOutputData
         Get

@@ -68,6 +68,30 @@
             End If
         End Set
     End Property
+    ''' <summary>Item and Modules are other names of SlotModule.</summary>
+    Public Property Item(ByVal idx As Integer) As Integer
+        Get
+            Return SlotModule(idx)
+        End Get
+        Set(ByVal Value As Integer)
+            SlotModule(idx) = Value
+        End Set
+    End Property
+    Public Property Modules(ByVal idx As Integer) As Integer
+        Get
+            Return SlotModule(idx)
+        End Get
+        Set(ByVal Value As Integer)
+            SlotModule(idx) = Value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Slot codes counted by SlotSetModuleCount. OTHER is RC001, the module whose remotes need the
+    ''' remote controller page.
+    ''' </summary>
+    Public Enum enumModuleType
+        OTHER = enumMODULE.RC001
+    End Enum
 
     Public Property Inputs() As ClassInputsData
         Get
@@ -192,35 +216,35 @@
     End Property
 
     ''' <summary>
-    ''' m_Inputs(idx) holds a slot number, so this returns the module code behind input idx.
+    ''' m_Inputs.SlotNo(idx) holds a slot number, so this returns the module code behind input idx.
     ''' </summary>
     Public ReadOnly Property InputSetModule(ByVal idx As Integer) As Integer
         Get
-            InputSetModule = SlotSetModule(m_Inputs(idx))
+            InputSetModule = SlotSetModule(m_Inputs.SlotNo(idx))
         End Get
     End Property
 
     Public ReadOnly Property OutputSetModule(ByVal idx As Integer) As Integer
         Get
-            OutputSetModule = SlotSetModule(m_Outputs(idx))
+            OutputSetModule = SlotSetModule(m_Outputs.SlotNo(idx))
         End Get
     End Property
 
     Public ReadOnly Property CinSetModule(ByVal idx As Integer) As Integer
         Get
-            CinSetModule = SlotSetModule(m_Cins(idx))
+            CinSetModule = SlotSetModule(m_Cins.SlotNo(idx))
         End Get
     End Property
 
     Public ReadOnly Property CoutSetModule(ByVal idx As Integer) As Integer
         Get
-            CoutSetModule = SlotSetModule(m_Couts(idx))
+            CoutSetModule = SlotSetModule(m_Couts.SlotNo(idx))
         End Get
     End Property
 
     Public ReadOnly Property ZminSetModule(ByVal idx As Integer) As Integer
         Get
-            ZminSetModule = RemoteSetModule(m_Remotes.ZmCins(idx))
+            ZminSetModule = RemoteSetModule(m_Remotes.ZmCins.SlotNo(idx))
         End Get
     End Property
 
@@ -483,10 +507,59 @@
     End Property
 
     ''' <summary>
-    ''' Only inputs behind D001, An001, Zp001 or M900 can be enabled, each when its flag is set.
-    ''' Inputs mapped to code 8 or to an empty slot are never enabled.
+    ''' Fills the per-channel slot numbers from the slot modules: the internal channels (slot 8)
+    ''' first, then each slot's channels from its SlotSet*ChIndex on; channels left over get 9.
     ''' </summary>
-    Public ReadOnly Property EnabledInputCh(ByVal idx As Integer, ByVal d As Boolean, ByVal an As Boolean, ByVal zp As Boolean, ByVal m As Boolean) As Boolean
+    Public Sub DevelopSlotSetModule()
+        Dim idx As Integer
+        Dim ch As Integer
+
+        For ch = 0 To 11
+            m_Inputs.SlotNo(ch) = If(ch < GetInputChCount(8), 8, 9)
+            m_Outputs.SlotNo(ch) = If(ch < GetOutputChCount(8, m_Mode, m_SubMode), 8, 9)
+            m_Cins.SlotNo(ch) = If(ch < GetCinChCount(8), 8, 9)
+            m_Couts.SlotNo(ch) = If(ch < GetCoutChCount(8), 8, 9)
+        Next
+        ' The SlotNo setters drop channels past each list's end.
+        For idx = 0 To 7
+            For ch = SlotSetInputChIndex(idx) To SlotSetInputChIndex(idx) + GetInputChCount(m_SlotModule(idx)) - 1
+                m_Inputs.SlotNo(ch) = idx
+            Next
+            For ch = SlotSetOutputChIndex(idx) To SlotSetOutputChIndex(idx) + GetOutputChCount(m_SlotModule(idx), m_Mode, m_SubMode) - 1
+                m_Outputs.SlotNo(ch) = idx
+            Next
+            For ch = SlotSetCinChIndex(idx) To SlotSetCinChIndex(idx) + GetCinChCount(m_SlotModule(idx)) - 1
+                m_Cins.SlotNo(ch) = idx
+            Next
+            For ch = SlotSetCoutChIndex(idx) To SlotSetCoutChIndex(idx) + GetCoutChCount(m_SlotModule(idx)) - 1
+                m_Couts.SlotNo(ch) = idx
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Fills the ZM Cin remote numbers: each remote's channels from its RemoteSetZminChIndex on,
+    ''' the rest 2 (none).
+    ''' </summary>
+    Public Sub DevelopRemoteSetModule()
+        Dim idx As Integer
+        Dim ch As Integer
+
+        For ch = 0 To 11
+            m_Remotes.ZmCins.SlotNo(ch) = 2
+        Next
+        For idx = 0 To 1
+            For ch = RemoteSetZminChIndex(idx) To RemoteSetZminChIndex(idx) + GetZmInChCount(m_Remotes(idx).Use) - 1
+                m_Remotes.ZmCins.SlotNo(ch) = idx
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Only inputs behind D001, An001, Zp001 or M900 can be enabled, each when its flag is set.
+    ''' Inputs mapped to code 8 or to an empty slot are never enabled. A flag left out counts as set.
+    ''' </summary>
+    Public ReadOnly Property EnabledInputCh(ByVal idx As Integer, Optional ByVal d As Boolean = True, Optional ByVal an As Boolean = True, Optional ByVal zp As Boolean = True, Optional ByVal m As Boolean = True) As Boolean
         Get
             EnabledInputCh = False
             If idx >= 0 And idx <= 7 Then
@@ -514,9 +587,9 @@
 
     ''' <summary>
     ''' Outputs behind code 8 are always enabled, and those behind T001 only when t is set. Any idx
-    ''' outside 0 to 7, including the fallback value 8, gives False.
+    ''' outside 0 to 7, including the fallback value 8, gives False. t left out counts as set.
     ''' </summary>
-    Public ReadOnly Property EnabledOutputCh(ByVal idx As Integer, ByVal t As Boolean) As Boolean
+    Public ReadOnly Property EnabledOutputCh(ByVal idx As Integer, Optional ByVal t As Boolean = True) As Boolean
         Get
             EnabledOutputCh = False
             If idx >= 0 And idx <= 7 Then
@@ -533,9 +606,10 @@
     End Property
 
     ''' <summary>
-    ''' Cins 0 to 11 behind code 8 are always enabled, and those behind C001 only when c is set.
+    ''' Cins 0 to 11 behind code 8 are always enabled, and those behind C001 only when c is set
+    ''' (c left out counts as set).
     ''' </summary>
-    Public ReadOnly Property EnabledCinCh(ByVal idx As Integer, ByVal c As Boolean) As Boolean
+    Public ReadOnly Property EnabledCinCh(ByVal idx As Integer, Optional ByVal c As Boolean = True) As Boolean
         Get
             EnabledCinCh = False
             If idx >= 0 And idx <= 11 Then
@@ -552,9 +626,10 @@
     End Property
 
     ''' <summary>
-    ''' Couts 0 to 11 behind code 8 are always enabled, and those behind C001 only when c is set.
+    ''' Couts 0 to 11 behind code 8 are always enabled, and those behind C001 only when c is set
+    ''' (c left out counts as set).
     ''' </summary>
-    Public ReadOnly Property EnabledCoutCh(ByVal idx As Integer, ByVal c As Boolean) As Boolean
+    Public ReadOnly Property EnabledCoutCh(ByVal idx As Integer, Optional ByVal c As Boolean = True) As Boolean
         Get
             EnabledCoutCh = False
             If idx >= 0 And idx <= 11 Then

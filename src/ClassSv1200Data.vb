@@ -115,11 +115,11 @@ Public Class ClassCoutsData
     End Sub
 
     ''' <summary>
-    ''' This is the default property, so couts(i) reads the slot number. An index outside 0 to
+    ''' An index outside 0 to
     ''' 11 reads 0, because the getter ends without a Return. A write outside that range is
     ''' dropped.
     ''' </summary>
-    Default Property SlotNo(ByVal idx As Integer) As Integer
+    Property SlotNo(ByVal idx As Integer) As Integer
         Get
             If idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo) Then
                 Return (m_SlotNo(idx))
@@ -136,8 +136,9 @@ Public Class ClassCoutsData
     ''' <summary>
     ''' Out-of-range reads give Nothing and out-of-range writes are ignored. If Nothing is
     ''' assigned in range, Clear, Copy and Equal will dereference it.
+    ''' This is the default property, so couts(i) reads the item.
     ''' </summary>
-    Property Item(ByVal idx As Integer) As ClassCoutData
+    Default Property Item(ByVal idx As Integer) As ClassCoutData
         Get
             If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
                 Return (m_Item(idx))
@@ -245,6 +246,20 @@ Public Class ClassCrossPointData
                 End If
             End If
         End Set
+    End Property
+    ''' <summary>Switches and Bus are other names of OnOff.</summary>
+    Public Property Switches(ByVal idx As Integer) As Boolean
+        Get
+            Return OnOff(idx)
+        End Get
+        Set(ByVal Value As Boolean)
+            OnOff(idx) = Value
+        End Set
+    End Property
+    Public ReadOnly Property Bus(ByVal idx As Integer) As Boolean
+        Get
+            Return OnOff(idx)
+        End Get
     End Property
 
     ''' <summary>

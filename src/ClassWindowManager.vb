@@ -47,6 +47,18 @@ Public Class ClassWindowManager
             m_SelUc(pnlNo) = Value
         End Set
     End Property
+    Public ReadOnly Property Item(ByVal pnlNo As Integer) As String
+        Get
+            Return SelUc(pnlNo)
+        End Get
+    End Property
+
+    ' The three areas, numbered as enumMainScreenPanel.
+    Public Enum enumUcIndex
+        UC_LEFT = enumMainScreenPanel.LEFT_WINDOW
+        UC_MIDDLE_TOP = enumMainScreenPanel.RIGHT_UPPER_WINDOW
+        UC_MIDDLE_BOTTON = enumMainScreenPanel.RIGHT_LOWER_WINDOW
+    End Enum
 
 #End Region
 

@@ -29,6 +29,23 @@ Public Class ClassZm9012Data
             Me.m_AllocVolSel(idx) = CBool(value)
         End Set
     End Property
+    ''' <summary>Volume (as Boolean) and VolumeChs are other names of AllocVolSel.</summary>
+    Public Property Volume(ByVal idx As Integer) As Boolean
+        Get
+            Return Me.m_AllocVolSel(idx)
+        End Get
+        Set(ByVal value As Boolean)
+            Me.m_AllocVolSel(idx) = value
+        End Set
+    End Property
+    Public Property VolumeChs(ByVal idx As Integer) As Integer
+        Get
+            Return AllocVolSel(idx)
+        End Get
+        Set(ByVal value As Integer)
+            AllocVolSel(idx) = value
+        End Set
+    End Property
 
     '   CH選択LED
     Private m_AllocVolLed As Integer

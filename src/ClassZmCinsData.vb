@@ -11,7 +11,7 @@ Public Class ClassZmCinsData
     ''' There are twelve slots, 0 to 11. An index outside that range reads 0 and a write to it is
     ''' ignored, with no exception.
     ''' </summary>
-    Default Public Property SlotNo(ByVal idx As Integer) As Integer
+    Public Property SlotNo(ByVal idx As Integer) As Integer
         Get
             If idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo) Then
                 Return m_SlotNo(idx)
@@ -28,7 +28,7 @@ Public Class ClassZmCinsData
     ''' <summary>
     ''' Out of range, a read gives Nothing and a write is dropped.
     ''' </summary>
-    Public Property Item(ByVal idx As Integer) As ClassCinData
+    Default Public Property Item(ByVal idx As Integer) As ClassCinData
         Get
             If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
                 Return m_Item(idx)

@@ -66,6 +66,12 @@ Public Class ClassPagingData
             End If
         End Set
     End Property
+    ''' <summary>The C-in trigger of zone idx: another name of Zone.</summary>
+    Public ReadOnly Property cinTrigger(ByVal idx As Integer) As Integer
+        Get
+            Return Zone(idx)
+        End Get
+    End Property
 
     Public Property SyncOut() As Integer
         Get
@@ -284,6 +290,14 @@ Public Class ClassPagingsData
             If ((idx >= LBound(m_Priority)) And (idx <= UBound(m_Priority))) Then
                 m_Priority(idx) = Value
             End If
+        End Set
+    End Property
+    Public Property Item(ByVal idx As Integer) As Integer
+        Get
+            Return Priority(idx)
+        End Get
+        Set(ByVal Value As Integer)
+            Priority(idx) = Value
         End Set
     End Property
 
@@ -526,6 +540,11 @@ Public Class ClassRemotesData
                 m_Item(idx) = Value
             End If
         End Set
+    End Property
+    Public ReadOnly Property remoteVol(ByVal idx As Integer) As ClassRemoteData
+        Get
+            Return Item(idx)
+        End Get
     End Property
 
     Public Property ZmCins() As ClassZmCinsData
@@ -814,6 +833,11 @@ Public Class ClassRmData
             End If
         End Set
     End Property
+    Public ReadOnly Property Rms(ByVal idx As Integer) As ClassRmCrossPoints
+        Get
+            Return RmCrossPoints(idx)
+        End Get
+    End Property
 
 
     Public Sub New()
@@ -884,6 +908,11 @@ Public Class ClassRmsData
                 m_Rm(idx) = Value
             End If
         End Set
+    End Property
+    Public ReadOnly Property Item(ByVal idx As Integer) As ClassRmData
+        Get
+            Return Rm(idx)
+        End Get
     End Property
 
     Public Sub New()
@@ -1013,6 +1042,24 @@ Public Class SafeSerialPort
     ' save a reference to the BaseStream
     Private SafeBaseStream As IO.Stream = Nothing
 
+    ' Mono never raises SerialPort.DataReceived, so subscribers get it from here: passed on from
+    ' the base event, and on Mono raised by a thread that polls the open port.
+    Public Shadows Event DataReceived As SerialDataReceivedEventHandler
+
+    Public Sub New()
+        AddHandler MyBase.DataReceived, Sub(s, e) RaiseEvent DataReceived(Me, e)
+    End Sub
+
+    Private Sub PollReceived()
+        Try
+            While userOpen AndAlso IsOpen
+                If BytesToRead > 0 Then RaiseEvent DataReceived(Me, Nothing)
+                Threading.Thread.Sleep(2)
+            End While
+        Catch ex As Exception
+        End Try
+    End Sub
+
     ' new method, calls standard Open and saves the BaseStream reference
     Public Overloads Sub Open()
         MyBase.Open()
@@ -1021,6 +1068,11 @@ Public Class SafeSerialPort
         ' InvalidOperationException for BaseStream on a closed port. If Open throws, userOpen
         ' stays False and no stream is kept.
         SafeBaseStream = Me.BaseStream
+        If DataReceivedEvent IsNot Nothing AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim poll As New Threading.Thread(AddressOf PollReceived)
+            poll.IsBackground = True
+            poll.Start()
+        End If
     End Sub
 
     ' new method, just calls standard Close and clears the BaseStream reference

@@ -24,6 +24,12 @@
             End If
         End Set
     End Property
+    ''' <summary>The slot (panel) that owns output idx: the same as SlotNo.</summary>
+    Public ReadOnly Property [Module](ByVal idx As Integer) As Integer
+        Get
+            Return SlotNo(idx)
+        End Get
+    End Property
     Public Property Name(ByVal idx As Integer) As String
         Get
             If idx >= LBound(m_Name) And idx <= UBound(m_Name) Then
@@ -41,7 +47,7 @@
     ''' Setting Item replaces the stored object. Later Copy and Clear calls then act on the
     ''' replacement.
     ''' </summary>
-    Public Property Item(ByVal idx As Integer) As ClassOutputData
+    Default Public Property Item(ByVal idx As Integer) As ClassOutputData
         Get
             If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
                 Return m_Item(idx)
@@ -337,6 +343,12 @@ End Class
             End If
         End Set
     End Property
+    ''' <summary>The slot (panel) that owns input idx: the same as SlotNo.</summary>
+    Public ReadOnly Property [Module](ByVal idx As Integer) As Integer
+        Get
+            Return SlotNo(idx)
+        End Get
+    End Property
     Public Property Name(ByVal idx As Integer) As String
         Get
             If idx >= LBound(m_Name) And idx <= UBound(m_Name) Then
@@ -350,7 +362,7 @@ End Class
             End If
         End Set
     End Property
-    Public Property Item(ByVal idx As Integer) As ClassInputData
+    Default Public Property Item(ByVal idx As Integer) As ClassInputData
         Get
             If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
                 Return m_Item(idx)
@@ -711,7 +723,7 @@ End Class
     ''' <summary>
     ''' Out-of-range indices read as False and are ignored on set.
     ''' </summary>
-    Public Property Input(ByVal idx As Integer) As Boolean
+    Default Public Property Input(ByVal idx As Integer) As Boolean
         Get
             If idx >= LBound(m_Input) And idx <= UBound(m_Input) Then
                 Return m_Input(idx)
@@ -721,6 +733,14 @@ End Class
             If idx >= LBound(m_Input) And idx <= UBound(m_Input) Then
                 m_Input(idx) = Value
             End If
+        End Set
+    End Property
+    Public Property Inputs(ByVal idx As Integer) As Boolean
+        Get
+            Return Input(idx)
+        End Get
+        Set(ByVal Value As Boolean)
+            Input(idx) = Value
         End Set
     End Property
     Public Property Output(ByVal idx As Integer) As Boolean

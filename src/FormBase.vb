@@ -930,7 +930,7 @@ Public Class FormBase
         Dim filePath As String
 
         Try
-            filePath = ShowSaveDialog(Reso.CsvCaption, Reso.CsvFileName, Me)
+            filePath = ShowSaveDialog(Reso.CsvFileName, Reso.CsvCaption, Me)
             If String.IsNullOrEmpty(filePath) Then
                 Return
             End If

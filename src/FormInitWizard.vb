@@ -140,6 +140,7 @@ Public Class FormInitWizard
                 DirectCast(getUc, UserControlCrossPoint).UpdateCrossPointGainOff(i, j)
             Next
         Next
+        UpdateAllRmCrossPoint()
 
         'update display
         FormBase.UpdateDisplay()
@@ -255,7 +256,7 @@ Public Class FormInitWizard
 
                 ' With no OTHER module in any slot the remote controller page is skipped. Finish
                 ' then takes Next's slot and the title reads (1/1).
-                If m_SetData.get_SlotSetModuleCount(ClassSetData.enumModuleType.OTHER) > 0 Then
+                If m_SetData.SlotSetModuleCount(ClassSetData.enumModuleType.OTHER) > 0 Then
 
                     Me.Text = My.Resources.Key_TitleInitWizard & " (1/2)"
                 Else

@@ -42,7 +42,7 @@ Public Class FormStartMenu
                 If ret = True Then
                     ' This runs only when the current set data has unsaved changes; anything but
                     ' Yes keeps the current data untouched.
-                    If ShowWarning(ID_602_SetDataChangeNewFileRead, Me) <> vbYes Then
+                    If ShowWarning(FormWarning.enumWarning.Open, Me) <> vbYes Then
                         Exit Sub
                     End If
                 End If
@@ -95,7 +95,7 @@ Public Class FormStartMenu
 
             'セットファイル変更確認，キャンセルならここで終了
             If ret = True Then
-                If ShowWarning(ID_602_SetDataChangeNewFileRead, Me) <> vbYes Then
+                If ShowWarning(FormWarning.enumWarning.Open, Me) <> vbYes Then
                     Exit Sub
                 End If
             End If

@@ -24,6 +24,27 @@ Public Class FormWarning
         SceneSpEqOver = 613             '20200109
         SelectExclusiveMode = 614   'Warning Add Menu
         NotSelectAsignedValue = 615
+        ' Names the callers use for the codes above; each shares its code's Case.
+        QUESTION_Closing = AppClose
+        QUESTION_ClosingEdit = AppClose
+        QUESTION_Open = Open
+        W609_ConfirmLoadScene = SceneLoad
+        W610_LoadedScene = SceneLoadComplete
+        W611_SavedScene = SceneSaveComplete
+        W613_BeyondSplineNoSpec = SceneSpEqOver
+        W00612_CLEAR_TRIGGER = PagingMode
+        ST_W_ERR_612 = PagingMode
+        WARNING_IDX_RM_PAGING_SW_ERROR = PagingMode
+        wngRmTriggerClear = PagingMode
+        ConfirmChangeRmCrosspointSet = SelectExclusiveMode
+        ErrInvalidInputValueAllClear = NotSelectAsignedValue
+        ' Yes/No "close the setting view?" asked when a settings dialog is closed with edits.
+        warning_Caption_101 = IOConfClose
+        WARNING_CLOSING_ANSWERLESS = IOConfClose
+        SETTING_SAVE_QUESTION = IOConfClose
+        SETTING_SAVE_WARN = IOConfClose
+        WarningAbandonEdit = IOConfClose
+        ConfirmCloseRmWizard = IOConfClose
     End Enum
 
     Property WarningCode() As enumWarning

@@ -319,6 +319,53 @@ Module ModuleCommon
     Public Const ZM_IN_ZM9001_IDX_MAX As Integer = ZM_IN_ZM9001_MAX - 1
     Public Const ZM_IN_ZM9002_IDX_MAX As Integer = ZM_IN_ZM9002_MAX - 1
 
+    ' Other names of the values above, as the setting files and panels use them.
+    ' SLOT_*: the editor's slot kinds (enumMODULE, the order CMainUnit.ToSetData gives).
+    Public Const SLOT_D001T As Integer = enumMODULE.D001
+    Public Const SLOT_AN001T As Integer = enumMODULE.AN001
+    Public Const SLOT_ZP001T As Integer = enumMODULE.ZP001
+    Public Const SLOT_ANALOG_IN As Integer = enumMODULE.M900
+    Public Const SLOT_C001T As Integer = enumMODULE.C001
+    Public Const SLOT_T001T As Integer = enumMODULE.T001
+    Public Const SLOT_RC001 As Integer = enumMODULE.RC001
+    Public Const SLOT_NONE As Integer = enumMODULE.NONE
+    Public Const SLOT_A9000 As Integer = enumMODULE.INTERNAL
+    Public Const SCENE_NO_MIN As Integer = 1
+    Public Const SCENE_NO_MAX As Integer = SCENE_MAX
+    Public Const INPUT_CH_NO_MAX As Integer = CH_IN_MAX
+    Public Const OUTPUT_CH_NO_MAX As Integer = CH_OUT_IDX_MAX         'used as "For i = 0 To"
+    Public Const InputNo As Integer = CH_IN_MAX
+    Public Const SyncOutNo As Integer = CTRL_OUT_MAX
+    Public Const CIN_USE_NONE As Integer = enumCINUSE_MIXER.NONE
+    Public Const CIN_USE_LOADBANK As Integer = enumCINUSE_MIXER.LOADBANK
+    Public Const CIN_USE_PAGINGDISABLE As Integer = enumCINUSE_MIXER.PAGING_DISABLE
+    Public Const CIN_USE_BUSY_IN_A As Integer = enumCINUSE_MIXER.BUSYIN
+    Public Const CIN_REMOTE_USE_ZM9001 As Integer = enumREMOTEUSE.ZM9001
+    Public Const CIN_REMOTE_USE_ZM9002 As Integer = enumREMOTEUSE.ZM9002
+    Public Const EQITEM_TYPE_THR As Integer = enumEQTYPE.THROUGH
+    Public Const EQITEM_TYPE_PEQ As Integer = enumEQTYPE.PEQ
+    Public Const EQITEM_TYPE_HPF As Integer = enumEQTYPE.HPF
+    Public Const EQITEM_TYPE_LPF As Integer = enumEQTYPE.LPF
+    Public Const RM_TYPE_NONE As Integer = 0                          'type byte of an absent remote in the file
+    Public Const RM_TYPE_ZM_9011 As Integer = enumRmTypeItem.ZM_9011
+    Public Const RM_TYPE_ZM_9012 As Integer = enumRmTypeItem.ZM_9012
+    Public Const RM_TYPE_ZM_9013 As Integer = enumRmTypeItem.ZM_9013
+    Public Const RM_TYPE_ZM_9014 As Integer = enumRmTypeItem.ZM_9014
+    Public Const FACTOR_SELECT_IDX_SCENE_CHANGE As Integer = enumRmFactorSelect.SCENE_CHANGE
+    Public Const FACTOR_SELECT_IDX_CROSS_POINT_CHANGE As Integer = enumRmFactorSelect.CROSS_POINT_CHANGE
+    Public Const FACTOR_SELECT_IDX_PAGING_SW As Integer = enumRmFactorSelect.PAGING_SWITCH
+    Public Const FACTOR_SELECT_IDX_POINT_CONTACT_SW As Integer = enumRmFactorSelect.POINT_CONTACT_SWITCH
+    Public Const ZM_FACTOR_SELECT_IDX_SCENE_CHANGE As Integer = enumRmFactorSelect.SCENE_CHANGE
+    Public Const ZM_FACTOR_SELECT_IDX_CROSS_POINT_CHANGE As Integer = enumRmFactorSelect.CROSS_POINT_CHANGE
+    Public Const ZM_FACTOR_SELECT_IDX_PAGING_SWITCH As Integer = enumRmFactorSelect.PAGING_SWITCH
+    Public Const ZM_FACTOR_SELECT_IDX_POINT_CONTACT_SW As Integer = enumRmFactorSelect.POINT_CONTACT_SWITCH
+    Public Const ZM_POINT_CONTACT_SW_IDX_LEVEL As Integer = enumRmPointContactSw.LEVEL
+    Public Const ZM_POINT_CONTACT_SW_IDX_TOGGLE As Integer = enumRmPointContactSw.TOGGLE
+
+    Public Function CUINT8(ByVal value As Integer) As Byte
+        Return CByte(value)
+    End Function
+
     ''' <summary>
     ''' インプットサイズスロット毎
     ''' </summary>
@@ -1021,6 +1068,27 @@ Module ModuleCommon
         Catch ex As Exception
             result = False
         Finally
+        End Try
+
+        Return result
+    End Function
+    ''' <summary>
+    ''' Puts the baseline written by SerializeRmCrosspointsData back into
+    ''' m_SetData.Rms(rmNo - 1)(swNo - 1) (both numbers 1-based). False when it cannot be read.
+    ''' </summary>
+    Public Function DeserializeRmCrosspointsData(ByVal rmNo As Integer, ByVal swNo As Integer) As Boolean
+        Dim result As Boolean = True
+
+        Dim file As String = ""
+        Dim formatter As New BinaryFormatter()
+
+        file = m_FolderTmp & System.IO.Path.DirectorySeparatorChar & RMCROSSPOINTSDATAFILE_NOEDIT
+        Try
+            Using fs As New System.IO.FileStream(file, System.IO.FileMode.Open)
+                m_SetData.Rms(rmNo - 1)(swNo - 1).Copy(DirectCast(formatter.Deserialize(fs), ClassRmCrossPoints))
+            End Using
+        Catch ex As Exception
+            result = False
         End Try
 
         Return result
@@ -1755,6 +1823,21 @@ GETSPEQNUMBER_LOOP_EXIT:
         NG_DATA
         COMPOSITION_NG
         NG_A9000
+        ' Names FormBase reads the ClassCommMng status codes (COM_*) under.
+        FILE_ERR = NG
+        NO_ACK = NORES
+        BUSY = CANCEL
+        VER_ERR = NG_MODE
+        EEPROM_ERR = NG_DATA
+        VOL_ERR = COMPOSITION_NG
+        DEV_ERR = NG_A9000
+    End Enum
+    Public Enum enumBackupKind
+        KIND_ALL = SETTING_MODE_ALL
+    End Enum
+    Public Enum enumRestoreKind
+        KIND_FROMEPROM = SETTING_MODE_ALL
+        KIND_FROMSPEQ = SETTIMG_MODE_SPEQ
     End Enum
     Public Enum enumCOMPDEPTH
         OFF
@@ -2390,6 +2473,7 @@ GETSPEQNUMBER_LOOP_EXIT:
     Public Enum enumInitWizardFrom
         STARTMENU
         MENU
+        FROM_START = STARTMENU
     End Enum
     ''' <summary>
     ''' OFF comes after P20K at index 31, so index 0 is 20 Hz, not off.
@@ -2450,6 +2534,9 @@ GETSPEQNUMBER_LOOP_EXIT:
     Public Enum enumMODE
         MATRIX
         MIXER
+        ' Bounds of an input's paging priority that is set (enumPRIORITYPAGING P01..P03).
+        CONSECUTIVE = enumPRIORITYPAGING.P01
+        BROADCAST = enumPRIORITYPAGING.P03
     End Enum
     Public Enum enumMODULE
         D001
@@ -2461,7 +2548,22 @@ GETSPEQNUMBER_LOOP_EXIT:
         RC001
         NONE
         INTERNAL
+        KE = ZP001
+        AV = AN001
+        eZPOS = ZP001
     End Enum
+    Public Enum ModuleKindNo
+        Bet = enumMODULE.D001
+        ZP = enumMODULE.ZP001
+        ZM = enumMODULE.RC001
+    End Enum
+    Public Class clsPagings
+        ' Paging priority values (enumPRIORITYPAGING) of an input.
+        Public Enum EnumPagingImge
+            PACKET = enumPRIORITYPAGING.P02
+            STILL = enumPRIORITYPAGING.NONE
+        End Enum
+    End Class
     Public Enum enumMONITOROUT
         OUT1
         OUT2
@@ -2769,6 +2871,23 @@ GETSPEQNUMBER_LOOP_EXIT:
         ZM_9013
         ZM_9014
     End Enum
+    Public Class RmSwitch
+        Public Enum enumSw
+            ZM9011 = enumRmTypeItem.ZM_9011
+            ZM9012 = enumRmTypeItem.ZM_9012
+            ZM9013 = enumRmTypeItem.ZM_9013
+            ZM9014 = enumRmTypeItem.ZM_9014
+        End Enum
+    End Class
+    Public Enum RM_SwType9011_Constants
+        Paging = enumRmFactorSelect.PAGING_SWITCH
+    End Enum
+    Public Enum RM_SwType9013_Constants
+        Paging = enumRmFactorSelect.PAGING_SWITCH
+    End Enum
+    Public Enum RM_SwType9014_Constants
+        Paging = enumRmFactorSelect.PAGING_SWITCH
+    End Enum
     Public Enum enumSAMPLETIME
         P10
         P15
@@ -2819,6 +2938,9 @@ GETSPEQNUMBER_LOOP_EXIT:
         NO32
         LAST
         MAX
+        Start = NO1
+        [End] = NO32
+        Sub1 = NO1                                              'PowerOn holds the plain scene index
     End Enum
     Public Enum enumSENSITIVITY
         M10
@@ -2926,6 +3048,8 @@ GETSPEQNUMBER_LOOP_EXIT:
         INIT
         MENU
         UNUSED
+        FORMBASE = MENU
+        START_REMOTE_HMI = UNUSED
     End Enum
     Public Enum enumTRIGGER
         NONE
@@ -3098,7 +3222,37 @@ GETSPEQNUMBER_LOOP_EXIT:
         RM16SW7
         RM16SW8
         MAX
+        CIN_1To_12 = CIN1
+        CIN_9To_12 = CIN12
+        ZMIN_1To_12 = ZMIN1
+        ZMIN_9To_12 = ZMIN12
+        PMG_CONSECUTIVE = ZP_GROUP1                             'paging mode group triggers
+        PMG_BROADCAST = ZP_GROUP8
+        RM_CH1_ASW_01 = RM1SW1
+        RM_CH16_CSW_08 = RM16SW8
     End Enum
+    Public Enum TriggerEventConstants
+        ZP_Manual = enumTRIGGER.ZP_MANUAL
+        CINx1 = enumTRIGGER.CIN1
+        ZminX1 = enumTRIGGER.ZMIN1
+        RmSwTrigger1 = enumTRIGGER.RM1SW1
+    End Enum
+    Public Enum Device01Trigger
+        VOX = enumTRIGGER.VOX
+    End Enum
+    Public Enum ReadFileError
+        ERR_NORMAL = RET_RD_OK
+        ERR_OPEN_FILE = RET_RD_NG_FILE
+        ERR_OPEN_FILE_MODE = RET_RD_NG_APLMOD
+        ERR_USE_NEW_VERSION = RET_RD_NG_VERSION
+    End Enum
+    Public Class CommCore
+        ' Results of FormBase.WriteSceneSetFile.
+        Public Enum EnumRecv
+            OK = RET_WT_OK
+            ErrorWriteFile = RET_WT_NG
+        End Enum
+    End Class
     Public Enum enumVOXRELEASETIME
         P01
         P02

@@ -3,7 +3,8 @@ Module ModuleMain
     Private Const gLanguage As String = "en-US"
 
     Public Sub Main()
-
+        SetChangeCulture()
+        My.Application.Run(New String() {})
     End Sub
 
     Public Sub SetChangeCulture()

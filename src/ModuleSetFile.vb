@@ -87,6 +87,107 @@ Friend Module ModuleSetFile
     Private Const SLOT_AREA_SCENE_SIZE_RC001 As Long = 0
     Private Const SLOT_AREA_SCENE_SIZE_OTHER As Long = 0
 
+    ' Status of the readers and writers here; callers test 0 (FormBase.WriteSceneSetFile).
+    Private Const NORMAL_END As Integer = RET_WT_OK
+    Private Const ABNORMAL_END As Integer = RET_WT_NG
+
+    ' Byte layouts, as the C* classes' ToByteArray write them: channels per module and the
+    ' reserved (detail) and boundary (dummy) bytes after each record.
+    Private Const DATA_D001T_NOM_ATR_IDX_LAST As Integer = CH_IN_D001_IDX_MAX
+    Private Const DATA_AN001T_OUT_CH_IDX_LAST As Integer = CH_IN_AN001_IDX_MAX
+    Private Const DATA_T001T_OUT_CH_IDX_LAST As Integer = CH_OUT_T001_IDX_MAX
+    Private Const DATA_ZP001T_IN_CH_IDX_LAST As Integer = CH_IN_ZP001_MAX - 1
+    Private Const DATA_ZP001T_IN_DETAIL_SIZE As Integer = 4
+    Private Const DATA_ZP001T_IN_DUMMY_SIZE As Integer = 1
+    Private Const DATA_C001T_CIN_CH_IDX_LAST As Integer = CTRL_IN_C001_IDX_MAX
+    Private Const DATA_C001T_CIN_DETAIL_SIZE As Integer = 9
+    Private Const DATA_C001T_CIN_DUMMY_SIZE As Integer = 1
+    Private Const DATA_C001T_COUT_CH_IDX_LAST As Integer = CTRL_OUT_C001_IDX_MAX
+    Private Const DATA_C001T_COUT_DETAIL_SIZE As Integer = 12
+    Private Const DATA_C001T_COUT_DUMMY_SIZE As Integer = 1
+    Private Const DATA_AN001_SLOT_NO_MIN As Integer = 0
+    Private Const DATA_AN001_SLOT_NO_MAX As Integer = ANC_IDX_MAX
+    Private Const SLOT_NO_MIN As Integer = 1
+    Private Const SLOT_NO_MAX As Integer = SLOT_MAX
+    Private Const DATA_EACH_MAX As Integer = CH_OUT_IDX_MAX
+    Private Const NAME_BYTES_MAX As Integer = NAME_MAX
+    Private Const NAME_INPUT_NO_MAX As Integer = NAME_MAX
+    Private Const NAME_OUTPUT_NO_MAX As Integer = NAME_MAX
+    Private Const NAME_SCENE_NO_MAX As Integer = NAME_MAX
+    Private Const PEQ_BLOCK_NO_MAX As Integer = EQ_IDX_MAX
+    Private Const PAGING_EVENT_NO_MAX As Integer = EVENT_IDX_MAX
+    Private Const PAGING_ZONE_NO_MAX As Integer = ZONE_IDX_MAX
+    Private Const CIN_NO_MAX As Integer = CTRL_IN_IDX_MAX
+    Private Const COUT_NO_MAX As Integer = CTRL_OUT_IDX_MAX
+    Private Const CH_IDX_MIN As Integer = 0
+    Private Const CH_IDX_3 As Integer = 2
+    Private Const CH_IDX_5 As Integer = 4
+    Private Const CH_IDX_7 As Integer = 6
+    Private Const CH_IDX_MAX As Integer = CH_IN_IDX_MAX
+    ' The channel-on byte the C* classes always write as 1, and the all-flags bytes of the lock.
+    Private Const INPUT_GAIN_MUTE As Integer = STS_ON
+    Private Const OUTPUT_GAIN_MUTE As Integer = STS_ON
+    Private Const OUTPUT_ALL_GROUP As Byte = STS_ON
+    Private Const OUTPUT_ALL_OFF As Byte = STS_OFF
+    ' C-out use whose selection is a scene number (CCtrlOutput).
+    Private Const COUT_USE_POINT_CONTACT As Integer = 2
+
+    ' Editor trigger numbers (enumTRIGGER) and the 12 sync outputs of an event.
+    Private Const CIN_TRIGGER As Integer = CTRL_OUT_MAX
+    Private Const CIN_TRIGGER_NONE As Integer = enumTRIGGER.NONE
+    Private Const CIN_TRIGGER_VOX As Integer = enumTRIGGER.VOX
+    Private Const CIN_TRIGGER_ZP_ON As Integer = enumTRIGGER.ZP_MANUAL
+    Private Const CIN_TRIGGER_ZP_OFF As Integer = enumTRIGGER.ZP_AUTO
+    Private Const CIN_TRIGGER_ZP_BZ_ON As Integer = enumTRIGGER.ZP_GROUP1
+    Private Const CIN_TRIGGER_CIN_A As Integer = enumTRIGGER.CIN1
+    Private Const CIN_TRIGGER_ZM_A_BUSY_IN_A As Integer = enumTRIGGER.ZMIN1
+    Private Const CIN_TRIGGER_RM_SW_D_1_S1 As Integer = enumTRIGGER.RM1SW1
+
+    ' Switch/channel byte pairs: editor "off" values and their file codes.
+    Private Const SYNCOUT_SW_OFF As Integer = STS_OFF
+    Private Const SYNCOUT_SW_ON As Integer = STS_ON
+    Private Const SYNCOUT_CH_OFF As Integer = 0
+    Private Const SYNCOUT_PRM_NONE As Integer = enumSYNCOUT.OFF
+    Private Const DELAYTIME_SW_OFF As Integer = enumDELAYTIME.OFF
+
+    ' Remote controllers (RC001) and ZM-9001/9002 remotes.
+    Private Const RM_SW_SELECTION_SINGLE_OFF As Integer = 0
+    Private Const RM_SW_SELECTION_SINGLE_ON As Integer = 1
+    Private Const SWITCH_SELECTION_SYSTEM_SINGLE_ON As Integer = enumRmSelectionSystemItem.ALTERNATIVE
+    Private Const SWITCH_SELECTION_SYSTEM_NONE As Integer = enumRmSelectionSystemItem.SIMULTANEOUS
+    Private Const CROSS_POINT_SWITCH_IN_1 As Byte = &H1
+    Private Const CROSS_POINT_SWITCH_IN_2 As Byte = &H2
+    Private Const CROSS_POINT_SWITCH_IN_3 As Byte = &H4
+    Private Const CROSS_POINT_SWITCH_IN_4 As Byte = &H8
+    Private Const CROSS_POINT_SWITCH_IN_5 As Byte = &H10
+    Private Const CROSS_POINT_SWITCH_IN_6 As Byte = &H20
+    Private Const CROSS_POINT_SWITCH_IN_7 As Byte = &H40
+    Private Const CROSS_POINT_SWITCH_IN_8 As Byte = &H80
+    Private Const DATA_RM_SW_NONE_SCENE_IDX As Integer = 0
+    Private Const DATA_ZM9011_SW_SCENE_IDX As Integer = 0
+    Private Const DATA_ZM9011_SW_CH_IDX As Integer = 0
+    Private Const DATA_ZM9011_SW_POINT_IDX As Integer = 1
+    Private Const DATA_ZM9013_SW_SCENE_IDX As Integer = 0
+    Private Const DATA_ZM9013_SW_CH_IDX As Integer = 0
+    Private Const DATA_ZM9013_SW_POINT_IDX As Integer = 1
+    Private Const DATA_ZM9014_SW_SCENE_IDX As Integer = 0
+    Private Const DATA_ZM9014_SW_CH_IDX As Integer = 0
+    Private Const DATA_ZM9014_SW_POINT_IDX As Integer = 1
+    Private Const ZM_9012_ALLOC_OFF As Integer = 0
+    Private Const ZM_9012_ALLOC_ON As Integer = 1
+    Private Const ZM9001_9002_NO_MIN As Integer = 0
+    Private Const ZM9001_9002_NO_MAX As Integer = REMOTE_IDX_MAX
+    Private Const ZM_9001_SWITCH_IDX_MAX As Integer = ZM_IN_ZM9001_IDX_MAX
+    Private Const ZM_9002_SWITCH_IDX_MAX As Integer = ZM_IN_ZM9002_IDX_MAX
+
+    ' Speaker-EQ preset block (SPEQ_PRESET_AREA_*) and the 4 bytes of each DSP coefficient.
+    Private Const CLASS_SPEQ_INDEX_LEN As Long = SPEQ_PRESET_AREA_INDEX_SIZE
+    Private Const CLASS_SPEQ_DSP_LEN As Long = SPEQ_PRESET_AREA_DSP_SIZE
+    Private Const CLASS_SPEQ_DSP_ALL_LEN As Long = SPEQ_PRESET_AREA_SIZE
+    Private Const DATA_PRESET_NAME_LEN As Integer = SPEQ_PRESET_NAME_MAX
+    Private Const A1_START As Integer = 0
+    Private Const B2_END As Integer = 3
+
     Public Function ReadMixData(ByRef rdat As Byte(), ByRef sdat As ClassSetData) As Integer
         Dim iSts As Integer
         Dim slotidx, modid, sltareasiz As Long
@@ -394,6 +495,115 @@ Friend Module ModuleSetFile
 
         Return (rc)
     End Function
+
+    ''' <summary>
+    ''' Base-unit area, in the field order of CMainUnit's image up to the paging events; the
+    ''' counterpart of WriteMixA9000.
+    ''' </summary>
+    Private Function ReadMixA9000(ByVal slotno As Integer, ByRef br As BinaryReader, ByRef sdat As ClassSetData) As Integer
+        Dim i, j As Integer
+        Dim lastName As String = ""
+
+        If slotno <> MODULE_A_9000 Then
+            Return (ABNORMAL_END)
+        End If
+
+        ReadRomInfo(br, sdat, 0)
+        ReadModInfo(br, sdat)
+        ReadRemoteVol(br, sdat.Remotes(0))
+        ReadRemoteVol(br, sdat.Remotes(1))
+        ReadProtect(br, sdat.Keylock)
+        ReadRs232c(br, sdat.Comm)
+        For i = 0 To CH_IN_IDX_MAX
+            ReadInName(br, sdat.Inputs.Name(i))
+        Next i
+        For i = 0 To CH_OUT_IDX_MAX
+            ReadOutName(br, sdat.Outputs.Name(i))
+        Next i
+        ReadVoxTime(br, sdat.Inputs)
+        ReadAlModule(br, sdat)
+        sdat.DevelopSlotSetModule()
+        sdat.DevelopRemoteSetModule()
+        ReadAncMonitorSetting(br, sdat)
+        For i = 0 To CTRL_IN_INT_IDX_MAX
+            ReadMixCtrlIn(br, sdat.Cins.Item(i))
+        Next i
+        For i = 0 To CTRL_OUT_INT_IDX_MAX
+            ReadMixCtrlOut(br, sdat.Couts.Item(i))
+        Next i
+        ReadMixPowerOn(br, sdat.Scenes)
+        ReadMixAttenuate(br, sdat.Inputs)
+        ReadMixPaging(br, sdat.Paging)
+        ReadMixStLink(br, sdat)
+        For i = 0 To ZM_IN_IDX_MAX
+            ReadMixCtrlIn(br, sdat.Remotes.ZmCins.Item(i))
+        Next i
+
+        For i = 0 To SCENE_NO_MAX - 1
+            ReadMixSceneName(br, sdat.Scenes(i))
+            ReadMixScene(br, sdat.Scenes.Item(i))
+        Next i
+        ' The last scene holds the current values.
+        ReadMixSceneName(br, lastName)
+        For j = 0 To PAGING_ZONE_NO_MAX
+            ReadMixGroup(br, sdat.Paging.PagingZone(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            ReadMixDucker(br, sdat.Inputs.Item(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            ReadInCmn(br, sdat.Inputs.Item(j))
+        Next j
+        For j = 0 To CH_OUT_IDX_MAX
+            ReadOutCmn(br, sdat.Outputs.Item(j))
+        Next j
+        For j = 0 To CH_OUT_INT_IDX_MAX
+            ReadOutPrm(br, sdat.Outputs.Item(j))
+        Next j
+
+        ReadMixAplInfo(br, sdat)
+        ReadMixPrioRank(br, sdat.Inputs)
+        For i = 0 To CH_IN_IDX_MAX
+            ReadMixPagingPriority(br, sdat.Pagings, i)
+        Next i
+        For i = 0 To CH_IN_IDX_MAX
+            ReadMixPagingDucker(br, sdat.Inputs.Item(i))
+        Next i
+        For i = 0 To CH_IN_IDX_MAX
+            ReadMixPagingInCmn(br, sdat.Inputs.Item(i))
+        Next i
+        For i = 0 To CH_OUT_IDX_MAX
+            ReadMixPagingOutCmn(br, sdat.Pagings.Outputs.Item(i))
+        Next i
+        ReadMixPagingZp(br, sdat.Pagings.Common.ZpModulePaging)
+        ReadMixPagingEvent(br, sdat)
+
+        Return (NORMAL_END)
+    End Function
+
+    ''' <summary>
+    ''' One stored scene of the base unit after its name: zones, duckers, input and output
+    ''' channels, then the two internal outputs' parameters (CScene's image).
+    ''' </summary>
+    Private Sub ReadMixScene(ByRef br As BinaryReader, ByVal scene As ClassSceneData)
+        Dim j As Integer
+
+        For j = 0 To PAGING_ZONE_NO_MAX
+            ReadMixGroup(br, scene.PagingZone(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            ReadMixDucker(br, scene(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            ReadInCmn(br, scene(j))
+        Next j
+        For j = 0 To CH_OUT_IDX_MAX
+            ReadOutCmn(br, scene.Output(j))
+        Next j
+        For j = 0 To CH_OUT_INT_IDX_MAX
+            ReadOutPrm(br, scene.Output(j))
+        Next j
+    End Sub
 
     ''' <summary>
     ''' Area layout: ROM info, then per scene four blocks over DATA_D001T_NOM_ATR_IDX_LAST + 1
@@ -2064,6 +2274,117 @@ Friend Module ModuleSetFile
 
         Return (rc)
     End Function
+
+    ''' <summary>
+    ''' Base-unit area in the field order CMainUnit.ToByteArray writes, up to the paging events;
+    ''' WriteMixA9000VerControl adds the sync-output block after it.
+    ''' </summary>
+    Private Function WriteMixA9000(ByVal slotno As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassSetData) As Integer
+        Dim i, j As Integer
+        Dim lastName As String = ""
+
+        If slotno <> MODULE_A_9000 Then
+            Return (ABNORMAL_END)
+        End If
+
+        WriteRomInfo(bw, sdat)
+        WriteModInfo(bw, sdat)
+        WriteRemoteVol(bw, sdat.Remotes(0))
+        WriteRemoteVol(bw, sdat.Remotes(1))
+        WriteProtect(bw, sdat.Keylock)
+        WriteRs232c(bw, sdat.Comm)
+        For i = 0 To CH_IN_IDX_MAX
+            WriteInName(bw, sdat.Inputs.Name(i))
+        Next i
+        For i = 0 To CH_OUT_IDX_MAX
+            WriteOutName(bw, sdat.Outputs.Name(i))
+        Next i
+        WriteVoxTime(bw, sdat.Inputs)
+        WriteAlModule(bw, sdat)
+        WriteAncMonitorSetting(bw, sdat)
+        For i = 0 To CTRL_IN_INT_IDX_MAX
+            WriteMixCtrlCIn(i, bw, sdat.Cins.Item(i))
+        Next i
+        For i = 0 To CTRL_OUT_INT_IDX_MAX
+            WriteMixCtrlOut(bw, sdat.Couts.Item(i))
+        Next i
+        WriteMixPowerOn(bw, sdat.Scenes)
+        WriteMixAttenuate(bw, sdat.Inputs)
+        WriteMixPaging(bw, sdat.Paging)
+        WriteMixStLink(bw, sdat)
+        For i = 0 To ZM_IN_IDX_MAX
+            WriteMixCtrlZmIn(i, bw, sdat.Remotes.ZmCins.Item(i))
+        Next i
+
+        For i = 0 To SCENE_NO_MAX - 1
+            WriteMixSceneName(bw, sdat.Scenes(i))
+            WriteMixScene(bw, sdat.Scenes.Item(i))
+        Next i
+        ' The last scene holds the current values, named after the scene last loaded.
+        If sdat.SceneIndex >= 0 Then
+            lastName = sdat.Scenes(sdat.SceneIndex)
+        End If
+        WriteMixSceneName(bw, lastName)
+        For j = 0 To PAGING_ZONE_NO_MAX
+            WriteMixGroup(bw, sdat.Paging.PagingZone(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            WriteMixDucker(bw, sdat.Inputs.Item(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            WriteInCmn(bw, sdat.Inputs.Item(j))
+        Next j
+        For j = 0 To CH_OUT_IDX_MAX
+            WriteOutCmn(bw, sdat.Outputs.Item(j))
+        Next j
+        For j = 0 To CH_OUT_INT_IDX_MAX
+            WriteOutPrm(bw, sdat.Outputs.Item(j))
+        Next j
+
+        WriteMixAplInfo(bw, sdat)
+        WriteMixPrioRank(bw, sdat.Inputs)
+        For i = 0 To CH_IN_IDX_MAX
+            WriteMixPagingPriority(bw, sdat.Pagings(i))
+        Next i
+        For i = 0 To CH_IN_IDX_MAX
+            WriteMixPagingDucker(bw, sdat.Inputs.Item(i))
+        Next i
+        For i = 0 To CH_IN_IDX_MAX
+            WriteMixPagingInCmn(bw, sdat.Inputs.Item(i))
+        Next i
+        For i = 0 To CH_OUT_IDX_MAX
+            WriteMixPagingOutCmn(bw, sdat.Pagings.Outputs.Item(i))
+        Next i
+        WriteMixPagingZp(bw, sdat.Pagings.Common.ZpModulePaging)
+        For i = 0 To PAGING_EVENT_NO_MAX
+            WriteMixPagingEvent(bw, sdat.Events(i), sdat.SettingVersion)
+        Next i
+
+        Return (NORMAL_END)
+    End Function
+
+    ''' <summary>
+    ''' Mirror of ReadMixScene: one stored scene of the base unit after its name.
+    ''' </summary>
+    Private Sub WriteMixScene(ByRef bw As BinaryWriter, ByVal scene As ClassSceneData)
+        Dim j As Integer
+
+        For j = 0 To PAGING_ZONE_NO_MAX
+            WriteMixGroup(bw, scene.PagingZone(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            WriteMixDucker(bw, scene(j))
+        Next j
+        For j = 0 To CH_IN_IDX_MAX
+            WriteInCmn(bw, scene(j))
+        Next j
+        For j = 0 To CH_OUT_IDX_MAX
+            WriteOutCmn(bw, scene.Output(j))
+        Next j
+        For j = 0 To CH_OUT_INT_IDX_MAX
+            WriteOutPrm(bw, scene.Output(j))
+        Next j
+    End Sub
 
     Private Function WriteMixD001t(ByVal slotno As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassSetData) As Integer
         Dim rc As Integer
@@ -3805,6 +4126,23 @@ Friend Module ModuleSetFile
 
             Return iSts
         End If
+    End Function
+
+    ''' <summary>
+    ''' Base-unit area of the scene file: ROM info, then scene sceneNo (1-based) as WriteMixA9000
+    ''' writes each stored scene, SLOT_AREA_SCENE_SIZE_A9000 bytes in all.
+    ''' </summary>
+    Private Function WriteMixA9000Scene(ByVal slotno As Integer, ByVal sceneNo As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassSetData) As Integer
+        If slotno <> MODULE_A_9000 Or sceneNo < 1 Or _
+                sceneNo > SCENE_NO_MAX Then
+            Return (ABNORMAL_END)
+        End If
+
+        WriteRomInfo(bw, sdat)
+        WriteMixSceneName(bw, sdat.Scenes(sceneNo - 1))
+        WriteMixScene(bw, sdat.Scenes.Item(sceneNo - 1))
+
+        Return (NORMAL_END)
     End Function
 
     Private Function WriteMixD001tScene(ByVal slotno As Integer, ByVal sceneNo As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassSetData) As Integer

@@ -19,7 +19,7 @@ Public Class ClassCinsData
     ''' Reading an index outside 0 to 11 returns 0, and writing to one is ignored. No exception is
     ''' raised.
     ''' </summary>
-    Default Public Property SlotNo(ByVal idx As Integer) As Integer
+    Public Property SlotNo(ByVal idx As Integer) As Integer
         Get
             If idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo) Then
                 Return m_SlotNo(idx)
@@ -35,7 +35,7 @@ Public Class ClassCinsData
     ''' Reading out of range returns Nothing, and writing out of range is dropped. Setting an item
     ''' stores the caller's reference, so that object becomes shared with this instance.
     ''' </summary>
-    Public Property Item(ByVal idx As Integer) As ClassCinData
+    Default Public Property Item(ByVal idx As Integer) As ClassCinData
         Get
             If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
                 Return m_Item(idx)

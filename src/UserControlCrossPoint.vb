@@ -301,6 +301,14 @@ Public Class UserControlCrossPoint
 #End Region
 
 #Region "Tick Mouse Event"
+    Private Sub PictureBoxSetTick_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' A left press on the tick starts the drag; the press point is tick-relative, as in MouseMove.
+        If e.Button = MouseButtons.Left Then
+            m_IsDragging = True
+            m_MousePoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
     Private Sub PictureBoxSetTick_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSetTick.MouseMove
         If m_SetData Is Nothing Then
             Exit Sub
@@ -328,6 +336,11 @@ Public Class UserControlCrossPoint
 #End Region
 
 #Region "CrossPoint Gain Mouse Event"
+    Private Sub PanelCrossPointGain_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The press point in panel coordinates, read by GetClickSetLevelValue on the Click that follows.
+        m_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub PanelCrossPointGain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelCrossPointGain.Click
         If m_SetData Is Nothing Then
             Exit Sub
@@ -485,7 +498,7 @@ L0:
         Dim fk As Double
 
         fk = (SET_LEVEL_Y_MIN - SET_LEVEL_Y_MAX) / 162
-        position = 161 - CInt((PictureBoxSetTick.Location.Y + pt.Y - m_MousePoint.X - SET_LEVEL_Y_MAX) / fk)
+        position = 161 - CInt((PictureBoxSetTick.Location.Y + pt.Y - m_MousePoint.Y - SET_LEVEL_Y_MAX) / fk)
         ' The clamp keeps the drag result inside the range that DisplaySetLevel and
         ' AdjustCrossPointGain accept.
         If position < 0 Then

@@ -164,7 +164,7 @@ Public Class UserControlDelay
         If m_SetData.EnabledOutputCh(idx, True) = True Then
             ary(idx).BackgroundImage = My.Resources.VoxPanel
             SetDelayTimeComboBox(idx, aryComboBox(idx))
-            aryComboBox(idx).SelectedItem = m_DelayTimeItems(Me.m_SetData.Outputs(idx).Delay.Time)
+            aryComboBox(idx).SelectedItem = m_DelayTimeItems(m_SetData.Outputs(idx).Delay.Time)
             sVisible = True
             ' The odd channel of a linked pair cannot be edited and only mirrors its partner.
             If Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
@@ -194,7 +194,7 @@ ERR_H:
 
             ' Linked channels hold equal times, so only 0 to 20 ms is offered and two equal values
             ' never exceed 40 ms together.
-            If Me.m_SetData.Outputs.StereoLink(idx) = False Then
+            If m_SetData.Outputs.StereoLink(idx) = False Then
                 For i = 40 To 21 Step -1
                     .Items.Add(m_DelayTimeItems(i))
                 Next

@@ -46,6 +46,30 @@ Public Class UserControlEqIn
     ' private constant
     Private Const CELL_HEIGHT_SIZE As Integer = 22
 
+    ' ranges and command bytes (values as in UserControlEqOut and ModuleCommon)
+    Private Const EQ_PARA_MAX As Integer = EQ_ITEM_MAX          ' 12 slots
+    Private Const EQPEQ_TOTAL_MIN As Integer = 0
+    Private Const EQPEQ_TOTAL_MAX As Integer = EQ_IDX_MAX       ' device bands 0-9
+    Private Const CBO_TYPE_MAX As Integer = enumEQTYPE.MAX
+    Private Const CBO_FREQ_MIN As Integer = 0
+    Private Const CBO_FREQ_MAX As Integer = enumFREQ.MAX
+    Private Const CBO_GAIN_MIN As Integer = 0
+    Private Const CBO_GAIN_MAX As Integer = enumGAIN.MAX
+    Private Const CBO_Q_MIN As Integer = 0
+    Private Const CBO_Q_MAX As Integer = enumQ.MAX
+    Private Const FILTER_VALUE_MIN As Integer = 0
+    Private Const FILTER_VALUE_MAX As Integer = 16              ' filter values 0-31, 31 = LPF off
+    Private Const EQ_IN_CH_MIN As Integer = 0
+    Private Const EQ_IN_CH_MAX As Integer = CH_IN_IDX_MAX
+    Private Const CMD_D001 As Byte = COMM_CMD_EQ
+    Private Const CMD_D001_LENGTH As Byte = 7
+    Private Const CMD_D002 As Byte = COMM_CMD_FILTER
+    Private Const CMD_D002_LENGTH As Byte = 4
+    Private Const EQ_EQDATA As Byte = COMM_VALUE_ON
+    Private Const EQ_OFF As Byte = COMM_VALUE_OFF
+    Private Const FIL_HPF As Byte = COMM_FILTER_HPF
+    Private Const FIL_LPF As Byte = COMM_FILTER_LPF
+
     ' work member variable
     Private m_Index As Integer              ' index of input channele
     ''' <summary>

@@ -21,6 +21,8 @@ Public Class UserControlModuleSetting
     ''' refreshes it from m_SetData.
     ''' </summary>
     Private m_WrkSetData As New ClassSetData            ' 作業用設定
+    ' Last slot index (slots 0 to 7; input and output channels run 0 to 7 as well).
+    Private Const module_max_numb As Integer = SLOT_IDX_MAX
 
 #Region "ユーザーコントロールメソッド"
     '-----------------------------------------------------------------------------
@@ -306,8 +308,8 @@ Public Class UserControlModuleSetting
             ' channels' settings as they are.
             SetInputStereoLink(left_idx)
 
-            UpdateStereoLinkPaint(m_SetData.Inputs(left_idx))
-            UpdateStereoLinkPaint(m_SetData.Inputs(left_idx + 1))
+            UpdateStereoLinkPaint(m_SetData.Inputs.SlotNo(left_idx))
+            UpdateStereoLinkPaint(m_SetData.Inputs.SlotNo(left_idx + 1))
 
             If (m_SetData.Inputs.StereoLink(left_idx) = True) Then
                 m_SetData.Inputs.Item(left_idx + 1).Ducker.Depth = m_SetData.Inputs.Item(left_idx).Ducker.Depth
@@ -340,8 +342,8 @@ Public Class UserControlModuleSetting
 
             SetOutputStereoLink(left_idx)
 
-            UpdateStereoLinkPaint(m_SetData.Outputs(left_idx))
-            UpdateStereoLinkPaint(m_SetData.Outputs(left_idx + 1))
+            UpdateStereoLinkPaint(m_SetData.Outputs.SlotNo(left_idx))
+            UpdateStereoLinkPaint(m_SetData.Outputs.SlotNo(left_idx + 1))
         End If
 
     End Sub
@@ -720,7 +722,7 @@ err:
         ' channel. The first channel goes in the left name column (+400) and a second channel in
         ' the right one (+600). For example, if a slot starts at channel 2, channel 3 goes to
         ' +600.
-        panel_idx = m_SetData.Inputs.Module(idx)
+        panel_idx = m_SetData.Inputs.SlotNo(idx)
         address = m_SetData.SlotSetInputChIndex(panel_idx)
 
         If (m_SetData.EnabledInputCh(idx, True, True, True, True) = True) Then
@@ -784,7 +786,7 @@ err:
 
         ' An output can belong to the main frame, which gives panel_idx 8. That is why this array
         ' has a ninth entry, PanelSlot0.
-        panel_idx = m_SetData.Outputs.Module(idx)
+        panel_idx = m_SetData.Outputs.SlotNo(idx)
         address = m_SetData.SlotSetOutputChIndex(panel_idx)
 
         If (m_SetData.EnabledOutputCh(idx, True) = True) Then
@@ -868,7 +870,7 @@ err:
 
         left_idx = idx * 2
         right_idx = left_idx + 1
-        panel_idx = m_SetData.Inputs.Module(left_idx)
+        panel_idx = m_SetData.Inputs.SlotNo(left_idx)
         ' The link box is shown only when both channels are enabled and both are in paging mode 3.
         ' It sits in the row of the slot holding the left channel.
         If (m_SetData.EnabledInputCh(left_idx, True, False, False, True) = True _
@@ -926,7 +928,7 @@ err:
 
         left_idx = idx * 2
         right_idx = left_idx + 1
-        panel_idx = m_SetData.Outputs.Module(left_idx)
+        panel_idx = m_SetData.Outputs.SlotNo(left_idx)
         ' Unlike inputs, output links are not limited by paging mode.
         If (m_SetData.EnabledOutputCh(left_idx, True) = True And _
             m_SetData.EnabledOutputCh(right_idx, True) = True) Then

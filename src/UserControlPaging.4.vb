@@ -12,10 +12,29 @@ Partial Public Class UserControlPaging
     ''' </summary>
     Private COLOR_CHECK_ON As Color = Color.Orange
 
+    ' grid sizes: 32 events, 8 inputs, 8 outputs, 12 sync outputs (C-OUT)
+    Private Const MaxEvent As Integer = EVENT_MAX
+    Private Const SET_EVENT_MAX As Integer = EVENT_MAX
+    Private Const SET_CIN_MAX As Integer = CH_IN_MAX
+    Private Const SET_OUTPUT_MAX As Integer = CH_OUT_MAX
+    Private Const SET_COUT_MAX As Integer = CTRL_OUT_MAX
+
     Public Sub New()
         InitializeComponent()
         ' Runs after InitializeComponent because it works on the controls that creates.
         InitFormControls()
+        ' Each row's controls join the handlers below (PictureBoxSyncOut30_xx and 31_xx by Handles).
+        For ev As Integer = 1 To MaxEvent
+            AddHandler CType(Controls.Find("ComboBoxInput" & ev, True)(0), ComboBox).SelectedIndexChanged, AddressOf ComboBoxInput_SelectedIndexChanged
+            AddHandler m_TriggerComboBoxs(ev - 1).SelectedIndexChanged, AddressOf ComboBoxTrigger_SelectedIndexChanged
+            For o As Integer = 1 To SET_OUTPUT_MAX
+                AddHandler Controls.Find("PictureBoxInOut" & ev.ToString("00") & o, True)(0).Click, AddressOf PictureBoxInOut_Click
+            Next o
+            For o As Integer = 1 To SET_COUT_MAX
+                If ev < 30 Or ev > 31 Then AddHandler Controls.Find("PictureBoxSyncOut" & ev.ToString("00") & "_" & o.ToString("00"), True)(0).Click, AddressOf PictureBoxSyncOut_Click
+            Next o
+        Next ev
+        AddHandler ComboBoxPriorityLevel.SelectedIndexChanged, AddressOf ComboBoxPriorityLevel_SelectedIndexChanged
     End Sub
 
 #Region "ローカルメソッド"

@@ -461,15 +461,15 @@ NOT_EXIST:
             For i = 1 To SET_CIN_MAX
                 j = m_SetData.InputSetModule(i - 1)
                 Select Case j
-                    Case enumSET_MODULE.SET_MODULE_CIN
+                    Case enumMODULE.ZP001
                         If m_SetData.EnabledInputCh(i - 1, True, False, True, True) = True Then
                             ' Any mode whose value lies between CONSECUTIVE and BROADCAST
                             ' qualifies, including any enum members placed between them.
                             If m_SetData.Pagings(i - 1) >= enumMODE.CONSECUTIVE AndAlso _
                                m_SetData.Pagings(i - 1) <= enumMODE.BROADCAST Then
-                                ' Inputs on the CIN module also need CheckInputZp to pass for this
+                                ' Inputs on the ZP module also need CheckInputZp to pass for this
                                 ' event. The call does not take i, so it gives the same answer for
-                                ' every CIN input in one pass.
+                                ' every ZP input in one pass.
                                 ret = CheckInputZp(eidx, mode)
                                 If ret = True Then
                                     .Items.Add(m_InputItems(i - 1 + 1))

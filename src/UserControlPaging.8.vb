@@ -3,7 +3,7 @@ Partial Public Class UserControlPaging
 
     ''' <summary>
     ''' Clears one event's settings and hides its controls. eidx is the zero-based event index. For
-    ''' that event it resets the stored trigger to 0, sets every input and sync-output flag to
+    ''' that event it resets the stored trigger to 0, sets every output and sync-output flag to
     ''' False, and hides the priority label, the trigger combo box and every input and sync-output
     ''' picture in that row.
     ''' </summary>
@@ -776,11 +776,11 @@ Partial Public Class UserControlPaging
         ModuleCommon.m_SetData.Events(eidx).Trigger = 0
         ComboBoxTrigger(eidx).Visible = False
 
-        ' This loop writes indices 0 to InputNo - 1 of Events(eidx).Input, so that array must hold
-        ' at least InputNo entries. Each stored flag and its picture are cleared in the same pass,
+        ' This loop clears the event's output flags Events(eidx)(0 to InputNo - 1), as the other
+        ' pieces do. Each stored flag and its picture are cleared in the same pass,
         ' which keeps the stored settings and the screen matched input by input.
         For i = 0 To ModuleCommon.InputNo - 1
-            ModuleCommon.m_SetData.Events(eidx).Input(i) = False
+            ModuleCommon.m_SetData.Events(eidx)(i) = False
             PictureBoxInOut(eidx, i).Visible = False
         Next i
 

@@ -20,6 +20,14 @@ Partial Public Class UserControlPaging
     Private m_bUpdate As Boolean
 
 #Region "Windows Form Designer generated code"
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     ''' <summary>
     ''' The Windows Forms designer rewrites the declarations in this region whenever the control is
     ''' changed in the designer, so hand edits made here can be lost. This container field starts as

@@ -215,6 +215,26 @@ Public Class UserControlPagingVol
         End If
     End Sub
 
+    ' A press on the tick starts the drag; m_MousePoint is tick-relative, as GetDragVolumeValue reads it.
+    Private Sub PictureBoxTick_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If (m_SetData Is Nothing) Then
+            Return
+        End If
+        Dim idx As Integer = ModuleCommon.GetStringNumber(CType(sender, PictureBox).Name) - 1
+        If Not ((idx Mod 2) = 0) And m_SetData.Outputs.StereoLink(idx) Then
+            Return
+        End If
+        If (e.Button = MouseButtons.Left) Then
+            m_IsDragging = True
+            m_MousePoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
+    ' A press on the panel keeps its panel-relative point for PanelVol_Click (GetClickVolumeValue).
+    Private Sub PanelVol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        m_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub PanelVol_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelVol1.Click, PanelVol2.Click, PanelVol3.Click, PanelVol4.Click, PanelVol5.Click, PanelVol6.Click, PanelVol7.Click, PanelVol8.Click
         If (m_SetData Is Nothing) Then
             Return

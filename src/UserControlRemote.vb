@@ -19,6 +19,80 @@ Public Class UserControlRemote
     ''' back into the settings.
     ''' </summary>
     Private m_UpdateFlag As Boolean = False
+    ' This panel's names for ModuleCommon's counts and enums.
+    Private Const gInNum As Integer = CH_IN_MAX
+    Private Const gOutNum As Integer = CH_OUT_MAX
+    Private Const gMaxSceneNum As Integer = SCENE_MAX
+    Private m_RemoteNum As Integer = REMOTE_MAX
+    ' ZM-IN rows per port (the ZM9001 has the most) and ZM-IN channels over both ports.
+    Private m_ZminChMaxNum As Integer = ZM_IN_ZM9001_MAX
+    Private m_ZminChNum As Integer = ZM_IN_MAX
+    Private Enum eRemoteUse
+        eRu_None = enumREMOTEUSE.OFF
+        eRu_VolumeInput = enumREMOTEUSE.REMOTEVOLUME
+        eRu_9001 = enumREMOTEUSE.ZM9001
+        eRu_9002 = enumREMOTEUSE.ZM9002
+        eRu_Num = enumREMOTEUSE.MAX
+    End Enum
+    Private Enum eRemoteVolume
+        eRv_Input1 = enumINOUT.IN1
+        eRv_Input8 = enumINOUT.IN8
+        eRv_Output1 = enumINOUT.OUT1
+        eRv_Output8 = enumINOUT.OUT8
+        eRv_Num = enumINOUT.MAX
+    End Enum
+    Private Enum eValidFor
+        eVf_All = enumREMOTEVALIDFOR.ALL
+        eVf_BgmOnly = enumREMOTEVALIDFOR.BGM
+        eVf_Num = enumREMOTEVALIDFOR.MAX
+    End Enum
+    ' Use 0 of a ZM-IN is its paging trigger (Selection then holds the busy input), so "none"
+    ' and "paging" are one value; the designer's list reads NONE, LOAD BANK, VOLUME UP, VOLUME DOWN.
+    Private Enum eZminUseMatrix
+        eZm_Paging = enumCINUSE_MATRIX.NONE
+        eZm_MicVolumeUp = enumCINUSE_MATRIX.VOLUMEUP
+        eZm_MicVolumeDown = enumCINUSE_MATRIX.VOLUMEDOWN
+        eZm_Mute = enumCINUSE_MATRIX.MUTE
+        eZm_Power = enumCINUSE_MATRIX.POWER
+        eZm_EmergencyMute = enumCINUSE_MATRIX.EMERGENCYMUTE
+        eZm_BgmEnd = enumCINUSE_MATRIX.BGMEND
+        eZm_Num = enumCINUSE_MATRIX.MAX
+    End Enum
+    Private Enum eZminUseMixer
+        eZu_None = enumCINUSE_MIXER.NONE
+        eZu_Paging = enumCINUSE_MIXER.NONE
+        eZu_LoadBank = enumCINUSE_MIXER.LOADBANK
+        eZu_VolumeUpDown = enumCINUSE_MIXER.VOLUMEUP
+        eZu_Mute = enumCINUSE_MIXER.VOLUMEDOWN
+        eZu_ChOnoff = enumCINUSE_MIXER.CHON
+        eZu_ChMute = enumCINUSE_MIXER.CHMUTE
+        eZu_EmergencyMute = enumCINUSE_MIXER.EMERGENCYMUTE
+        eZu_Power = enumCINUSE_MIXER.POWER
+        eZu_Num = enumCINUSE_MIXER.MAX
+    End Enum
+    ' Channel selections are 0..7 for inputs and 8..15 for outputs, as for the C-IN.
+    Private Enum eZminSelection
+        eZs_None = enumINPUT.NONE
+        eZs_CIn1 = enumINOUT.IN1
+        eZs_CIn8 = enumINOUT.IN8
+        eZs_COut1 = enumINOUT.OUT1
+        eZs_COut8 = enumINOUT.OUT8
+    End Enum
+    Private Enum eZminBankSelection
+        eZbs_Scene1 = enumSCENE.NO1
+        eZbs_Num = SCENE_MAX
+    End Enum
+    Private Enum eZminStep
+        eZs_Num = enumCINSTEP.MAX
+    End Enum
+    Private Enum eZminBusyIn
+        eZb_Off = enumBUSYIN.OFF
+        eZb_CIn1 = enumBUSYIN.CIN1
+        eZb_CIn12 = enumBUSYIN.CIN12
+    End Enum
+    Private Enum eSubMode
+        eSu_Off = enumSUBMODE.NORMAL
+    End Enum
     '-----------------------------------------------------------------------------------
     Public Sub New()
         MyBase.New()
@@ -590,6 +664,56 @@ ErrorHandle:
             End If
             zidx += 1
         Next ch
+    End Sub
+    '-----------------------------------------------------------------------------------
+    ' Refresh one ZM-IN row (port ridx, row zch) from Remotes.ZmCins(RemoteSetZminChIndex(ridx) + zch).
+    Private Sub UpdateZminUse(ByVal ridx As Integer, ByVal zch As Integer)
+        If (ridx < 0 Or ridx > m_RemoteNum - 1) Then : Exit Sub : End If
+
+        Dim cmb(,) As ComboBox = {{ComboBoxZmInUse11, ComboBoxZmInUse12, ComboBoxZmInUse13, ComboBoxZmInUse14, ComboBoxZmInUse15, ComboBoxZmInUse16}, _
+                                  {ComboBoxZmInUse21, ComboBoxZmInUse22, ComboBoxZmInUse23, ComboBoxZmInUse24, ComboBoxZmInUse25, ComboBoxZmInUse26}}
+        Dim zidx As Integer = m_SetData.RemoteSetZminChIndex(ridx) + zch
+
+        If (m_SetData.Mode = enumMODE.MATRIX) Then
+            SetZminUseMatrixComboBox(ridx, zch, cmb(ridx, zch), m_SetData.Remotes.ZmCins(zidx).Use)
+        Else
+            SetZminUseMixerComboBox(ridx, zch, cmb(ridx, zch), m_SetData.Remotes.ZmCins(zidx).Use)
+        End If
+    End Sub
+    '-----------------------------------------------------------------------------------
+    Private Sub UpdateZminSelection(ByVal ridx As Integer, ByVal zch As Integer)
+        If (ridx < 0 Or ridx > m_RemoteNum - 1) Then : Exit Sub : End If
+
+        Dim cmb(,) As ComboBox = {{ComboBoxZmInChBank11, ComboBoxZmInChBank12, ComboBoxZmInChBank13, ComboBoxZmInChBank14, ComboBoxZmInChBank15, ComboBoxZmInChBank16}, _
+                                  {ComboBoxZmInChBank21, ComboBoxZmInChBank22, ComboBoxZmInChBank23, ComboBoxZmInChBank24, ComboBoxZmInChBank25, ComboBoxZmInChBank26}}
+        Dim zidx As Integer = m_SetData.RemoteSetZminChIndex(ridx) + zch
+
+        ' Same split by use as ComboBoxZmInChBank_SelectedIndexChanged.
+        Select Case (m_SetData.Remotes.ZmCins(zidx).Use)
+            Case eZminUseMixer.eZu_LoadBank
+                SetZminBankSelectionComboBox(ridx, zch, cmb(ridx, zch), m_SetData.Remotes.ZmCins(zidx).Selection)
+            Case eZminUseMixer.eZu_None
+                SetZminBusyInSelectionComboBox(ridx, zch, cmb(ridx, zch), m_SetData.Remotes.ZmCins(zidx).Selection)
+            Case Else
+                SetZminChSelectionComboBox(ridx, zch, cmb(ridx, zch), m_SetData.Remotes.ZmCins(zidx).Selection)
+        End Select
+    End Sub
+    '-----------------------------------------------------------------------------------
+    Private Sub UpdateZminStep(ByVal ridx As Integer, ByVal zch As Integer)
+        If (ridx < 0 Or ridx > m_RemoteNum - 1) Then : Exit Sub : End If
+
+        Dim cmb(,) As ComboBox = {{ComboBoxZmInStep11, ComboBoxZmInStep12, ComboBoxZmInStep13, ComboBoxZmInStep14, ComboBoxZmInStep15, ComboBoxZmInStep16}, _
+                                  {ComboBoxZmInStep21, ComboBoxZmInStep22, ComboBoxZmInStep23, ComboBoxZmInStep24, ComboBoxZmInStep25, ComboBoxZmInStep26}}
+        Dim zidx As Integer = m_SetData.RemoteSetZminChIndex(ridx) + zch
+        Dim is_visible As Boolean = False
+
+        ' Only volume up and down have a step, as on the C-IN panel.
+        Select Case (m_SetData.Remotes.ZmCins(zidx).Use)
+            Case eZminUseMixer.eZu_VolumeUpDown, eZminUseMixer.eZu_Mute
+                SetZminStepComboBox(ridx, zch, cmb(ridx, zch), m_SetData.Remotes.ZmCins(zidx).VolStep)
+                is_visible = True
+        End Select
+        cmb(ridx, zch).Visible = is_visible
     End Sub
     '-----------------------------------------------------------------------------------
     Private Sub SetRemoteTypeComboBox(ByVal ridx As Integer, ByRef cmb As ComboBox, ByVal value As Integer)

@@ -392,6 +392,32 @@ Partial Public Class UserControlScene
 
     End Sub
 
+    Private Sub TextBoxSceneName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+ Handles TextBoxSceneName1.TextChanged, TextBoxSceneName2.TextChanged, TextBoxSceneName3.TextChanged, TextBoxSceneName4.TextChanged, _
+                     TextBoxSceneName5.TextChanged, TextBoxSceneName6.TextChanged, TextBoxSceneName7.TextChanged, TextBoxSceneName8.TextChanged, _
+                     TextBoxSceneName9.TextChanged, TextBoxSceneName10.TextChanged, TextBoxSceneName11.TextChanged, TextBoxSceneName12.TextChanged, _
+                     TextBoxSceneName13.TextChanged, TextBoxSceneName14.TextChanged, TextBoxSceneName15.TextChanged, TextBoxSceneName16.TextChanged
+
+        Dim tb As TextBox = CType(sender, TextBox)
+        Dim idx As Integer
+
+        If m_SetData Is Nothing Then Exit Sub
+        ' Only a box being typed in has the focus, so Text set by the designer or the code is left alone.
+        If tb.Focused = False Then Exit Sub
+
+        ' 表示上の位置からシーンインデックスを求める
+        idx = m_SceneDispMax * (m_ScenePageNo - 1) + GetStringNumber(tb.Name) - 1
+
+        CheckName(tb.Text)
+        tb.SelectionStart = tb.TextLength
+
+        If m_SetData.Scenes.Name(idx) <> tb.Text Then
+            m_SetData.Scenes.Name(idx) = tb.Text
+            If idx = m_SetData.SceneIndex Then Call UpdateSelectSceneName()
+        End If
+
+    End Sub
+
     Private Sub InitFormControls()
         Dim idx As Integer = 0
         Dim max As Integer = 16
@@ -484,7 +510,7 @@ Partial Public Class UserControlScene
         dispidx = idx Mod m_SceneDispMax
         ' The name comes from scene idx on whichever page it lies; only the slot it maps to on
         ' screen changes.
-        textBoxes(dispidx).Text = m_SetData.Scenes.Item(idx)
+        textBoxes(dispidx).Text = m_SetData.Scenes.Name(idx)
 
     End Sub
 

@@ -51,7 +51,7 @@ Partial Public Class UserControlScene
             wInputs(ii) = New ClassDuckerData
 
             wInputs(ii).Copy(m_SetData.Inputs(ii).Ducker)
-            m_SetData.Inputs(ii).Copy(m_SetData.Scenes(idx)(ii))
+            m_SetData.Inputs(ii).Copy(m_SetData.Scenes.Item(idx)(ii))
             ' This must run after the input copy on the previous line, or the scene's ducker would
             ' replace the live one.
             m_SetData.Inputs(ii).Ducker.Copy(wInputs(ii))
@@ -59,12 +59,12 @@ Partial Public Class UserControlScene
 
         ' OUT
         For ii As Integer = 0 To 7 Step 1
-            m_SetData.Outputs(ii).Copy(m_SetData.Scenes(idx).Output(ii))
+            m_SetData.Outputs(ii).Copy(m_SetData.Scenes.Item(idx).Output(ii))
         Next
 
         ' Paging
         For ii As Integer = 0 To 3 Step 1
-            m_SetData.Paging.PagingZone(ii).Copy(m_SetData.Scenes(idx).PagingZone(ii))
+            m_SetData.Paging.PagingZone(ii).Copy(m_SetData.Scenes.Item(idx).PagingZone(ii))
         Next
     End Sub
 
@@ -80,17 +80,17 @@ Partial Public Class UserControlScene
 
         ' IN
         For ii As Integer = 0 To 7 Step 1
-            m_SetData.Scenes(idx)(ii).Copy(m_SetData.Inputs(ii))
+            m_SetData.Scenes.Item(idx)(ii).Copy(m_SetData.Inputs(ii))
         Next
 
         ' OUT
         For ii As Integer = 0 To 7 Step 1
-            m_SetData.Scenes(idx).Output(ii).Copy(m_SetData.Outputs(ii))
+            m_SetData.Scenes.Item(idx).Output(ii).Copy(m_SetData.Outputs(ii))
         Next
 
         ' Paging
         For ii As Integer = 0 To 3 Step 1
-            m_SetData.Scenes(idx).PagingZone(ii).Copy(m_SetData.Paging.PagingZone(ii))
+            m_SetData.Scenes.Item(idx).PagingZone(ii).Copy(m_SetData.Paging.PagingZone(ii))
         Next
     End Sub
 
@@ -183,7 +183,7 @@ Partial Public Class UserControlScene
 
         If (m_SetData.SceneIndex >= 0) And (m_SetData.SceneIndex <= 31) Then
             LabelSceneNo.Text = (m_SetData.SceneIndex + 1).ToString()
-            LabelSceneName.Text = m_SetData.Scenes.Item(m_SetData.SceneIndex)
+            LabelSceneName.Text = m_SetData.Scenes.Name(m_SetData.SceneIndex)
         Else
             LabelSceneNo.Text = My.Resources.Key_SceneNoSelect
             LabelSceneName.Text = ""
@@ -192,7 +192,7 @@ Partial Public Class UserControlScene
 ERROR_HANDLE:
         MsgBox("ERROR:UpdateSelectSceneName" & _
                " scene index=" & m_SetData.SceneIndex & _
-               ", name=" & m_SetData.Scenes.Item(m_SetData.SceneIndex))
+               ", name=" & m_SetData.Scenes.Name(m_SetData.SceneIndex))
     End Sub
 
     ''' <summary>

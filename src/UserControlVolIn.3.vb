@@ -27,6 +27,18 @@ Partial Public Class UserControlVolIn
     Private m_AdjustData As ClassAdjustsData = New ClassAdjustsData()
     Private m_SelectChNo As Integer = -1
 
+    ' Panel-own names for the mode and the input modules (InputSetModule codes) read below.
+    Private Class A9000DB_DEF
+        Public Enum CLS_MODE
+            Item1 = enumMODE.MIXER
+        End Enum
+        Public Enum CLS_INPUT_CH
+            Item4 = enumMODULE.D001
+            Item7 = enumMODULE.ZP001
+            Item8 = enumMODULE.M900
+        End Enum
+    End Class
+
     ''' <summary>
     ''' InitFormControls must run after InitializeComponent because it writes to the designer's
     ''' controls and builds the option lists the handlers index into.
@@ -195,6 +207,27 @@ Partial Public Class UserControlVolIn
             Call UpdateSelectCh(numChk)
         End If
 
+    End Sub
+
+    Private Sub PictureBoxTick_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseDown, PictureBoxTick2.MouseDown, PictureBoxTick3.MouseDown, PictureBoxTick4.MouseDown, PictureBoxTick5.MouseDown, PictureBoxTick6.MouseDown, PictureBoxTick7.MouseDown, PictureBoxTick8.MouseDown
+        If m_SetData Is Nothing Then Exit Sub
+
+        Dim objPic As System.Windows.Forms.PictureBox = CType(sender, System.Windows.Forms.PictureBox)
+        Dim idx As Integer = GetStringNumber(objPic.Name) - 1
+
+        '-- stereo link
+        If Not (idx Mod 2 = 0) And m_SetData.Inputs.StereoLink(idx) Then Exit Sub
+
+        ' A left press on the tick starts the drag; the press point is tick-relative, as in MouseMove.
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            m_IsDragging = True
+            m_MousePoint = New System.Drawing.Point(e.X, e.Y)
+        End If
+    End Sub
+
+    Private Sub PanelVol_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PanelVol1.MouseDown, PanelVol2.MouseDown, PanelVol3.MouseDown, PanelVol4.MouseDown, PanelVol5.MouseDown, PanelVol6.MouseDown, PanelVol7.MouseDown, PanelVol8.MouseDown
+        ' The press point in panel coordinates, read by GetClickVolumeValue on the Click that follows.
+        m_MousePoint = New System.Drawing.Point(e.X, e.Y)
     End Sub
 
     Private Sub PictureBoxTick_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseMove, PictureBoxTick2.MouseMove, PictureBoxTick3.MouseMove, PictureBoxTick4.MouseMove, PictureBoxTick5.MouseMove, PictureBoxTick6.MouseMove, PictureBoxTick7.MouseMove, PictureBoxTick8.MouseMove

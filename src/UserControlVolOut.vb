@@ -178,6 +178,25 @@ Public Class UserControlVolOut
     End Sub
     '(E)Loudness CheckedChanged
 
+    Private Sub PictureBoxTick_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If m_SetData Is Nothing Then Exit Sub
+
+        Dim pb As PictureBox = CType(sender, PictureBox)
+        Dim chidx As Integer = GetStringNumber(pb.Name) - 1
+        If (chidx Mod 2) <> 0 And m_SetData.Outputs.StereoLink(chidx) = True Then Exit Sub
+
+        ' A left press on the tick starts the drag; the press point is tick-relative, as in MouseMove.
+        If e.Button = MouseButtons.Left Then
+            m_IsDragging = True
+            m_MousePoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
+    Private Sub PanelVol_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The press point in panel coordinates, read by GetClickVolumeValue on the Click that follows.
+        m_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     '(S)Bottun MouseMove
     Private Sub PictureBoxTick_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseMove, PictureBoxTick2.MouseMove, PictureBoxTick3.MouseMove, PictureBoxTick4.MouseMove, PictureBoxTick5.MouseMove, PictureBoxTick6.MouseMove, PictureBoxTick7.MouseMove, PictureBoxTick8.MouseMove
         If m_SetData Is Nothing Then Exit Sub

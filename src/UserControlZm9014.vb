@@ -1217,11 +1217,11 @@ Public Class UserControlZm9014
         Dim i As Integer
 
         '' 全てのスイッチ項目を走査
-        If m_SetData.Rms.SelectionSystem = enumRmSelection.Center Then
+        If m_SetData.Rms.SelectionSystem = enumRmSelectionSystemItem.ALTERNATIVE Then
             ' Runs only in center selection mode. Every cross point switch must pass
             ' IsValidRmCrosspoints, and the first one that fails ends validation with False.
             For i = 0 To ZM_9014_SWITCH_IDX_MAX '0～3 
-                If m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(i) = enumZm9014Factor.ZmCrossPointChange Then
+                If m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(i) = enumRmFactorSelect.CROSS_POINT_CHANGE Then
 
                     ''クロスポイント が 設定無しのとき
                     If Not IsValidRmCrosspoints(OwnRmNo, (i + 1)) Then

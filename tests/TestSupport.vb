@@ -1,0 +1,106 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's code on one UI thread with a message loop, as the program itself does, and
+''' answers its modal dialogs. My.Forms default instances belong to that thread.
+''' </summary>
+Public Module Ui
+
+    Private m_Thread As Thread
+    Private m_Host As Control
+    Private ReadOnly m_Answers As New List(Of Func(Of Form, Boolean))
+
+    Private Sub Start()
+        If m_Host IsNot Nothing Then Exit Sub
+        Dim ready As New ManualResetEvent(False)
+        m_Thread = New Thread(Sub()
+                                  m_Host = New Control()
+                                  m_Host.CreateControl()
+                                  Dim h As IntPtr = m_Host.Handle
+                                  Dim t As New System.Windows.Forms.Timer() With {.Interval = 50}
+                                  AddHandler t.Tick, AddressOf AnswerTick
+                                  t.Start()
+                                  ready.Set()
+                                  Application.Run()
+                              End Sub)
+        m_Thread.SetApartmentState(ApartmentState.STA)
+        m_Thread.IsBackground = True
+        m_Thread.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits; an exception is thrown here.</summary>
+    Public Sub Run(action As Action)
+        Start()
+        Dim err As Exception = Nothing
+        m_Host.Invoke(New MethodInvoker(Sub()
+                                            Try
+                                                action()
+                                            Catch ex As Exception
+                                                err = ex
+                                            End Try
+                                        End Sub))
+        If err IsNot Nothing Then Throw New Exception("on the UI thread: " & err.Message, err)
+    End Sub
+
+    Public Function Run(Of T)(f As Func(Of T)) As T
+        Dim r As T = Nothing
+        Run(Sub() r = f())
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' Arms an answer for the next open form of type T (modal dialogs included): the handler runs
+    ''' on the UI thread inside the dialog's loop. Returns a flag set once it has answered.
+    ''' </summary>
+    Public Function Answer(Of T As Form)(handler As Action(Of T), Optional which As Func(Of Form, Boolean) = Nothing) As ManualResetEvent
+        Start()
+        Dim done As New ManualResetEvent(False)
+        SyncLock m_Answers
+            m_Answers.Add(Function(f As Form)
+                              Dim tf As T = TryCast(f, T)
+                              If tf Is Nothing OrElse Not tf.Visible Then Return False
+                              If which IsNot Nothing AndAlso Not which(tf) Then Return False
+                              handler(tf)
+                              done.Set()
+                              Return True
+                          End Function)
+        End SyncLock
+        Return done
+    End Function
+
+    ''' <summary>Answers the next MessageBox with the result; its text goes into texts when given.</summary>
+    Public Function AnswerMessageBox(result As DialogResult, Optional texts As List(Of String) = Nothing) As ManualResetEvent
+        Return Answer(Of Form)(Sub(f)
+                                   If texts IsNot Nothing Then texts.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                   f.DialogResult = result
+                                   f.Close()
+                               End Sub, Function(f) f.GetType().Name.Contains("MessageBox"))
+    End Function
+
+    Private Sub AnswerTick(sender As Object, e As EventArgs)
+        Dim fs = Application.OpenForms.Cast(Of Form)().ToArray()
+        SyncLock m_Answers
+            If m_Answers.Count = 0 Then Exit Sub
+            For Each f In fs.Reverse()
+                If m_Answers(0)(f) Then
+                    m_Answers.RemoveAt(0)
+                    Exit Sub
+                End If
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>Waits until the condition, checked on the UI thread, holds.</summary>
+    Public Function WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim limit = DateTime.Now.AddSeconds(seconds)
+        While DateTime.Now < limit
+            If Run(cond) Then Return True
+            Thread.Sleep(50)
+        End While
+        Return False
+    End Function
+
+End Module
