@@ -12,3 +12,5 @@ if [ -n "$missing" ]; then
   DEBIAN_FRONTEND=noninteractive $sudo apt-get install -y -qq $missing >/dev/null
 fi
 dotnet build src/A9000M2.vbproj -nologo -v q
+dotnet build stubs/A9000Sim/A9000Sim.vbproj -nologo -v q
+mkdir -p stubs/bin && gcc -shared -fPIC -o stubs/bin/ptyshim.so stubs/ptyshim.c -ldl

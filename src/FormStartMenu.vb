@@ -108,6 +108,7 @@ Public Class FormStartMenu
 
         'ユーザー設定エディタスタート
         m_InitWizardFrom = enumInitWizardFrom.FROM_START
+        m_ModuleSetting = enumModuleSetting.INITWIZARD
         ' When there is no set data yet, the wizard starts with Nothing and no change check is
         ' made.
         FormInitWizard.StartInitWizard(m_SetData, Me)
@@ -175,6 +176,8 @@ Public Class FormStartMenu
 
     'FormClose
     Public Sub FormClose()
+        ' Mono leaves a modal dialog open on Close() while another modal dialog is on top of it.
+        Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
 

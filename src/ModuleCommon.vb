@@ -332,7 +332,7 @@ Module ModuleCommon
     Public Const SLOT_A9000 As Integer = enumMODULE.INTERNAL
     Public Const SCENE_NO_MIN As Integer = 1
     Public Const SCENE_NO_MAX As Integer = SCENE_MAX
-    Public Const INPUT_CH_NO_MAX As Integer = CH_IN_MAX
+    Public Const INPUT_CH_NO_MAX As Integer = CH_IN_IDX_MAX          'an index: (chidx + 1) > MAX, as CD001T's "chIdx + 1 > 7"
     Public Const OUTPUT_CH_NO_MAX As Integer = CH_OUT_IDX_MAX         'used as "For i = 0 To"
     Public Const InputNo As Integer = CH_IN_MAX
     Public Const SyncOutNo As Integer = CTRL_OUT_MAX

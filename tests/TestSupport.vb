@@ -74,7 +74,8 @@ Public Module Ui
     ''' <summary>Answers the next MessageBox with the result; its text goes into texts when given.</summary>
     Public Function AnswerMessageBox(result As DialogResult, Optional texts As List(Of String) = Nothing) As ManualResetEvent
         Return Answer(Of Form)(Sub(f)
-                                   If texts IsNot Nothing Then texts.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                   ' Mono paints the message itself: its text is a string field of the form.
+                                   If texts IsNot Nothing Then texts.Add(String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
                                    f.DialogResult = result
                                    f.Close()
                                End Sub, Function(f) f.GetType().Name.Contains("MessageBox"))
@@ -92,6 +93,60 @@ Public Module Ui
             Next
         End SyncLock
     End Sub
+
+    ''' <summary>The panel that ClassWindowManager keeps under T's name for a screen area.</summary>
+    Public Function Panel(Of T As Control)(idx As Integer) As T
+        Dim uc As Control = Nothing
+        ClassWindowManager.GetInstance().GetUserControl(GetType(T).Name, idx, uc)
+        Return DirectCast(uc, T)
+    End Function
+
+    ''' <summary>Clicks a routing-panel button and returns the panel it opens below.</summary>
+    Public Function Open(Of T As Control)(button As String) As T
+        DirectCast(Panel(Of UserControlFishBoneMix)(1).Controls.Find(button, True)(0), Button).PerformClick()
+        Dim uc = Panel(Of T)(2)
+        Assert.True(uc.Visible, GetType(T).Name & " is not shown")
+        Return uc
+    End Function
+
+    ''' <summary>On the UI thread: saves the setting through the main form, clears it and opens the file again.</summary>
+    Public Sub SaveAndOpen(f As FormBase, name As String)
+        Dim file = Path.Combine(Path.GetTempPath(), name)
+        Assert.Equal(0, f.WriteSetFile(file))
+        m_SetData.Clear()
+        Assert.Equal(0, f.ReadSetFile(file))
+    End Sub
+
+    ''' <summary>Raises a control's event the way the mouse does (OnClick, OnMouseDown...).</summary>
+    Public Sub Raise(c As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Public Function Mouse(b As MouseButtons, x As Integer, y As Integer) As MouseEventArgs
+        Return New MouseEventArgs(b, 1, x, y, 0)
+    End Function
+
+    Private m_StartMenuShown As Boolean
+
+    ''' <summary>
+    ''' The program's main form (My.Forms.FormBase), shown once as the program starts it; the start
+    ''' menu that its timer brings up is closed and noted.
+    ''' </summary>
+    Public Function MainForm() As FormBase
+        Dim f As FormBase = Run(Function() A9000M2.My.MyProject.Forms.FormBase)
+        If Not Run(Function() f.Visible) Then
+            Dim menu = Answer(Of FormStartMenu)(Sub(m) m.Close())
+            Run(Sub() f.Show())
+            m_StartMenuShown = menu.WaitOne(20000)
+        End If
+        Return f
+    End Function
+
+    Public ReadOnly Property StartMenuShown As Boolean
+        Get
+            Return m_StartMenuShown
+        End Get
+    End Property
 
     ''' <summary>Waits until the condition, checked on the UI thread, holds.</summary>
     Public Function WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
