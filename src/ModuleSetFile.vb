@@ -1347,7 +1347,7 @@ Friend Module ModuleSetFile
     ''' <summary>
     ''' Reads one remote's switch and volume blocks into Rms(rmNoIdx).
     ''' </summary>
-    Private Sub ReadMixRmIn(ByVal rmNoIdx As Integer, ByRef br As BinaryReader, ByRef sdat As ClassSetData)
+    Friend Sub ReadMixRmIn(ByVal rmNoIdx As Integer, ByRef br As BinaryReader, ByRef sdat As ClassSetData)
         ReadMixRmSw(rmNoIdx, br, sdat)
         ReadMixRmVolume(rmNoIdx, br, sdat.Rms)
     End Sub
@@ -3204,7 +3204,7 @@ Friend Module ModuleSetFile
         End With
     End Sub
 
-    Private Sub WriteMixRmIn(ByVal rmNoIdx As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassSetData)
+    Friend Sub WriteMixRmIn(ByVal rmNoIdx As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassSetData)
         WriteMixRmSw(rmNoIdx, bw, sdat)
         WriteMixRmVolume(rmNoIdx, bw, sdat.Rms)
     End Sub
