@@ -42,12 +42,7 @@ Public Class DialogsTests
     <Fact>
     Public Sub InitWizardMakesNewSetting()
         Dim f = Base()
-        ' One remote: with more rows the controller page's address lists, whose Key_ZmAddress
-        ' text has no number, give every row address 1 and a saved file keeps one remote.
-        Ui.Run(Sub()
-                   m_SetData.Clear()
-                   m_SetData.Rms.RmNum = 1
-               End Sub)
+        Ui.Run(Sub() m_SetData.Clear())
         Dim done = Ui.Answer(Of FormInitWizard)(
             Sub(w)
                 Dim ms = DirectCast(FindControl(w, "UserControlModuleSetting"), UserControlModuleSetting)
@@ -57,8 +52,9 @@ Public Class DialogsTests
                 ' An RC001 adds the remote controller page.
                 w.ButtonNext.PerformClick()
                 Dim rc = DirectCast(FindControl(w, "UserControlRemoteController"), UserControlRemoteController)
-                rc.ComboBoxRmNumber.SelectedIndex = 1
+                rc.ComboBoxRmNumber.SelectedIndex = 2
                 rc.ComboBoxRmType1.SelectedItem = A9000M2.My.Resources.Key_Zm9012
+                rc.ComboBoxRmType2.SelectedItem = A9000M2.My.Resources.Key_Zm9014
                 w.ButtonFinish.PerformClick()
             End Sub)
         Ui.Run(Sub() f.MenuItemInitialSettingWizard.PerformClick())
@@ -69,8 +65,10 @@ Public Class DialogsTests
                    Assert.Equal(SLOT_D001T, m_SetData(0))
                    Assert.Equal(SLOT_RC001, m_SetData(1))
                    Assert.Equal("MIC", m_SetData.Inputs.Name(0))
-                   Assert.Equal(1, m_SetData.Rms.RmNum)
+                   ' Each row keeps its own address, so both remotes come back.
+                   Assert.Equal(2, m_SetData.Rms.RmNum)
                    Assert.Equal(CInt(enumRmTypeItem.ZM_9012), m_SetData.Rms(0).RmType.Type)
+                   Assert.Equal(CInt(enumRmTypeItem.ZM_9014), m_SetData.Rms(1).RmType.Type)
                    Dim fish As Control = Nothing
                    ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, fish)
                    Assert.Equal("MIC", DirectCast(fish, UserControlFishBoneMix).LabelInName1.Text)
