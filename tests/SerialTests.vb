@@ -6,10 +6,14 @@ Imports System.Threading
 ''' </summary>
 Public Class SerialTests
 
-    ''' <summary>COM1 at the baud index given (4 = 115200, the stand-in's rate in most tests).</summary>
+    ''' <summary>
+    ''' COM1 at the baud index given (4 = 115200, the stand-in's rate in most tests), with the
+    ''' scene-edit baseline taken, so that no question about edits left by other tests comes first.
+    ''' </summary>
     Private Shared Sub UseCom1(Optional baud As Integer = 4)
         m_SetData.Comm.PortNo = 0
         m_SetData.Comm.Baudrate = baud
+        If m_PreScene IsNot Nothing Then SetPreEditScenesData()
     End Sub
 
     ''' <summary>The main form's setting as an image file, written the way Save writes it.</summary>
