@@ -16,4 +16,4 @@ export MONO_IOMAP=all LD_PRELOAD=$top/stubs/bin/ptyshim.so
 mono stubs/A9000Sim/bin/Debug/net48/A9000Sim.exe "$run/A9000DEV" --image "$run/image.bin" 2> "$run/sim.log" &
 cd "$run"
 app=(mono "$top/src/bin/Debug/net48/A9000M2.exe")
-if [ -n "${DISPLAY:-}" ]; then "${app[@]}"; else xvfb-run -a -s '-screen 0 1280x1024x24' "${app[@]}"; fi
+if [ -n "${DISPLAY:-}" ]; then "${app[@]}"; else xvfb-run -a -s '-screen 0 1280x1024x24 -noreset' "${app[@]}"; fi

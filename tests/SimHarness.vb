@@ -32,20 +32,26 @@ Public Class SimHarness
         End While
         Dim exe = Path.Combine(root, "stubs", "A9000Sim", "bin", "Debug", "net48", "A9000Sim.exe")
         Start("mono", $"""{exe}"" ""{Dir}/A9000DEV"" --image ""{Image}"" --baud {baud} --level {level}")
-        Assert.True(WaitLog("ready on"), "the stand-in did not start")
+        If Not WaitLog("ready on") Then
+            Dispose()
+            Assert.Fail("the stand-in did not start: " & String.Join(" / ", Log()))
+        End If
         Environment.CurrentDirectory = Dir
     End Sub
 
     Private Sub Start(file As String, args As String)
-        Dim p As New Process With {.StartInfo = New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardError = True}}
-        AddHandler p.ErrorDataReceived, Sub(s, e)
-                                            If e.Data Is Nothing Then Return
-                                            SyncLock m_Log
-                                                m_Log.Add(e.Data)
-                                            End SyncLock
-                                        End Sub
+        Dim p As New Process With {.StartInfo = New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True}}
+        Dim add As DataReceivedEventHandler = Sub(s, e)
+                                                  If e.Data Is Nothing Then Return
+                                                  SyncLock m_Log
+                                                      m_Log.Add(e.Data)
+                                                  End SyncLock
+                                              End Sub
+        AddHandler p.ErrorDataReceived, add
+        AddHandler p.OutputDataReceived, add
         p.Start()
         p.BeginErrorReadLine()
+        p.BeginOutputReadLine()
         m_Procs.Add(p)
     End Sub
 

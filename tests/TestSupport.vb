@@ -15,33 +15,55 @@ Public Module Ui
     Private Sub Start()
         If m_Host IsNot Nothing Then Exit Sub
         Dim ready As New ManualResetEvent(False)
+        Dim host As Control = Nothing, err As Exception = Nothing
         m_Thread = New Thread(Sub()
-                                  m_Host = New Control()
-                                  m_Host.CreateControl()
-                                  Dim h As IntPtr = m_Host.Handle
-                                  Dim t As New System.Windows.Forms.Timer() With {.Interval = 50}
-                                  AddHandler t.Tick, AddressOf AnswerTick
-                                  t.Start()
+                                  Try
+                                      host = New Control()
+                                      host.CreateControl()
+                                      Dim h As IntPtr = host.Handle
+                                      Dim t As New System.Windows.Forms.Timer() With {.Interval = 50}
+                                      AddHandler t.Tick, AddressOf AnswerTick
+                                      t.Start()
+                                  Catch ex As Exception
+                                      err = ex
+                                  End Try
                                   ready.Set()
-                                  Application.Run()
+                                  If err Is Nothing Then Application.Run()
                               End Sub)
         m_Thread.SetApartmentState(ApartmentState.STA)
         m_Thread.IsBackground = True
         m_Thread.Start()
-        ready.WaitOne()
+        If Not ready.WaitOne(60000) Then Throw New TimeoutException("the UI thread did not start")
+        If err IsNot Nothing Then Throw New Exception("the UI thread did not start: " & err.ToString(), err)
+        m_Host = host
     End Sub
 
-    ''' <summary>Runs the action on the UI thread and waits; an exception is thrown here.</summary>
+    ''' <summary>
+    ''' Runs the action on the UI thread and waits; an exception is thrown here. A dialog that no answer
+    ''' closes fails the test after two minutes instead of holding the run: the open forms are named and closed.
+    ''' </summary>
     Public Sub Run(action As Action)
         Start()
         Dim err As Exception = Nothing
-        m_Host.Invoke(New MethodInvoker(Sub()
-                                            Try
-                                                action()
-                                            Catch ex As Exception
-                                                err = ex
-                                            End Try
-                                        End Sub))
+        Dim r = m_Host.BeginInvoke(New MethodInvoker(Sub()
+                                                         Try
+                                                             action()
+                                                         Catch ex As Exception
+                                                             err = ex
+                                                         End Try
+                                                     End Sub))
+        If Not r.AsyncWaitHandle.WaitOne(120000) Then
+            Dim names = "the UI thread does not answer"
+            Dim closed = m_Host.BeginInvoke(New MethodInvoker(Sub()
+                                                                  Dim fs = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).Reverse().ToArray()
+                                                                  names = "still open: " & String.Join(", ", fs.Select(Function(f) f.GetType().Name & " """ & f.Text & """"))
+                                                                  For Each f In fs
+                                                                      f.Close()
+                                                                  Next
+                                                              End Sub))
+            closed.AsyncWaitHandle.WaitOne(5000)
+            Throw New TimeoutException("the UI thread's work did not end; " & names)
+        End If
         If err IsNot Nothing Then Throw New Exception("on the UI thread: " & err.Message, err)
     End Sub
 
