@@ -4,14 +4,6 @@
 ''' </summary>
 Public Class DialogsTests
 
-    Private Shared ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "dialogs-tests")
-
-    ''' <summary>The main form, shown once with the start menu it brings up closed.</summary>
-    Private Shared Function Base() As FormBase
-        Directory.CreateDirectory(Dir)
-        Return Ui.MainForm()
-    End Function
-
     ''' <summary>A cleared setting with D001 in slot 1, RC001 in slot 2 and one remote, as the wizard leaves it.</summary>
     Private Shared Sub MakeSetting()
         Ui.Run(Sub()
@@ -23,16 +15,6 @@ Public Class DialogsTests
                End Sub)
     End Sub
 
-    ''' <summary>Save to a file, clear, and open it again through the main form.</summary>
-    Private Shared Sub SaveAndOpen(f As FormBase, name As String)
-        Dim file = Path.Combine(Dir, name)
-        Ui.Run(Sub()
-                   Assert.Equal(0, f.WriteSetFile(file))
-                   m_SetData.Clear()
-                   Assert.Equal(0, f.ReadSetFile(file))
-               End Sub)
-    End Sub
-
     ''' <summary>A click on a control that has no PerformClick (picture boxes, check boxes).</summary>
     Private Shared Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
@@ -41,7 +23,7 @@ Public Class DialogsTests
     ''' <summary>Setting > Initial Setting Wizard: modules, a name and remote types reach the main screen and a file.</summary>
     <Fact>
     Public Sub InitWizardMakesNewSetting()
-        Dim f = Base()
+        Dim f = Ui.MainForm()
         Ui.Run(Sub() m_SetData.Clear())
         Dim done = Ui.Answer(Of FormInitWizard)(
             Sub(w)
@@ -60,7 +42,7 @@ Public Class DialogsTests
         Ui.Run(Sub() f.MenuItemInitialSettingWizard.PerformClick())
         Assert.True(done.WaitOne(0), "the wizard did not come up")
 
-        SaveAndOpen(f, "wizard.A9M")
+        Ui.Run(Sub() Ui.SaveAndOpen(f, "wizard.A9M"))
         Ui.Run(Sub()
                    Assert.Equal(SLOT_D001T, m_SetData(0))
                    Assert.Equal(SLOT_RC001, m_SetData(1))
@@ -69,9 +51,7 @@ Public Class DialogsTests
                    Assert.Equal(2, m_SetData.Rms.RmNum)
                    Assert.Equal(CInt(enumRmTypeItem.ZM_9012), m_SetData.Rms(0).RmType.Type)
                    Assert.Equal(CInt(enumRmTypeItem.ZM_9014), m_SetData.Rms(1).RmType.Type)
-                   Dim fish As Control = Nothing
-                   ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, fish)
-                   Assert.Equal("MIC", DirectCast(fish, UserControlFishBoneMix).LabelInName1.Text)
+                   Assert.Equal("MIC", Ui.Panel(Of UserControlFishBoneMix)(1).LabelInName1.Text)
                End Sub)
 
         ' Cancel gives back the setting the wizard started from.
@@ -88,7 +68,7 @@ Public Class DialogsTests
     ''' <summary>Setting > Module Setting: OK keeps a module change, Cancel undoes one.</summary>
     <Fact>
     Public Sub ModuleSettingOkKeepsCancelRestores()
-        Dim f = Base()
+        Dim f = Ui.MainForm()
         MakeSetting()
         For Each ok In {True, False}
             Dim pick = If(ok, A9000M2.My.Resources.key_T001, A9000M2.My.Resources.key_None)
@@ -108,7 +88,7 @@ Public Class DialogsTests
     ''' <summary>Setting > KeyLock Setting: OK keeps the lock and password, Cancel undoes a change.</summary>
     <Fact>
     Public Sub KeyLockOkKeepsCancelRestores()
-        Dim f = Base()
+        Dim f = Ui.MainForm()
         MakeSetting()
         Dim done = Ui.Answer(Of FormKeyLock)(Sub(d)
                                                  d.UserControlKeyLock1.CheckBoxKeyPower.Checked = True
@@ -134,7 +114,7 @@ Public Class DialogsTests
     ''' <summary>Setting > C-IN Setting: OK keeps a load-bank C-IN, Cancel undoes a change.</summary>
     <Fact>
     Public Sub CinOkKeepsCancelRestores()
-        Dim f = Base()
+        Dim f = Ui.MainForm()
         MakeSetting()
         Dim done = Ui.Answer(Of FormCin)(Sub(d)
                                              d.UserControlCin1.ComboBoxUse1.SelectedIndex = CIN_USE_LOADBANK
@@ -160,7 +140,7 @@ Public Class DialogsTests
     ''' <summary>Setting > C-OUT Setting: OK keeps a load-bank C-OUT, Cancel undoes a change.</summary>
     <Fact>
     Public Sub CoutOkKeepsCancelRestores()
-        Dim f = Base()
+        Dim f = Ui.MainForm()
         MakeSetting()
         Dim done = Ui.Answer(Of FormCout)(Sub(d)
                                               d.UserControlCout1.ComboBoxUse1.SelectedItem = A9000M2.My.Resources.key_LoadBank
@@ -190,7 +170,7 @@ Public Class DialogsTests
     ''' </summary>
     <Fact>
     Public Sub RemoteWizardSetsEachZmType()
-        Dim f = Base()
+        Dim f = Ui.MainForm()
         MakeSetting()
         For Each type In {enumRmTypeItem.ZM_9011, enumRmTypeItem.ZM_9012, enumRmTypeItem.ZM_9013, enumRmTypeItem.ZM_9014}
             Dim chBank As Object = Nothing, stepShown As Boolean
@@ -230,7 +210,7 @@ Public Class DialogsTests
             Assert.Equal(A9000M2.My.Resources.Key_In & "1", chBank)
             Assert.True(stepShown, "a step list only for volume up")
 
-            SaveAndOpen(f, "remote.A9M")
+            Ui.Run(Sub() Ui.SaveAndOpen(f, "remote.A9M"))
             Ui.Run(Sub()
                        Assert.Equal(CInt(enumREMOTEUSE.ZM9001), m_SetData.Remotes(0).Use)
                        Assert.Equal(CInt(enumCINUSE_MIXER.VOLUMEUP), m_SetData.Remotes.ZmCins(m_SetData.RemoteSetZminChIndex(0)).Use)
@@ -253,7 +233,7 @@ Public Class DialogsTests
     ''' <summary>The ZM pages' crosspoint dialog: Cancel, and the close box answered Yes, put the switch back.</summary>
     <Fact>
     Public Sub RmCrosspointCancelRestores()
-        Base()
+        Ui.MainForm()
         MakeSetting()
         Ui.Run(Sub() m_SetData.Rms(0)(0)(0)(0) = True)
         For Each byCancel In {True, False}

@@ -77,9 +77,7 @@ Public Class FilesTests
                    Assert.False(m_SetData.Inputs.Item(0).CrossPoint(1))
                    Assert.Equal("MORNING", m_SetData.Scenes(0))
                    Assert.True(m_SetData.Scenes.Item(0)(0).D001.PhantomPower)
-                   Dim fish As Control = Nothing
-                   ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, fish)
-                   Assert.Equal("MIC1", DirectCast(fish, UserControlFishBoneMix).LabelInName1.Text)
+                   Assert.Equal("MIC1", Ui.Panel(Of UserControlFishBoneMix)(1).LabelInName1.Text)
                    Assert.Equal(file, f.SetFileName)
                    Assert.False(CBool(CheckSerializeSetDataNoEdit(m_SetData)), "the opened setting is not the new baseline")
                End Sub)

@@ -84,9 +84,7 @@ Public Class SerialTests
             SimHarness.Later(Sub() main.MenuItemDownload.PerformClick())
             Assert.True(sim.WaitLog("RX 30 00 0A 00 00 00 00 00 08 00"), "slot 8 was not asked for")
             Assert.True(Ui.WaitFor(Function() Not m_Communication AndAlso main.Enabled), "the download did not end")
-            Dim fish As Control = Nothing
-            Ui.Run(Sub() ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, fish))
-            Assert.Equal("MIXER1", Ui.Run(Function() CType(fish, UserControlFishBoneMix).LabelOutName1.Text))
+            Assert.Equal("MIXER1", Ui.Run(Function() Ui.Panel(Of UserControlFishBoneMix)(1).LabelOutName1.Text))
         End Using
     End Sub
 
@@ -120,18 +118,14 @@ Public Class SerialTests
     Public Sub AdjustReachesTheMixerAndGetLevelShowsItsAnswer()
         Dim main = Ui.MainForm()
         Using sim As New SimHarness(level:=37)
-            Dim an As Control = Nothing
+            Dim panel As UserControlAn = Nothing
             Ui.Run(Sub()
                        UseCom1()
                        m_SetData.Modules(0) = enumMODULE.AN001
                        m_SetData.DevelopSlotSetModule()
                        main.UpdateDisplay()
-                       Dim fish As Control = Nothing
-                       ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, fish)
-                       CType(fish, UserControlFishBoneMix).ButtonInAn1.PerformClick()
-                       ClassWindowManager.GetInstance().GetUserControl("UserControlAn", 2, an)
+                       panel = Ui.Open(Of UserControlAn)("ButtonInAn1")
                    End Sub)
-            Dim panel = CType(an, UserControlAn)
             Ui.Run(Sub() panel.ButtonAdjust.PerformClick())
             Assert.True(sim.WaitLog("TX AE 02 00"), "the adjust was not answered")
             Assert.True(Ui.WaitFor(Function() main.Enabled AndAlso Not m_Connect), "the adjust did not end")
