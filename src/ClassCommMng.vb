@@ -890,6 +890,7 @@ Public Class ClassCommMng
 
         If OpenCommPort() = -1 Then
             Call CommA9k.OnManualCommTestEnd(COM_NG)
+            Return False
         End If
 
         m_Proc = enumProc.PROC_MANUAL_COMM_TEST

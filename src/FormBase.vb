@@ -710,12 +710,11 @@ Public Class FormBase
             oFileStream.Read(cBinData, 0, cBinData.Length)
             oFileStream.Close()
 
-            ' The current data is cleared before parsing. A file that fails to read leaves cleared
-            ' or partial data in m_SetData, not the previous settings.
-            m_SetData.Clear()
-
+            ' The current data is cleared only once the file has been read, so a file that fails
+            ' to read leaves the previous settings in m_SetData.
             nReturn = cSaveData.FromByteArray(cBinData)
             If nReturn = 0 Then
+                m_SetData.Clear()
                 cSaveData.ReadAdjustment(bA9000)
                 nReturn = cSaveData.ToSetData(m_SetData)
             End If

@@ -83,7 +83,7 @@ Public Class FilesTests
                End Sub)
     End Sub
 
-    ''' <summary>A damaged or foreign file gives the read-error message and the program goes on.</summary>
+    ''' <summary>A damaged or foreign file gives the read-error message and the program goes on with its setting.</summary>
     <Fact>
     Public Sub OpenOfBadFileShowsReadError()
         Dim f = Base()
@@ -107,6 +107,9 @@ Public Class FilesTests
             Assert.Contains(A9000M2.My.Resources.key_MessageReadFileError, texts(0))
             Assert.True(Ui.Run(Function() f.Visible))
             Assert.Equal(good, Ui.Run(Function() f.SetFileName))
+            ' The setting made before the bad open is kept.
+            Assert.Equal("MIC1", Ui.Run(Function() m_SetData.Inputs.Name(0)))
+            Assert.Equal(SLOT_D001T, Ui.Run(Function() m_SetData(0)))
         Next
     End Sub
 

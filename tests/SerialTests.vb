@@ -39,11 +39,27 @@ Public Class SerialTests
                     w.ButtonNext.PerformClick()
                 End Sub)))
             Dim box = Ui.AnswerMessageBox(DialogResult.OK, texts)
-            Dim finish = Ui.Answer(Of FormCommWizard)(Sub(w) w.ButtonFinish.PerformClick(),
-                                                      Function(w) CType(w, FormCommWizard).SelectUc.Name = "UserControlCommWizard4")
+            ' then back to step 3 and the test again on COM5, a port that does not exist
+            Dim step4 As Func(Of Form, Boolean) = Function(w) CType(w, FormCommWizard).SelectUc.Name = "UserControlCommWizard4"
+            Dim retry = Ui.Answer(Of FormCommWizard)(Sub(w) w.BeginInvoke(New MethodInvoker(
+                Sub()
+                    w.ButtonBack.PerformClick()
+                    CType(w.SelectUc, UserControlCommWizard3).ComboBoxPort.SelectedIndex = 4
+                    w.ButtonNext.PerformClick()
+                End Sub)), step4)
             SimHarness.Later(Sub() main.MenuItemSerialSettingWizard.PerformClick())
             Assert.True(box.WaitOne(20000), "the test showed no result")
             Assert.Contains(A9000M2.My.Resources.Key_CommTestOK, texts(0))
+            Assert.True(retry.WaitOne(10000), "the wizard did not reach its last step")
+            ' One message only, also once the reply timeout (2 s) has passed.
+            Dim boxes As Func(Of Integer) = Function() Application.OpenForms.Cast(Of Form)().Count(Function(f) f.GetType().Name.Contains("MessageBox"))
+            Assert.True(Ui.WaitFor(Function() boxes() = 1), "the failed test showed no message")
+            Thread.Sleep(3000)
+            Assert.Equal(1, Ui.Run(boxes))
+            Dim failed = Ui.AnswerMessageBox(DialogResult.OK, texts)
+            Dim finish = Ui.Answer(Of FormCommWizard)(Sub(w) w.ButtonFinish.PerformClick(), step4)
+            Assert.True(failed.WaitOne(10000), "the message was not answered")
+            Assert.Contains(A9000M2.My.Resources.key_MessageConnectError, texts(1))
             Assert.True(finish.WaitOne(10000), "the wizard did not reach its last step")
             Assert.False(m_ConnectAuto)
             ' "TEST011": port 01, 5 - baud index 4
