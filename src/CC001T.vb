@@ -112,9 +112,9 @@ Public Class CC001T
         Dim al As New ArrayList
         al.AddRange(GetByteData(m_SlotNo))
         al.AddRange(GetByteData(m_Size))
-        ' Version must hold at least 16 characters. Only the first 16 are written, as ASCII, so
-        ' any non-ASCII character becomes '?'.
-        al.AddRange(System.Text.Encoding.ASCII.GetBytes(m_Version, 0, 16))
+        ' A Version shorter than 16 characters is padded with NUL characters. Only the first 16
+        ' are written, as ASCII, so any non-ASCII character becomes '?'.
+        al.AddRange(System.Text.Encoding.ASCII.GetBytes(m_Version.PadRight(16, ChrW(0)), 0, 16))
         al.Add(m_APIMode)
         al.Add(m_PowerStat)
         al.AddRange(m_Reserved)
