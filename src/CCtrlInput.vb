@@ -182,10 +182,13 @@ Public Class CCtrlInput
         dest.Use = m_Kind
         ' Use 6 and 7 store Scene as 0, so their Selection comes back as 0.
         Select Case dest.Use
-            Case 0, 1, 6, 7, 9
+            Case 0, 1, 6, 7
                 '"Use, Byte"
                 'Close | Recall | Scene
                 dest.Selection = m_Scene
+            Case 9
+                ' FromSetData keeps it in Scene, FromSetDataZm in Ch; the other field is 0.
+                dest.Selection = m_Scene Or m_Ch
             Case Else
                 dest.Selection = m_Ch
         End Select
