@@ -702,6 +702,8 @@ Public Class CPagingEvent
 
     ' Only the lowest-numbered active sync output of the 12 is recorded, as index 0 to 11 in
     ' COut.Value. ToSetData restores just that one.
+    m_COut.SW = 0
+    m_COut.Value = 0
     For i As Integer = 0 To 11
       If src.Events(idx).SyncOut(i) = True Then
         m_COut.SW = 1
@@ -1033,6 +1035,7 @@ Public Class CPagingCout
     '-----------------------------------------
     'ON/OFF
     '-----------------------------------------
+    m_SW = 0
     For i_top As Integer = 0 To 11
       If src.SyncOut(i_top) = True Then
         m_SW = 1
