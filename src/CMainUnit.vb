@@ -676,6 +676,8 @@ Public Class CMainUnit
         For i As Integer = 0 To m_InputChNames.Length - 1
             If (m_InputChNames(i) IsNot Nothing) Then
                 str = Encoding.ASCII.GetBytes(m_InputChNames(i))
+            Else
+                str = Nothing
             End If
             ' Each name takes exactly 7 bytes. ReDim Preserve cuts a longer name and pads a
             ' shorter one with zero bytes, e.g. "MIC" becomes 4D 49 43 00 00 00 00.
@@ -686,6 +688,8 @@ Public Class CMainUnit
         For i As Integer = 0 To m_OutputChNames.Length - 1
             If (m_OutputChNames(i) IsNot Nothing) Then
                 str = Encoding.ASCII.GetBytes(m_OutputChNames(i))
+            Else
+                str = Nothing
             End If
             ' Same 7-byte rule as the input names: 56 bytes for the eight output names.
             ReDim Preserve str(6)
