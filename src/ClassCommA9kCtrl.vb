@@ -311,6 +311,7 @@ Public Class ClassCommA9kCtrl
             Next i
             Return 0
         Catch ex
+            Return -1
         End Try
     End Function
 
