@@ -280,7 +280,7 @@ Public Class ClassCommDrv
             CommCmdData.Clear()
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -567,12 +567,13 @@ Public Class ClassCommDrv
                        ByVal e As System.ComponentModel.DoWorkEventArgs)
         ' Drains the queue one byte at a time. The 100 ms wait limits how long a cancel or new
         ' data goes unseen when no Set arrives.
-        While Not m_Worker.CancellationPending
+        Dim worker As System.ComponentModel.BackgroundWorker = CType(sender, System.ComponentModel.BackgroundWorker)
+        While Not worker.CancellationPending
             ' 受信データの処理
             While m_RcvDataList.Count <> 0
 
                 ' 中断命令があれば抜ける
-                If m_Worker.CancellationPending = True Then
+                If worker.CancellationPending = True Then
                     Exit While
                 End If
 
