@@ -26,7 +26,7 @@ Public Class ClassEqCopyFunction
 
     Public ReadOnly Property EnabledCopy() As Boolean
         Get
-            Return True
+            Return m_Index >= 0 And m_Index <= 11
         End Get
     End Property
 
