@@ -831,6 +831,7 @@ Public Class ClassFirmUpdate
         m_Serial.DiscardInBuffer()
         m_RcvWork.Clear()
         m_RcvData = Nothing
+        m_RcvMode = enumRcvState.IDLE
         ReDim m_RcvCmd(0)
     End Sub
 
@@ -941,6 +942,7 @@ Public Class ClassFirmUpdate
                     Case STX
                         m_RcvMode = enumRcvState.WAIT_DATA
                         m_RcvData = New ArrayList
+                        m_Chksum = 0
                     Case Else
                         ' Any other byte after DLE drops the frame and waits for the next DLE.
                         m_RcvMode = enumRcvState.IDLE
