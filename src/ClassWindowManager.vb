@@ -227,7 +227,7 @@ Public Class ClassWindowManager
                     For i As Integer = 0 To 7
                         arObj = ctrl.Controls.Find(drwBtn & CStr(i + 1), True)
                         If draw = True Then
-                            rectPen = New Pen(selColor, m_RectPenW)
+                            If rectPen Is Nothing Then rectPen = New Pen(selColor, m_RectPenW)
                             If arObj.Length > 0 Then
                                 DrawRectBtn(CType(arObj(0), Button), rectPen, BTN_OUTLINE_POINT)
                             End If
