@@ -579,7 +579,7 @@ Public Class ClassRemotesData
         Dim src As ClassRemotesData
         src = from
         For idx = LBound(m_Item) To UBound(m_Item)
-            m_Item(idx) = src.Item(idx)
+            m_Item(idx).Copy(src.Item(idx))
         Next
         m_ZmCins.Copy(src.ZmCins)
         src = Nothing
