@@ -114,6 +114,8 @@ Public Class ExComboBox
             Case Else
                 MyBase.WndProc(m)
         End Select
+        br.Dispose()
+        sf.Dispose()
 
     End Sub
 End Class
