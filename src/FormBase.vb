@@ -736,10 +736,8 @@ Public Class FormBase
         Dim cSaveData As New CSaveData
 
         Try
-            ' FileMode.Create empties an existing file before the data is built. If the conversion
-            ' then fails, the file is left empty.
-            Dim oFileStream As New IO.FileStream(sFilePath, IO.FileMode.Create, IO.FileAccess.Write)
-
+            ' The file is opened only after the data has been built, so a failed conversion
+            ' leaves an existing file as it was.
             m_SetData.AdjustmentData()
             nReturn = cSaveData.FromSetData(m_SetData)
 
@@ -753,11 +751,13 @@ Public Class FormBase
                 End If
             End If
             If nReturn = 0 Then
-                oFileStream.Write(cBinData, 0, cBinData.Length)
+                Using oFileStream As New IO.FileStream(sFilePath, IO.FileMode.Create, IO.FileAccess.Write)
+                    oFileStream.Write(cBinData, 0, cBinData.Length)
+                End Using
             End If
-            oFileStream.Close()
 
         Catch ex As Exception
+            nReturn = 1
         End Try
 
         WriteSetFile = nReturn
@@ -780,7 +780,7 @@ Public Class FormBase
             oFileStream.Close()
 
         Catch ex As Exception
-
+            nReturn = 1
         End Try
 
         WriteSceneSetFile = nReturn
@@ -805,6 +805,7 @@ Public Class FormBase
                 oFileStream.Write(cSpEqData, 0, cSpEqData.Length)
             End If
         Catch ex As Exception
+            nReturn = 1
         Finally
             If Not oFileStream Is Nothing Then
                 oFileStream.Close()
@@ -934,12 +935,16 @@ Public Class FormBase
                 Return
             End If
 
-            ' Export failures are caught and show no message.
+            ' Export failures are caught and show a warning message.
             csv = New ClassExportCsvFile(filePath, m_SetData)
             csv.Export()
             csv.Dispose()
         Catch ex As Exception
             Dim errMessage As String = ex.Message
+            If Not csv Is Nothing Then
+                csv.Dispose()
+            End If
+            MessageBox.Show(Reso.key_MessageWriteFileError, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -1109,6 +1114,7 @@ Public Class FormBase
 
         If bResult Then
             If dlgResult = Windows.Forms.DialogResult.No Then
+                CloseCommPort()
                 Exit Sub
             End If
         End If
@@ -1163,6 +1169,7 @@ Public Class FormBase
                 ' This modal call blocks until a completion handler calls progressbar.FormClose.
                 progressbar.ShowDialog(Me)
             Case 1
+                CloseCommPort()
                 sTemp = Reso.key_MessageUploadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Select
@@ -1382,12 +1389,15 @@ Public Class FormBase
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Case enumCOMMRESULT.BUSY
+                AdjustFormEnable()
             Case enumCOMMRESULT.VER_ERR
+                AdjustFormEnable()
             Case enumCOMMRESULT.EEPROM_ERR
+                AdjustFormEnable()
         End Select
 
         ' Any non-OK status closes the port and re-enables the main form. BUSY, VER_ERR and
-        ' EEPROM_ERR do this without a message and without re-enabling the adjust form.
+        ' EEPROM_ERR do this without a message.
         If Not status = enumCOMMRESULT.OK Then
             CloseCommPort()
             Me.Enabled = True
