@@ -119,6 +119,7 @@ Public Class FormCommWizard
                     CommA9k.FormSetting = Me
                     ' communication test to update usb connection status
                     ' the m_SerialPortBaudIdx will be updated in the serial test process
+                    If progressbar IsNot Nothing Then progressbar.Dispose()
                     progressbar = New FormSerialTest()
                     If (m_ConnectAuto = True) Then
                         CommA9k.AutoCommSetting()
@@ -185,10 +186,7 @@ Public Class FormCommWizard
             ' close timer
             m_timer.Enabled = False
 
-            progressbar = New FormSerialTest()
-            progressbar.ShowDialog(FindForm())
-
-            ' The automatic setting starts only after the progress window returns, and only when
+            ' The automatic setting starts, and its progress window is shown, only when
             ' no test is running and automatic mode is on.
             If (m_Communication = True) Then
                 Exit Sub
@@ -197,7 +195,10 @@ Public Class FormCommWizard
             If (m_ConnectAuto = True) Then
                 m_Communication = True
                 CommA9k.FormSetting = Me
+                If progressbar IsNot Nothing Then progressbar.Dispose()
+                progressbar = New FormSerialTest()
                 CommA9k.AutoCommSetting()
+                progressbar.ShowDialog(FindForm())
             End If
 
 
