@@ -104,7 +104,7 @@ Public Class FormProgress
             Me.Invoke(d)
             Exit Sub
         End If
-        Me.ProgressBar.Maximum = m_MaxValue
+        Me.ProgressBar.Maximum = 100
     End Sub
 
     Public Sub SetProgressBarValue()
@@ -137,7 +137,7 @@ Public Class FormProgress
 
     Public WriteOnly Property MaxValue() As Integer
         Set(ByVal Value As Integer)
-            ' Only stored for scaling. The bar gets it only through SetProgressBarMaximun.
+            ' Only stored for scaling. The bar keeps a maximum of 100.
             m_MaxValue = Value
         End Set
     End Property
