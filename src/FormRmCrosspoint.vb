@@ -48,6 +48,10 @@ Public Class FormRmCrosspoint
         Dim RmNo As Integer = Me.UserControlRmCrosspoint1.RmNo
         Dim SwNo As Integer = Me.UserControlRmCrosspoint1.SwNo
 
+        If (m_SetData Is Nothing) Then
+            Exit Sub
+        End If
+
         Res = True
         ' Compares the control's current values with the stored settings; only when they differ is
         ' there anything to keep or discard.
