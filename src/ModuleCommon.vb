@@ -595,6 +595,7 @@ Module ModuleCommon
                 Case Else
                     ' 無効文字を取り除く
                     sName = Replace(sName, sChar, "")
+                    i -= 1
             End Select
         Next
     End Sub
@@ -621,6 +622,7 @@ Module ModuleCommon
                 Case Else
                     ' 無効文字を取り除く
                     sPass = Replace(sPass, sChar, "")
+                    i -= 1
             End Select
         Next
     End Sub
