@@ -256,8 +256,8 @@ Friend Module ModuleSetFile
         ' These passes run on the whole event table after every slot is loaded. Duplicate VOX
         ' events go first, then duplicate busy inputs. SetBusyIn then rebuilds the busy-in
         ' selections from the events that are left, so this order matters.
-        iSts = CheckPagingVox(sdat)
-        iSts = CheckBusyIn(sdat)
+        If CheckPagingVox(sdat) <> NORMAL_END Then iSts = ABNORMAL_END
+        If CheckBusyIn(sdat) <> NORMAL_END Then iSts = ABNORMAL_END
         SetBusyIn()
 
         brmem.Close()
@@ -4406,7 +4406,7 @@ Friend Module ModuleSetFile
             Return 0
         End If
         For i = spntS To spntE
-            chksum += wdat(i)
+            chksum = CUShort((CInt(chksum) + CInt(wdat(i))) And &HFFFF)
         Next
         Return (chksum)
     End Function
