@@ -808,7 +808,7 @@ MONITOR_OUT_ERROR:
         Exit Sub
 
 ANCADJUST_ERROR:
-        MsgBox("ERROR:UpdateAncAdjust anc adjust=" & m_AncAdjust.ToString())
+        MsgBox("ERROR:UpdateAncAdjust anc adjust=" & m_AncAdjust(m_Index).ToString())
     End Sub
 
     Public Sub UpdateReferenceLevel()
@@ -841,7 +841,9 @@ ANCADJUST_ERROR:
             ClassWindowManager.GetInstance.ShowWindow("UserControlVolIn", 2)
 
             existed = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, uc_fishbonemix)
-            uc_fishbonemix.UpdateDispNoSelect()
+            If existed Then
+                uc_fishbonemix.UpdateDispNoSelect()
+            End If
             Me.Index = 0
             Exit Sub
         End If
