@@ -659,7 +659,7 @@ ErrorHandler:
             ChOutList(n) = m_ChSelectionOutItems(n).Replace(RESERVED, "")
         Next n
         For i = 0 To 11
-            If (m_SetData.Cins(i).Use = CIN_USE_PAGINGDISABLE) Then
+            If (m_SetData.EnabledCinCh(i) AndAlso m_SetData.Cins(i).Use = CIN_USE_PAGINGDISABLE) Then
                 Dim pgdisbPos As Integer = Array.IndexOf(Of String)(ChOutList, cmb(i).SelectedItem.ToString.Replace(RESERVED, ""))
                 Select Case pgdisbPos
                     Case 0 '"NONE"リスト番号
@@ -692,7 +692,7 @@ ErrorHandler:
         ' NONE never conflicts, so other rows stay as they are.
         If (selectionid = 0) Then Exit Sub 'NONEだったら、ComboBox更新なし
         For i = 0 To 11
-            If (i <> idx AndAlso m_SetData.EnabledCinCh(idx)) Then
+            If (i <> idx AndAlso m_SetData.EnabledCinCh(i)) Then
                 Select Case (m_SetData.Cins(i).Use)
                     Case CIN_USE_PAGINGDISABLE
                         Dim pgdisbPos As Integer = Array.IndexOf(Of String)(ChOutList, cmb(i).SelectedItem.ToString.Replace(RESERVED, ""))

@@ -135,6 +135,18 @@ Public Class DialogsTests
         Ui.Run(Sub() f.MenuItemCINSetting.PerformClick())
         Assert.True(done.WaitOne(0), "the dialog did not come up")
         Assert.Equal(CIN_USE_LOADBANK, Ui.Run(Function() m_SetData.Cins(0).Use))
+
+        ' A C-IN of an absent module may hold paging disable, as a file can. Picking an output
+        ' for paging disable on another C-IN still works.
+        Ui.Run(Sub() m_SetData.Cins(11).Use = CIN_USE_PAGINGDISABLE)
+        done = Ui.Answer(Of FormCin)(Sub(d)
+                                         d.UserControlCin1.ComboBoxUse2.SelectedIndex = CIN_USE_PAGINGDISABLE
+                                         d.UserControlCin1.ComboBoxChSel2.SelectedIndex = 1
+                                         d.ButtonOk.PerformClick()
+                                     End Sub)
+        Ui.Run(Sub() f.MenuItemCINSetting.PerformClick())
+        Assert.True(done.WaitOne(0), "the dialog did not come up")
+        Assert.Equal(CIN_USE_PAGINGDISABLE, Ui.Run(Function() m_SetData.Cins(1).Use))
     End Sub
 
     ''' <summary>Setting > C-OUT Setting: OK keeps a load-bank C-OUT, Cancel undoes a change.</summary>
