@@ -170,6 +170,7 @@ Public Class UserControlFilterGraph
                 y2i = y2
                 ' The first (+18 dB) and last (-18 dB) lines form the black frame. All other lines
                 ' are gray.
+                If pen IsNot Nothing Then pen.Dispose()
                 If (i = 0) Or (i = VER_SCALE_CNT) Then
                     pen = New Pen(COLOR_LINE_FRAME)
                 Else
@@ -212,6 +213,7 @@ Public Class UserControlFilterGraph
                 y1i = y1
                 y2i = y2
                 ' Index 0 is 20 Hz and index 27 is 20 kHz, the left and right frame.
+                If pen IsNot Nothing Then pen.Dispose()
                 If (i = 0) Or (i = HOR_SCALE_CNT) Then
                     pen = New Pen(COLOR_LINE_FRAME)
                 Else
