@@ -172,6 +172,7 @@ Partial Public Class UserControlPaging
         m_bUpdate = False
         Exit Sub
 LABEL_ERROR_RETURN:
+        m_bUpdate = False
         MsgBox("ERROR:UpdateInput event index=" & eidx.ToString & _
                ", input=" & m_SetData.Events(eidx).Input.ToString)
     End Sub
@@ -223,6 +224,7 @@ LABEL_ERROR_RETURN:
         m_bUpdate = False
         Exit Sub
 LABEL_ERROR_RETURN:
+        m_bUpdate = False
         MsgBox("ERROR:UpdatePriority event index=" & eidx.ToString & _
                ", event input=" & m_SetData.Events(eidx).Input & _
                ", priority=" & m_SetData.Pagings(m_SetData.Events(eidx).Input - 1).ToString)
@@ -293,6 +295,7 @@ LABEL_ERROR_RETURN:
         cmbs(eidx).Visible = bEnabled
         Exit Sub
 LABEL_ERROR_RETURN:
+        m_bUpdate = False
         MsgBox("ERROR:UpdateTrigger event index=" & eidx.ToString & _
                ", trigger=" & m_SetData.Events(eidx).Trigger.ToString)
 
