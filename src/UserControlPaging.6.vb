@@ -566,7 +566,7 @@ NOT_EXIST:
                 oItem.Ext = ""
                 Select Case oItem.Value
                     Case enumTRIGGER.VOX
-                        If m_SetData.Events(idx).Trigger - 1 <> enumTRIGGER.VOX Then
+                        If m_SetData.Events(idx).Trigger <> enumTRIGGER.VOX Then
                             ' This check takes the event index, not a channel offset like the
                             ' other cases.
                             If m_SetData.CheckReservedVoxEventTrigger(idx) = True Then
