@@ -712,6 +712,7 @@ ERROR_HANDLER:
                     For m = 0 To 7
                         CType(ctrl, UserControlCrossPoint).UpdateCrossPointOn(n, m)
                     Next
+                    m_PriorityNoEdit(n) = 3
                 ElseIf m_SetData.Pagings.Item(n) <> 3 AndAlso m_PriorityNoEdit(n) = 3 Then
                     ' Leaving 3 turns the gain off on every cross point for input n.
                     For m = 0 To 7

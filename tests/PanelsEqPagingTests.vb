@@ -177,6 +177,13 @@ Public Class PanelsEqPagingTests
                    Assert.Equal(1, m_SetData.Pagings(0))
                    pg = Open(Of UserControlPaging)("ButtonPaging")
                    Assert.Equal(offered + 1, pg.ComboBoxInput1.Items.Count)
+
+                   ' Input 1 put back to none keeps a cross point switched off after that, when
+                   ' another input's priority is edited.
+                   pi.ComboBoxInPriority1.SelectedItem = A9000M2.My.Resources.Key_PriorityNone
+                   m_SetData.Inputs.Item(0).CrossPoint(0) = False
+                   pi.ComboBoxInPriority3.SelectedItem = "3"
+                   Assert.False(m_SetData.Inputs.Item(0).CrossPoint(0))
                End Sub)
     End Sub
 
