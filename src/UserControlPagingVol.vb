@@ -88,6 +88,9 @@ Public Class UserControlPagingVol
 
     Private Sub ButtonAdjust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdjust.Click
 
+        If (m_SetData Is Nothing) Then
+            Return
+        End If
         ' Each press starts a new batch, so commands from an earlier press are not sent again.
         m_AdjustData.Clear()
 
@@ -204,6 +207,9 @@ Public Class UserControlPagingVol
     End Sub
 
     Private Sub PictureBoxTick_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseUp, PictureBoxTick2.MouseUp, PictureBoxTick3.MouseUp, PictureBoxTick4.MouseUp, PictureBoxTick5.MouseUp, PictureBoxTick6.MouseUp, PictureBoxTick7.MouseUp, PictureBoxTick8.MouseUp
+        If (m_SetData Is Nothing) Then
+            Return
+        End If
         Dim box As PictureBox = CType(sender, PictureBox)
         Dim num As Integer = ModuleCommon.GetStringNumber(box.Name)
         Dim idx As Integer = CInt((num - 1))
@@ -609,8 +615,13 @@ ErrHndl:
             End If
         End If
 
-        ' The result is not clamped to 0..161, so 0 stepped down gives -1. DisplayVolume and
+        ' The result is clamped to 0..161, so 0 stepped down stays 0. DisplayVolume and
         ' AdjustChannelFaderGain ignore values outside that range.
+        If (fader < 0) Then
+            fader = 0
+        ElseIf (fader > 161) Then
+            fader = 161
+        End If
         Return (fader)
 
     End Function

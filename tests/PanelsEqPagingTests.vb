@@ -161,6 +161,13 @@ Public Class PanelsEqPagingTests
                    Raise(pv.PanelVol1, "OnMouseDown", Mouse(MouseButtons.Left, tick.Left + 2, tick.Top - 10))
                    Raise(pv.PanelVol1, "OnClick", EventArgs.Empty)
                    Assert.True(level() > dragged)
+
+                   ' At level 0 a click below the tick's top keeps 0.
+                   m_SetData.Pagings.Outputs.Item(0).Volume.Level = 0
+                   pv.UpdateDisplay()
+                   Raise(pv.PanelVol1, "OnMouseDown", Mouse(MouseButtons.Left, tick.Left + 2, tick.Top + 2))
+                   Raise(pv.PanelVol1, "OnClick", EventArgs.Empty)
+                   Assert.Equal(0, level())
                End Sub)
     End Sub
 
