@@ -64,6 +64,7 @@ Partial Public Class UserControlVolIn
     '' ADJUSTボタン
     ''------------------------------------------------------------
     Private Sub ButtonAdjust_Click(sender As System.Object, e As EventArgs) Handles ButtonAdjust.Click
+        If m_SetData Is Nothing Then Exit Sub
 
         '-- 送信データクリア
         m_AdjustData.Clear()
@@ -253,6 +254,8 @@ Partial Public Class UserControlVolIn
     End Sub
 
     Private Sub PictureBoxTick_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseUp, PictureBoxTick2.MouseUp, PictureBoxTick3.MouseUp, PictureBoxTick4.MouseUp, PictureBoxTick5.MouseUp, PictureBoxTick6.MouseUp, PictureBoxTick7.MouseUp, PictureBoxTick8.MouseUp
+        If m_SetData Is Nothing Then Exit Sub
+
         Dim objPic As System.Windows.Forms.PictureBox = CType(sender, System.Windows.Forms.PictureBox)
         Dim numPic As Integer = GetStringNumber(objPic.Name)
         Dim idx As Integer = numPic - 1
