@@ -72,6 +72,7 @@ Public Class UserControlVolOut
     End Sub
 
     Private Sub ButtonAdjust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdjust.Click
+        If m_SetData Is Nothing Then Exit Sub
 
         '全てのchクリアー
         m_AdjustData.Clear()
@@ -219,6 +220,8 @@ Public Class UserControlVolOut
     End Sub
 
     Private Sub PictureBoxTick_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseUp, PictureBoxTick2.MouseUp, PictureBoxTick3.MouseUp, PictureBoxTick4.MouseUp, PictureBoxTick5.MouseUp, PictureBoxTick6.MouseUp, PictureBoxTick7.MouseUp, PictureBoxTick8.MouseUp
+        If m_SetData Is Nothing Then Exit Sub
+
         Dim pb As PictureBox = CType(sender, PictureBox)
         Dim chnum As Integer = GetStringNumber(pb.Name)
         Dim chidx As Integer = chnum - 1
