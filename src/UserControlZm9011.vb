@@ -222,9 +222,6 @@ Public Class UserControlZm9011
         Dim swNo As Integer
         ' 選択されたコンボボックス値のインデックス
         Dim selIdx As Integer
-        ' コンボボックスリスト
-        Dim lst() As System.Windows.Forms.ComboBox = { _
-            Me.ComboBoxCoutNo1, Me.ComboBoxCoutNo2, Me.ComboBoxCoutNo3, Me.ComboBoxCoutNo4}
         Dim tempFactor As Integer
 
         ' スイッチ番号を取得する
@@ -242,7 +239,7 @@ Public Class UserControlZm9011
                 Case FACTOR_SELECT_IDX_POINT_CONTACT_SW
 
                     ' COUTのコンボボックス値を保持する
-                    m_SetData.Rms(Me.OwnRmNoIdx).RmType.Zm9011.CoutNo(swNoIdx) = lst(swNoIdx).SelectedIndex
+                    m_SetData.Rms(Me.OwnRmNoIdx).RmType.Zm9011.CoutNo(swNoIdx) = selIdx
                     ' 割り当てを更新する
                     Call UpdateAllocation(swNoIdx, tempFactor)
             End Select
@@ -469,9 +466,8 @@ Public Class UserControlZm9011
                 ' 画面上の割り当てを変える
                 Call UpdateAllocFormControls(swIdx, factor)
 
-            ' The COUT list holds only enabled channels. The stored CoutNo is used as a list
-            ' position, so it must be below the number of enabled channels, or setting
-            ' SelectedIndex throws ArgumentOutOfRangeException.
+            ' The COUT list holds only enabled channels, so the stored channel is found by its
+            ' text. A channel not in the list clears the selection.
             Case FACTOR_SELECT_IDX_POINT_CONTACT_SW
 
                 ' COUTのコンボボックス項目をセットする
@@ -480,7 +476,7 @@ Public Class UserControlZm9011
                 Call UpdateAllocFormControls(swIdx, factor)
                 ' ポイントコンタクトスイッチのコンボボックス値を指定する
                 cmbAllocationPointContacts(swIdx).SelectedIndex = m_SetData.Rms(Me.OwnRmNoIdx).RmType.Zm9011.PointContactSw(swIdx)
-                cmbAllocationCouts(swIdx).SelectedIndex = m_SetData.Rms(Me.OwnRmNoIdx).RmType.Zm9011.CoutNo(swIdx)
+                cmbAllocationCouts(swIdx).SelectedIndex = cmbAllocationCouts(swIdx).Items.IndexOf((m_SetData.Rms(Me.OwnRmNoIdx).RmType.Zm9011.CoutNo(swIdx) + 1).ToString)
         End Select
 
     End Sub
