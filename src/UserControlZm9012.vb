@@ -336,6 +336,9 @@ Public Class UserControlZm9012
         For chIdx = 0 To ZM_9012_VOLUME_CH_IDX_MAX
             'select allocated device displaying switch
             If chIdx >= 0 And chIdx <= ZM_9012_VOLUME_CH_IDX_MAX Then
+                allocated = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.Volume(chIdx)
+                Alllocated(chIdx).Checked = allocated
+
                 Select Case m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect
                     Case 0
                         If m_SetData.EnabledInputCh(chIdx) = True Then
@@ -353,9 +356,6 @@ Public Class UserControlZm9012
                             Alllocated(chIdx).Checked = False
                         End If
                 End Select
-
-                allocated = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.Volume(chIdx)
-                Alllocated(chIdx).Checked = allocated
 
                 UpdateAllocVolLedControls(chIdx, Alllocated(chIdx).Checked)
 
