@@ -146,9 +146,9 @@ Public Class UserControlZm9013
         If m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013.CoutNo(swNoIdx) <> selected Then
             factor = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013(swNoIdx)
             If factor = ZM_FACTOR_SELECT_IDX_POINT_CONTACT_SW Then
-                ' This stores the position in the filtered channel list, while the comparison
-                ' above uses the channel's place in m_CoutCh ("5" gives 4).
-                m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013.CoutNo(swNoIdx) = cm(swNoIdx).SelectedIndex
+                ' This stores the channel's place in m_CoutCh ("5" gives 4), the same value the
+                ' comparison above uses.
+                m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013.CoutNo(swNoIdx) = selected
                 UpdateAllocation(swNoIdx, factor)
             End If
         End If
@@ -337,7 +337,7 @@ Public Class UserControlZm9013
                 ' The contact-mode box is not refilled here. Its items must already be loaded, as
                 ' UpdateDisplay does before calling this.
                 cmbPc(swIdx).SelectedIndex = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013.PointContactSw(swIdx)
-                cmbCo(swIdx).SelectedIndex = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013.CoutNo(swIdx)
+                cmbCo(swIdx).SelectedIndex = cmbCo(swIdx).Items.IndexOf((m_SetData.Rms(OwnRmNoIdx).RmType.Zm9013.CoutNo(swIdx) + 1).ToString)
 
         End Select
     End Sub
