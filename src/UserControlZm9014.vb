@@ -228,7 +228,7 @@ Public Class UserControlZm9014
 
             ' Count channel and point contact are kept only for factor 3, point contact switch.
             If func = 3 Then
-                m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.CoutNo(swNoIdx) = comboBoxCoutChs(swNoIdx).SelectedIndex
+                m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.CoutNo(swNoIdx) = item
                 UpdateAllocation(swNoIdx, func)
             End If
         End If
@@ -529,9 +529,9 @@ Public Class UserControlZm9014
 
                 ' The point contact list has two entries, so the stored value must be -1, 0 or 1.
                 comboBoxPointContacts(swIdx).SelectedIndex = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.PointContactSw(swIdx)
-                ' The list holds only enabled channels. A stored index at or past its count makes
-                ' the SelectedIndex setter throw, and -1 clears the selection.
-                comboBoxCoutChs(swIdx).SelectedIndex = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.CoutNo(swIdx)
+                ' The list holds only enabled channels, so the stored channel is found by its text.
+                ' A channel not in the list, or -1, clears the selection.
+                comboBoxCoutChs(swIdx).SelectedIndex = comboBoxCoutChs(swIdx).Items.IndexOf((m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.CoutNo(swIdx) + 1).ToString())
         End Select
     End Sub
 
@@ -988,6 +988,9 @@ Public Class UserControlZm9014
             ''チャンネル割当て可能状態
             If i >= 0 And i <= ZM_9014_VOLUME_CH_IDX_MAX Then
 
+                ' A nonzero stored value counts as checked; True is stored as -1.
+                isChecked = (m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.AllocVolSel(i) <> 0)
+
                 Select Case m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect
                     Case 0
                         ' Case 0 means input channels (EnabledInputCh) and case 1 means output
@@ -997,6 +1000,7 @@ Public Class UserControlZm9014
                         Else
                             cb(i).Visible = False
                             cb(i).Checked = False
+                            isChecked = False
                         End If
                     Case 1
                         If m_SetData.EnabledOutputCh(i, True) Then
@@ -1004,11 +1008,9 @@ Public Class UserControlZm9014
                         Else
                             cb(i).Visible = False
                             cb(i).Checked = False
+                            isChecked = False
                         End If
                 End Select
-
-                ' A nonzero stored value counts as checked; True is stored as -1.
-                isChecked = (m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.AllocVolSel(i) <> 0)
 
                 cb(i).Checked = isChecked
 
