@@ -356,7 +356,9 @@ err_proc:
             ClassWindowManager.GetInstance.ShowWindow("UserControlVolIn", 2)
 
             bExist = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, UcFb)
-            UcFb.UpdateDispNoSelect()
+            If bExist = True Then
+                UcFb.UpdateDispNoSelect()
+            End If
             Index = 0
 
             Exit Sub
