@@ -315,7 +315,9 @@ Err:
                 SelectChNo = 0
                 'UserControlFishBoneMix表示
                 getAble = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, Common)
-                Common.UpdateDispNoSelect()
+                If getAble Then
+                    Common.UpdateDispNoSelect()
+                End If
 
             End If
 

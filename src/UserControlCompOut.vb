@@ -270,7 +270,9 @@ L0:
                 ' mixing view.
                 SelectChNo = 0
                 bRet = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, UCab)
-                UCab.UpdateDispNoSelect()
+                If bRet Then
+                    UCab.UpdateDispNoSelect()
+                End If
             End If
         End If
     End Sub

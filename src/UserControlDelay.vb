@@ -248,7 +248,9 @@ ERR_H:
                 ' mixer view.
                 Me.SelectChNo = 0
                 sGetUC = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, uc)
-                uc.UpdateDispNoSelect()
+                If sGetUC Then
+                    uc.UpdateDispNoSelect()
+                End If
             End If
         End If
 

@@ -1926,7 +1926,9 @@ ERROR_HANDLER:
             ClassWindowManager.GetInstance().ShowWindow("UserControlVolIn", 2)
 
             bResult = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, P_FisBon)
-            P_FisBon.UpdateDispNoSelect()
+            If bResult Then
+                P_FisBon.UpdateDispNoSelect()
+            End If
 
             ' set member variable
             Index = 0

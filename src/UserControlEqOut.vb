@@ -1415,7 +1415,9 @@ ERROR_:
             ClassWindowManager.GetInstance().ShowWindow("UserControlVolIn", 2)
 
             stat = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, uc)
-            uc.UpdateDispNoSelect()
+            If stat Then
+                uc.UpdateDispNoSelect()
+            End If
             Me.Index = 0
             Exit Sub
         End If

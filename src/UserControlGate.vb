@@ -967,7 +967,9 @@ ErrorHandler:
                 'CH選択色をクリア
                 find = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, userControlFBM)
                 'UserControlFishBoneMixの全CH・選択Chを初期化する
-                userControlFBM.UpdateDispNoSelect()
+                If find Then
+                    userControlFBM.UpdateDispNoSelect()
+                End If
             End If
         End If
     End Sub

@@ -768,7 +768,9 @@ ERROR_HANDLER:
                 fishbone_ctrl = CType(ctrl, UserControlFishBoneMix)
 
                 '----- update fishbone selected ch
-                fishbone_ctrl.UpdateDispNoSelect()
+                If ret Then
+                    fishbone_ctrl.UpdateDispNoSelect()
+                End If
 
             End If
         End If

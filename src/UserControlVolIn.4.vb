@@ -558,7 +558,9 @@ ErrJump:
                 ' mix view.
                 SelectChNo = 0
                 uCtrlFindFlag = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, ctrl)
-                ctrl.UpdateDispNoSelect()
+                If uCtrlFindFlag Then
+                    ctrl.UpdateDispNoSelect()
+                End If
             End If
         End If
     End Sub

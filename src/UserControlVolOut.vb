@@ -708,7 +708,9 @@ L0:
             'condition reset
             SelectChNo = 0
             find_chage_ch = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, chagne_ch)
-            chagne_ch.UpdateDispNoSelect()
+            If find_chage_ch Then
+                chagne_ch.UpdateDispNoSelect()
+            End If
         End If
     End Sub
 
