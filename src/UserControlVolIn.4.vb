@@ -318,8 +318,11 @@ ErrJump:
                     fader = fader + 1
                 End If
             End If
-            ' At level 161 a step up yields 162, and at level 0 a step down yields -1.
-            ' DisplayVolume and AdjustChannelFaderGain both ignore those values.
+            If fader < 0 Then
+                fader = 0
+            ElseIf fader > 161 Then
+                fader = 161
+            End If
             vol = fader
         End If
         Return vol

@@ -119,6 +119,13 @@ Public Class PanelsMainTests
                    SaveAndOpen(f, "volin.A9M")
                    vi.UpdateDisplay()
                    Assert.Equal(shown, vi.LabelVol1.Text)
+
+                   ' At level 0 a click below the tick's top keeps 0.
+                   m_SetData.Inputs.Item(0).Volume.Level = 0
+                   vi.UpdateDisplay()
+                   Raise(vi.PanelVol1, "OnMouseDown", Mouse(MouseButtons.Left, tick.Left + 2, tick.Top + 2))
+                   Raise(vi.PanelVol1, "OnClick", EventArgs.Empty)
+                   Assert.Equal(0, level())
                End Sub)
     End Sub
 
