@@ -550,6 +550,11 @@ L0:
                 fader += 2
             End If
         End If
+        If fader < 0 Then
+            fader = 0
+        ElseIf fader > 161 Then
+            fader = 161
+        End If
         Ret = fader
         Return Ret
     End Function

@@ -193,6 +193,12 @@ Public Class PanelsMainTests
                    cp.UpdateDisplay()
                    Assert.True(m_SetData.Inputs.Item(0).CrossPoint(1))
                    Assert.Equal(dragged + 2, m_SetData.Inputs.Item(0).CrossPoint.Level(1))
+                   ' At level 0 a click below the tick's top keeps 0.
+                   m_SetData.Inputs.Item(0).CrossPoint.Level(1) = 0
+                   cp.DisplaySetLevel(0)
+                   Raise(cp.PanelCrossPointGain, "OnMouseDown", Mouse(MouseButtons.Left, tick.Left + 2, tick.Top + 2))
+                   Raise(cp.PanelCrossPointGain, "OnClick", EventArgs.Empty)
+                   Assert.Equal(0, gain())
                    Raise(cp.PictureBoxInOut12, "OnClick", EventArgs.Empty)
                    Assert.False(m_SetData.Inputs.Item(0).CrossPoint(1))
                    Assert.False(cp.PanelCrossPointGain.Visible)
