@@ -95,6 +95,7 @@ Public Class FormSendScene
                 ' before it.
                 Form.progressbar.ShowDialog()
             Case CommCore.EnumRecv.ErrorWriteFile
+                CloseCommPort()
                 Dim strMsg = My.Resources.Key_MessageSceneWriteFileError
                 MessageBox.Show(strMsg, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Select
