@@ -56,7 +56,7 @@ Public Class ClassCopyFunction
     ReadOnly Property EnabledCopy() As Boolean
         Get
             Dim retData As Boolean
-            retData = True
+            retData = (m_Type = INPUT Or m_Type = OUTPUT) And m_Index >= 0 And m_Index <= 7
             Return retData
         End Get
     End Property
