@@ -77,7 +77,9 @@ Public Class FormFirmUpdate
 		AddHandler m_ProgressDlg.ProgressCancel, AddressOf ProgressCancel
 		' ShowDialog blocks here until FirmUpdateComplete calls FormClose, so the Start button
 		' stays disabled for the whole transfer.
-		m_ProgressDlg.ShowDialog()
+		Dim dlg As FormProgress = m_ProgressDlg
+		dlg.ShowDialog()
+		dlg.Dispose()
 
 		ButtonStart.Enabled = True
 	End Sub
