@@ -3254,49 +3254,49 @@ Friend Module ModuleSetFile
     ''' constants.
     ''' </summary>
     Private Sub WriteMixRmVolume(ByVal rmNoIdx As Integer, ByRef bw As BinaryWriter, ByRef sdat As ClassRmsData)
-        Dim dummy As Integer
+        Dim i As Integer
 
         With sdat(rmNoIdx)
             Select Case .RmType.Type
                 Case RM_TYPE_ZM_9011
                     bw.Write(CByte(0))
-                    For dummy = 0 To RM_VOLUME_MAX - 1
+                    For i = 0 To RM_VOLUME_MAX - 1
                         bw.Write(CByte(0))
-                    Next dummy
+                    Next i
                     bw.Write(CByte(0))
                 Case RM_TYPE_ZM_9012
                     bw.Write(CByte(.RmType.Zm9012.InOutVolumeSelect))
-                    For dummy = 0 To RM_VOLUME_MAX - 1
-                        If dummy > ZM_9012_VOLUME_CH_IDX_MAX Then
+                    For i = 0 To RM_VOLUME_MAX - 1
+                        If i > ZM_9012_VOLUME_CH_IDX_MAX Then
                             bw.Write(CByte(0))
                         Else
-                            If .RmType.Zm9012(dummy) = -1 Then
+                            If .RmType.Zm9012(i) = -1 Then
                                 bw.Write(CByte(ZM_9012_ALLOC_ON))         ' Busy-InのLEDをｽｲｯﾁ連動
                             Else
                                 bw.Write(CByte(ZM_9012_ALLOC_OFF))
                             End If
                         End If
-                    Next dummy
+                    Next i
                     bw.Write(CByte(.RmType.Zm9012.AllocVolLed))
                 Case RM_TYPE_ZM_9013
                     bw.Write(CByte(0))
-                    For dummy = 0 To RM_VOLUME_MAX - 1
+                    For i = 0 To RM_VOLUME_MAX - 1
                         bw.Write(CByte(0))
-                    Next dummy
+                    Next i
                     bw.Write(CByte(0))
                 Case RM_TYPE_ZM_9014
                     bw.Write(CByte(.RmType.Zm9014.InOutVolumeSelect))
-                    For dummy = 0 To RM_VOLUME_MAX - 1
-                        If dummy > ZM_9014_VOLUME_CH_IDX_MAX Then
+                    For i = 0 To RM_VOLUME_MAX - 1
+                        If i > ZM_9014_VOLUME_CH_IDX_MAX Then
                             bw.Write(CByte(0))
                         Else
-                            If .RmType.Zm9014.AllocVolSel(dummy) = -1 Then
+                            If .RmType.Zm9014.AllocVolSel(i) = -1 Then
                                 bw.Write(CByte(ZM_9012_ALLOC_ON))         ' Busy-InのLEDをｽｲｯﾁ連動
                             Else
                                 bw.Write(CByte(ZM_9012_ALLOC_OFF))
                             End If
                         End If
-                    Next dummy
+                    Next i
                     bw.Write(CByte(.RmType.Zm9014.AllocVolLed))
             End Select
         End With

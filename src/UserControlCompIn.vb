@@ -291,8 +291,8 @@ Err:
         End If
 
         Dim i As Integer
-        Dim Common As UserControlFishBoneMix = Nothing
-        Dim getAble As Boolean = False
+        Dim fishBoneMix As UserControlFishBoneMix = Nothing
+        Dim found As Boolean = False
 
         For i = 0 To 7
             'ユーザコントロール表示更新
@@ -314,9 +314,9 @@ Err:
                 ' mix view is redrawn with nothing selected.
                 SelectChNo = 0
                 'UserControlFishBoneMix表示
-                getAble = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, Common)
-                If getAble Then
-                    Common.UpdateDispNoSelect()
+                found = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, fishBoneMix)
+                If found Then
+                    fishBoneMix.UpdateDispNoSelect()
                 End If
 
             End If
@@ -329,11 +329,11 @@ Err:
     Private Sub UpdateSelectCh(ByVal chNo As Integer)
         Dim ButtonList() As Button
         Dim befNo As Integer
-        Dim getAble As Boolean = False
+        Dim found As Boolean = False
 
         '############# UserControlCompIn → UserControlFishMixへ変更 #############
         Dim UCFM As UserControlFishBoneMix = Nothing
-        getAble = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, UCFM)
+        found = ClassWindowManager.GetInstance().GetUserControl("UserControlFishBoneMix", 1, UCFM)
 
         ' The selection is mirrored on the mix view's ButtonInComp buttons, indexed by chNo - 1.
         ButtonList = New Button() {UCFM.ButtonInComp1, UCFM.ButtonInComp2, UCFM.ButtonInComp3, UCFM.ButtonInComp4, _

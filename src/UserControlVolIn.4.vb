@@ -92,20 +92,20 @@ ErrJump:
         On Error GoTo ErrJump
 
         Dim lbls() As Label = New Label(7) {LabelLoudness1, LabelLoudness2, LabelLoudness3, LabelLoudness4, LabelLoudness5, LabelLoudness6, LabelLoudness7, LabelLoudness8}
-        Dim cmbx() As CheckBox = New CheckBox(7) {CheckBoxLoudness1, CheckBoxLoudness2, CheckBoxLoudness3, CheckBoxLoudness4, CheckBoxLoudness5, CheckBoxLoudness6, CheckBoxLoudness7, CheckBoxLoudness8}
+        Dim chkbx() As CheckBox = New CheckBox(7) {CheckBoxLoudness1, CheckBoxLoudness2, CheckBoxLoudness3, CheckBoxLoudness4, CheckBoxLoudness5, CheckBoxLoudness6, CheckBoxLoudness7, CheckBoxLoudness8}
         Dim bVis As Boolean = False
         Dim bEnabled As Boolean = True
 
         If m_SetData.EnabledInputCh(idx, True, False, False, False) Then
-            cmbx(idx).Checked = m_SetData.Inputs(idx).D001.Loudness.OnOff
+            chkbx(idx).Checked = m_SetData.Inputs(idx).D001.Loudness.OnOff
             bVis = True
             ' This follows the same stereo-link rule as UpdateToneBass.
             If (idx Mod 2) <> 0 And m_SetData.Inputs.StereoLink(idx) Then bEnabled = False
         End If
         lbls(idx).Visible = bVis
-        cmbx(idx).Visible = bVis
+        chkbx(idx).Visible = bVis
         lbls(idx).Enabled = bEnabled
-        cmbx(idx).Enabled = bEnabled
+        chkbx(idx).Enabled = bEnabled
 
         Exit Sub
 ErrJump:
