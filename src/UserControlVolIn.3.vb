@@ -27,18 +27,6 @@ Partial Public Class UserControlVolIn
     Private m_AdjustData As ClassAdjustsData = New ClassAdjustsData()
     Private m_SelectChNo As Integer = -1
 
-    ' Panel-own names for the mode and the input modules (InputSetModule codes) read below.
-    Private Class A9000DB_DEF
-        Public Enum CLS_MODE
-            Item1 = enumMODE.MIXER
-        End Enum
-        Public Enum CLS_INPUT_CH
-            Item4 = enumMODULE.D001
-            Item7 = enumMODULE.ZP001
-            Item8 = enumMODULE.M900
-        End Enum
-    End Class
-
     ''' <summary>
     ''' InitFormControls must run after InitializeComponent because it writes to the designer's
     ''' controls and builds the option lists the handlers index into.
@@ -75,16 +63,16 @@ Partial Public Class UserControlVolIn
         For idx As Integer = 0 To 7
             '-- 入力品種別に後処理
             Select Case m_SetData.InputSetModule(idx)
-                ' Item4 inputs send all six settings and Item7/Item8 inputs send only fader gain.
+                ' SLOT_D001T inputs send all six settings and SLOT_ZP001T/SLOT_ANALOG_IN inputs send only fader gain.
                 ' Any other module type sends nothing for that channel.
-                Case A9000DB_DEF.CLS_INPUT_CH.Item4
+                Case SLOT_D001T
                     Call AdjustPhantomPowerSetting(idx, input.Item(idx).D001.PhantomPower)
                     Call AdjustChannelFaderGain(idx, input.Item(idx).Volume.Level)
                     Call AdjustToneControlBass(idx, input.Item(idx).D001.Tone.Bass)
                     Call AdjustToneControlTreble(idx, input.Item(idx).D001.Tone.Treble)
                     Call AdjustLoudnessSetting(idx, input.Item(idx).D001.Loudness.OnOff)
                     Call AdjustSensitivitySetting(idx, input.Item(idx).D001.Sensitivity)
-                Case A9000DB_DEF.CLS_INPUT_CH.Item7, A9000DB_DEF.CLS_INPUT_CH.Item8
+                Case SLOT_ZP001T, SLOT_ANALOG_IN
                     Call AdjustChannelFaderGain(idx, input.Item(idx).Volume.Level)
             End Select
         Next idx
@@ -198,9 +186,9 @@ Partial Public Class UserControlVolIn
         Dim idx As Integer = numChk - 1
         If m_SetData.Inputs.Item(idx).D001.Loudness.OnOff <> objChk.Checked Then
             m_SetData.Inputs.Item(idx).D001.Loudness.OnOff = objChk.Checked
-            ' Loudness follows the partner channel only in Mode Item1. Every other linked setting
+            ' Loudness follows the partner channel only in MIXER mode. Every other linked setting
             ' here is copied in any mode.
-            If m_SetData.Mode = A9000DB_DEF.CLS_MODE.Item1 And m_SetData.Inputs.StereoLink(idx) Then
+            If m_SetData.Mode = enumMODE.MIXER And m_SetData.Inputs.StereoLink(idx) Then
                 m_SetData.Inputs.Item(idx + 1).D001.Loudness.OnOff = objChk.Checked
                 Call UpdateLoudness(idx + 1)
             End If
