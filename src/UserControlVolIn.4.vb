@@ -344,7 +344,7 @@ ErrJump:
         ' with no value bytes.
         st.Command = &H87
         st.DataLength = 2
-        st.Cls = CUINT8(chidx)
+        st.Cls = CByte(chidx)
         st.Ch = 0
         If bval Then st.Ch = 1
         m_AdjustData.AddData(st)
@@ -368,10 +368,10 @@ ErrJump:
         st.Command = &H91
         st.DataLength = 3
         st.Cls = 0
-        st.Ch = CUINT8(chidx)
+        st.Ch = CByte(chidx)
         ' TBL_FADER_POSITION must hold an entry for every level 0..161. The entry is sent as a
-        ' single byte through CUINT8.
-        st.SetVal(0, CUINT8(TBL_FADER_POSITION(ival)))
+        ' single byte through CByte.
+        st.SetVal(0, CByte(TBL_FADER_POSITION(ival)))
         m_AdjustData.AddData(st)
     End Sub
 
@@ -397,10 +397,10 @@ ErrJump:
         st.Command = &HAA
         st.DataLength = 4
         st.Cls = 0
-        st.Ch = CUINT8(chidx)
+        st.Ch = CByte(chidx)
         ' Band byte 0 selects bass. Level 12 of 0..24 is flat (0 dB).
         st.SetVal(0, 0)
-        st.SetVal(1, CUINT8(ival))
+        st.SetVal(1, CByte(ival))
         m_AdjustData.AddData(st)
     End Sub
 
@@ -425,10 +425,10 @@ ErrJump:
         st.Command = &HAA
         st.DataLength = 4
         st.Cls = 0
-        st.Ch = CUINT8(chidx)
+        st.Ch = CByte(chidx)
         ' Band byte 1 selects treble.
         st.SetVal(0, 1)
-        st.SetVal(1, CUINT8(ival))
+        st.SetVal(1, CByte(ival))
         m_AdjustData.AddData(st)
     End Sub
 
@@ -451,7 +451,7 @@ ErrJump:
         st.Command = &HAB
         st.DataLength = 3
         st.Cls = 0
-        st.Ch = CUINT8(chidx)
+        st.Ch = CByte(chidx)
         st.SetVal(0, 0)
         ' The value byte is 1 for on and 0 for off.
         If bval Then st.SetVal(0, 1)
@@ -486,8 +486,8 @@ ErrJump:
         st.Command = &HAC
         st.DataLength = 2
         ' As in the phantom packet, the channel goes in Cls and the level (8 = off) goes in Ch.
-        st.Cls = CUINT8(chidx)
-        st.Ch = CUINT8(ival)
+        st.Cls = CByte(chidx)
+        st.Ch = CByte(ival)
 
         m_AdjustData.AddData(st)
     End Sub
