@@ -2202,7 +2202,7 @@ Friend Module ModuleSetFile
         Dim readbuf() As Byte
 
         ReDim readbuf(siz - 1)
-        strSiz = CInt(siz)
+        strSiz = siz
         For i = LBound(readbuf) To UBound(readbuf)
             readbuf(i) = br.ReadByte()
         Next i

@@ -263,7 +263,7 @@ Public Class UserControlFilterGraph
             frq = 20000
         End If
         If frq < 100 Then
-            m1 = CLng(frq \ 10)
+            m1 = frq \ 10
             pos = (frq / 10) - m1
             ' For 20 to 99 Hz, the first interval 20→30 is index 0. The other decades shift by 7,
             ' 16 and 25 to reach their own part of the table.
@@ -273,7 +273,7 @@ Public Class UserControlFilterGraph
                 x = x + (grid_width * HOR_SCALE_STEP(i))
             Next
         ElseIf frq < 1000 Then
-            m1 = CLng(frq \ 100)
+            m1 = frq \ 100
             pos = (frq / 100) - m1
             n = m1 + 7
             x = grid_width * HOR_SCALE_STEP(n) * pos
@@ -281,7 +281,7 @@ Public Class UserControlFilterGraph
                 x = x + (grid_width * HOR_SCALE_STEP(i))
             Next
         ElseIf frq < 10000 Then
-            m1 = CLng(frq \ 1000)
+            m1 = frq \ 1000
             pos = (frq / 1000) - m1
             n = m1 + 16
             x = grid_width * HOR_SCALE_STEP(n) * pos
@@ -289,7 +289,7 @@ Public Class UserControlFilterGraph
                 x = x + (grid_width * HOR_SCALE_STEP(i))
             Next
         ElseIf frq < 20000 Then
-            m1 = CLng(frq \ 10000)
+            m1 = frq \ 10000
             pos = (frq / 10000) - m1
             n = m1 + 25
             x = grid_width * HOR_SCALE_STEP(n) * pos
@@ -306,7 +306,7 @@ Public Class UserControlFilterGraph
     End Function
     Private Function GetGraphPosY(ByVal gain As Double, ByVal gheight As Integer) As Double
         Dim y As Double
-        Dim grid_height As Double = CType((gheight / (12 * 3)), Double)
+        Dim grid_height As Double = gheight / (12 * 3)
 
         ' +18 dB maps to 0 (top) and -18 dB maps to gheight (bottom). For example, with gheight
         ' 208, 0 dB gives 104.

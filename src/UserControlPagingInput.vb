@@ -755,7 +755,7 @@ ERROR_HANDLER:
         If SelectChNo > 0 Then
             ' The selected channel is still available, so the gate view is reselected for it.
             If m_SetData.EnabledInputCh(SelectChNo - 1, True, False, True, True) Then
-                ModuleCommon.SelectCh("UserControlGate", "PanelGate", CInt(SelectChNo), True)
+                ModuleCommon.SelectCh("UserControlGate", "PanelGate", SelectChNo, True)
                 '=========================================================
                 '   変更したinputがOFFになった時
                 '=========================================================
