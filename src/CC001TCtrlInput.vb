@@ -57,12 +57,12 @@ Public Class CC001TCtrlInput
                 m_CtrlInput.Ch = CByte(src.Selection)
         End Select
         m_CtrlInput.Vol = CByte(src.VolStep)
-        If src.SyncOut = 12 Then
+        If src.SyncOut = enumSYNCOUT.OFF Then
             m_CtrlInput.Link = 0
         Else
             m_CtrlInput.Link = 1
         End If
-        If src.SyncOut = 12 Then
+        If src.SyncOut = enumSYNCOUT.OFF Then
             m_CtrlInput.LinkOut = 0
         Else
             m_CtrlInput.LinkOut = CByte(src.SyncOut)
@@ -109,7 +109,7 @@ Public Class CC001TCtrlInput
         m_CtrlInput.Vol = CByte(src.VolStep)
         ' SyncOut 12 means no link. Any other value is sent as the link output, with Link set to
         ' 1. ToSetData restores 12 whenever Link is 0.
-        If src.SyncOut = 12 Then
+        If src.SyncOut = enumSYNCOUT.OFF Then
             m_CtrlInput.Link = 0
             m_CtrlInput.LinkOut = 0
         Else
@@ -131,7 +131,7 @@ Public Class CC001TCtrlInput
         dest.VolStep = m_CtrlInput.Vol
         '音声端子に同期出力時音声のリンクを対応「 0：リンク無し 1：リンク有り」
         If m_CtrlInput.Link = 0 Then
-            dest.SyncOut = 12
+            dest.SyncOut = enumSYNCOUT.OFF
         Else
             dest.SyncOut = m_CtrlInput.LinkOut  '同期出力時音声
         End If

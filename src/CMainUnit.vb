@@ -944,7 +944,7 @@ Public Class CMainUnit
         '２つの設定について
         'スタック内部では１つの設定で統合（最終的にはZP-M73/72側の設定値に）
         'リンクしない＝＝０でSetにもReadにも対応
-        If (src.Paging.SyncOut = 12) Then
+        If (src.Paging.SyncOut = enumSYNCOUT.OFF) Then
             m_LinkSW = 0
             m_LinkSetting = 0
         Else
@@ -1116,7 +1116,7 @@ Public Class CMainUnit
         Next
         ' LinkSW 0 always gives SyncOut 12, whatever LinkSetting holds.
         If (m_LinkSW = 0) Then
-            dest.Paging.SyncOut = 12
+            dest.Paging.SyncOut = enumSYNCOUT.OFF
         Else
             dest.Paging.SyncOut = m_LinkSetting
         End If

@@ -53,7 +53,7 @@ Public Class ClassCinData
         m_Use = 0
         m_Selection = 0
         m_Step = 0
-        m_SyncOut = 12
+        m_SyncOut = enumSYNCOUT.OFF
     End Sub
 
     ''' <summary>

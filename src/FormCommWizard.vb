@@ -380,19 +380,19 @@ Public Class FormCommWizard
         ' Status 1 is reported as success, 2 as a connection error and 3 as no response. Status 4
         ' and any other value end no progress window and show no message.
         Select Case status
-            Case 1
+            Case enumCOMMRESULT.OK
                 progressbar.ProgressEnd()
                 str_Status = My.Resources.Key_CommTestOK
                 MessageBox.Show(str_Status, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Case 2
+            Case enumCOMMRESULT.NG
                 progressbar.ProgressEnd()
                 str_Status = My.Resources.key_MessageConnectError
                 MessageBox.Show(str_Status, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Case 3
+            Case enumCOMMRESULT.NORES
                 progressbar.ProgressEnd()
                 str_Status = My.Resources.key_MessageNoResponse
                 MessageBox.Show(str_Status, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Case 4
+            Case enumCOMMRESULT.CANCEL
 
         End Select
 
@@ -408,19 +408,19 @@ Public Class FormCommWizard
         End If
         Dim str_Status As String
         Select Case status
-            Case 1
+            Case enumCOMMRESULT.OK
                 progressbar.ProgressEnd()
                 str_Status = My.Resources.Key_CommTestOK
                 MessageBox.Show(str_Status, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Case 2
+            Case enumCOMMRESULT.NG
                 progressbar.ProgressEnd()
                 str_Status = My.Resources.key_MessageConnectError
                 MessageBox.Show(str_Status, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Case 3
+            Case enumCOMMRESULT.NORES
                 progressbar.ProgressEnd()
                 str_Status = My.Resources.key_MessageNoResponse
                 MessageBox.Show(str_Status, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Case 4
+            Case enumCOMMRESULT.CANCEL
 
         End Select
 

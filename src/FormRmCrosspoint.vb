@@ -11,7 +11,7 @@ Public Class FormRmCrosspoint
     '-------------------------------------------------------------------------------
     ' フォームモジュール変数宣言
     '-------------------------------------------------------------------------------
-    Private m_FormCloseFrom As Integer = 0
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE
 
     '-------------------------------------------------------------------------------
     ' フォームのロードイベント
@@ -27,7 +27,7 @@ Public Class FormRmCrosspoint
 
         ' Records how the close was started: 0 = window closed another way, 1 = OK, 2 = Cancel. It
         ' is reset here so each showing starts at 0.
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         'フォームモジュール変数設定
         RmNo = Me.UserControlRmCrosspoint1.RmNo
@@ -61,10 +61,10 @@ Public Class FormRmCrosspoint
             Select Case m_FormCloseFrom
 
                 ' OK keeps the edits as they are.
-                Case 1                              'OKボタン
+                Case enumFormCloseFrom.OK           'OKボタン
 
                 ' Cancel restores the stored settings without asking.
-                Case 2                              'NGボタン
+                Case enumFormCloseFrom.CANCEL       'NGボタン
                     '構造体データ⇒テーブルデータ
                     Res = DeserializeRmCrosspointsData(RmNo, SwNo)
 
@@ -94,7 +94,7 @@ Public Class FormRmCrosspoint
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
 
         ' Must be set before Close so that FormClosing takes the Cancel path.
-        m_FormCloseFrom = 2
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL
 
         'フォームを閉じる
         Me.Close()
@@ -109,7 +109,7 @@ Public Class FormRmCrosspoint
         '妥当性チェック
         '無
 
-        m_FormCloseFrom = 1
+        m_FormCloseFrom = enumFormCloseFrom.OK
 
         'フォームを閉じる
         Me.Close()

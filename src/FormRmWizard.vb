@@ -46,9 +46,9 @@ Public NotInheritable Class FormRmWizard
 
 #Region " *** メンバー変数宣言  *** "
 
-    Private m_FormCloseFrom As Integer = 0
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE
     Private m_SelectUc As Control = Nothing
-    Private m_SelectRmNo As Integer = -1
+    Private m_SelectRmNo As Integer = RMNO_TOP_PAGE
     Private m_PreSourceSelectionMode As Integer
 #End Region
 
@@ -62,7 +62,7 @@ Public NotInheritable Class FormRmWizard
 
         ' Reset so the close defaults to the window close box path until Cancel sets 2 or Finish
         ' sets 3.
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         Me.Text = My.Resources.Key_TitleRmWizard            '***KEY COMMENT*** FormRmWizard タイトルバー文字列
 
@@ -80,11 +80,11 @@ Public NotInheritable Class FormRmWizard
         isNeedSave = CBool(CheckSerializeSetData(enumSetDataSaveType.SETDATA))
         If isNeedSave = True Then
             Select Case m_FormCloseFrom
-                Case 3
+                Case enumFormCloseFrom.FINISH
                     '------------------------
                     'FINISHボタンで終了
                     '------------------------
-                Case 2
+                Case enumFormCloseFrom.CANCEL
                     '------------------------
                     'CANCELボタンで終了
                     '------------------------
@@ -108,7 +108,7 @@ Public NotInheritable Class FormRmWizard
     End Sub
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
-        m_FormCloseFrom = 2
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL
         Me.Close()
     End Sub
 
@@ -116,7 +116,7 @@ Public NotInheritable Class FormRmWizard
         ' A failed check keeps the wizard open on the current page.
         If ValidatedCrossPoint() = False Then Exit Sub
 
-        m_FormCloseFrom = 3
+        m_FormCloseFrom = enumFormCloseFrom.FINISH
 
         ' The Finish branch of FormClosing restores nothing, so the edited settings stay and the
         ' main display is refreshed from them.
@@ -180,7 +180,7 @@ Public NotInheritable Class FormRmWizard
             '  → 全体設定ページ
             '----------------------
             preType = RMTYPE_ALL_SETTING
-        ElseIf SelectRmNo = 0 Then
+        ElseIf SelectRmNo = RMNO_ALL_SETTING Then
             '----------------------
             '全体設定ページ
             '  → 先頭ページ
@@ -559,7 +559,7 @@ Public NotInheritable Class FormRmWizard
         m_PreSourceSelectionMode = m_SetData.Rms.SelectionSystem
         SelectUc = wUc
         ' Every start begins on the top page, whatever page the shared instance was left on.
-        SelectRmNo = -1
+        SelectRmNo = RMNO_TOP_PAGE
 
         UpdateOperationButton(SelectRmNo)
 

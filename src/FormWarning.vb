@@ -68,7 +68,7 @@ Public Class FormWarning
             ' box, which returns Cancel.
             Select Case m_WarningCode
                 ' Same buttons as the other confirmations, but with every text blank.
-                Case 0
+                Case enumWarning.None
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True

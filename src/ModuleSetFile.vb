@@ -1397,13 +1397,13 @@ Friend Module ModuleSetFile
                     ' Every branch consumes the same RC001_SW_DETAIL_SIZE bytes, which keeps the
                     ' next switch aligned.
                     Select Case factorType
-                        Case 0
+                        Case enumRmFactorSelect.SCENE_CHANGE
                             ReadMixRmSwSceneNo(rmNoIdx, swNoIdx, br, sdat.Rms)
-                        Case 1
+                        Case enumRmFactorSelect.CROSS_POINT_CHANGE
                             ReadMixRmSwCrossPointOnOff(rmNoIdx, swNoIdx, br, sdat.Rms)
-                        Case 2
+                        Case enumRmFactorSelect.PAGING_SWITCH
                             ReadMixRmSwPagingEventNoIdx(rmNoIdx, swNoIdx, br, sdat.Events)
-                        Case 3
+                        Case enumRmFactorSelect.POINT_CONTACT_SWITCH
                             ReadMixRmSwCout(rmNoIdx, swNoIdx, br, sdat.Rms)
                     End Select
 
@@ -1425,19 +1425,19 @@ Friend Module ModuleSetFile
         factor = br.ReadByte
         Select Case factor
             Case FACTOR_NONE
-                factorType = 0
+                factorType = enumRmFactorSelect.SCENE_CHANGE
             Case FACTOR_SCENE_CHANGE
-                factorType = 0
+                factorType = enumRmFactorSelect.SCENE_CHANGE
             ' In the file, cross point is code 3 and paging is code 2, the reverse of the editor
             ' types 1 and 2.
             Case FACTOR_CROSS_POINT_CHANGE
-                factorType = 1
+                factorType = enumRmFactorSelect.CROSS_POINT_CHANGE
             Case FACTOR_PAGING_SWITCH
-                factorType = 2
+                factorType = enumRmFactorSelect.PAGING_SWITCH
             Case FACTOR_POINT_CONTACT_SWITCH
-                factorType = 3
+                factorType = enumRmFactorSelect.POINT_CONTACT_SWITCH
             Case Else
-                factorType = 0
+                factorType = enumRmFactorSelect.SCENE_CHANGE
         End Select
 
         With sdat(rmNoIdx)
@@ -3060,7 +3060,7 @@ Friend Module ModuleSetFile
                         GetZmNoSwNo(zmidx, zmnoidx, swidx)
                         bw.Write(CByte(zmnoidx))
                         bw.Write(CByte(swidx))
-                    Case CIN_TRIGGER_RM_SW_D_1_S1 To 163
+                    Case CIN_TRIGGER_RM_SW_D_1_S1 To enumTRIGGER.RM16SW8
                         bw.Write(CByte(TRIGGER_ZM9011_ZM9014))
                         rmidx = .Trigger - CIN_TRIGGER_RM_SW_D_1_S1
                         GetRmNoSwNo(rmidx, rmnoidx, swidx)
@@ -3962,13 +3962,13 @@ Friend Module ModuleSetFile
         Dim rtn As Integer
 
         Select Case factor
-            Case 0
+            Case enumRmFactorSelect.SCENE_CHANGE
                 rtn = FACTOR_SCENE_CHANGE
-            Case 1
+            Case enumRmFactorSelect.CROSS_POINT_CHANGE
                 rtn = FACTOR_CROSS_POINT_CHANGE
-            Case 2
+            Case enumRmFactorSelect.PAGING_SWITCH
                 rtn = FACTOR_PAGING_SWITCH
-            Case 3
+            Case enumRmFactorSelect.POINT_CONTACT_SWITCH
                 rtn = FACTOR_POINT_CONTACT_SWITCH
             Case Else
                 rtn = FACTOR_NONE

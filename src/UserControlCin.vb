@@ -69,7 +69,7 @@ Public Class UserControlCin
         ' A new function starts from defaults. SyncOut 12 is the Off entry of m_SyncOutItems.
         m_SetData.Cins(i).Selection = 0
         m_SetData.Cins(i).VolStep = 0
-        m_SetData.Cins(i).SyncOut = 12
+        m_SetData.Cins(i).SyncOut = enumSYNCOUT.OFF
 
         Select Case (m_SetData.Cins(i).Use)
             Case 2, 3, 4, 5 'input ch on, volume step, sync
@@ -141,7 +141,7 @@ Public Class UserControlCin
             Case CIN_USE_LOADBANK 'load bank
                 ' Bank index 0..31 is scene 1..32.
                 selectionid = Array.IndexOf(Of String)(m_BankSelectionItems, selectstr)
-            Case 8 'paging disable
+            Case CIN_USE_PAGINGDISABLE 'paging disable
                 ' The position in the NONE-first list, so 0 means no output.
                 selectionid = Array.IndexOf(Of String)(ChOutList, selectstr)
             Case Else

@@ -47,12 +47,12 @@ Public Class UserControlFilterGraph
             j = 0
 
             ' The steps in HOR_SCALE_STEP sum to 44 per decade and 132 over the three decades from
-            ' 20 Hz to 20 kHz, so dividing by 127 + 5 makes the last grid line land on the right
-            ' edge. For example, a 500 px panel gives about 3.79 px per step.
-            grid_width = .Width / (127 + 5)
+            ' 20 Hz to 20 kHz, so dividing by HOR_SCALE_STEP_MAX makes the last grid line land on the
+            ' right edge. For example, a 500 px panel gives about 3.79 px per step.
+            grid_width = .Width / HOR_SCALE_STEP_MAX
             ' 36 rows give one per dB from +18 to -18, so each 3 dB label is three rows apart. For
             ' example, a 208 px panel gives about 5.78 px per dB.
-            grid_height = .Height / (12 * 3)
+            grid_height = .Height / VER_SCALE_STEP_MAX
 
             x = 0
             y = 0
@@ -75,9 +75,9 @@ Public Class UserControlFilterGraph
                     txt = " " & txt
                 Next
 
-                n = n - 3
+                n = n - VER_SCALE_STEP
 
-                y = y + grid_height * 3
+                y = y + grid_height * VER_SCALE_STEP
                 i = i + 1
             Loop While i <= VER_SCALE_CNT
 
@@ -141,8 +141,8 @@ Public Class UserControlFilterGraph
             i = 0
             j = 0
 
-            Dim grid_width As Double = .Width / (127 + 5)
-            Dim grid_height As Double = .Height / (12 * 3)
+            Dim grid_width As Double = .Width / HOR_SCALE_STEP_MAX
+            Dim grid_height As Double = .Height / VER_SCALE_STEP_MAX
 
             x1 = 0
             y1 = 0
@@ -183,9 +183,9 @@ Public Class UserControlFilterGraph
                     gr.DrawLine(pen, x1i, y1i + 1, x2i, y2i + 1)
                 End If
 
-                n = n - 3
+                n = n - VER_SCALE_STEP
 
-                y1 = y1 + grid_height * 3
+                y1 = y1 + grid_height * VER_SCALE_STEP
                 i = i + 1
             Loop While i <= VER_SCALE_CNT
             x1 = 0
@@ -250,7 +250,7 @@ Public Class UserControlFilterGraph
     Private Function GetGraphPosX(ByVal frq As Double, ByVal gwidth As Integer) As Double
         Dim x As Double
         Dim i As Integer, n As Integer, m1 As Integer, pos As Double
-        Dim grid_width As Double = gwidth / (127 + 5)
+        Dim grid_width As Double = gwidth / HOR_SCALE_STEP_MAX
 
         m1 = 0
         n = 0
@@ -306,7 +306,7 @@ Public Class UserControlFilterGraph
     End Function
     Private Function GetGraphPosY(ByVal gain As Double, ByVal gheight As Integer) As Double
         Dim y As Double
-        Dim grid_height As Double = gheight / (12 * 3)
+        Dim grid_height As Double = gheight / VER_SCALE_STEP_MAX
 
         ' +18 dB maps to 0 (top) and -18 dB maps to gheight (bottom). For example, with gheight
         ' 208, 0 dB gives 104.
@@ -352,16 +352,16 @@ Public Class UserControlFilterGraph
                 mute = Not .Enable
 
                 Select Case .Type
-                    Case Is = 0
+                    Case Is = enumEQTYPE.THROUGH
                         'Type=Through
                         Co.CalculateThrough()
-                    Case Is = 1
+                    Case Is = enumEQTYPE.PEQ
                         'TYPE=PEQ
                         Co.CalculatePeq(freq, gain, q, mute)
-                    Case Is = 2
+                    Case Is = enumEQTYPE.HPF
                         'Type=HPF
                         Co.CalculateHpf6(freq, mute)
-                    Case Is = 3
+                    Case Is = enumEQTYPE.LPF
                         'Type=LPF
                         Co.CalculateLpf6(freq, mute)
                     Case Else
@@ -432,13 +432,13 @@ Public Class UserControlFilterGraph
                 ' Speaker correction filters are never muted.
                 mute = False
                 Select Case nType
-                    Case Is = 1
+                    Case Is = enumEQTYPE.PEQ
                         'TYPE=PEQ
                         Co.CalculatePeq(freq, gain, q, mute)
-                    Case Is = 2
+                    Case Is = enumEQTYPE.HPF
                         'Type=HPF
                         Co.CalculateHpf6(freq, mute)
-                    Case Is = 3
+                    Case Is = enumEQTYPE.LPF
                         'Type=LPF
                         Co.CalculateLpf6(freq, mute)
 
@@ -467,16 +467,16 @@ Public Class UserControlFilterGraph
                 mute = Not .Enable
 
                 Select Case .Type
-                    Case Is = 0
+                    Case Is = enumEQTYPE.THROUGH
                         'Type=Through
                         Co.CalculateThrough()
-                    Case Is = 1
+                    Case Is = enumEQTYPE.PEQ
                         'TYPE=PEQ
                         Co.CalculatePeq(freq, gain, q, mute)
-                    Case Is = 2
+                    Case Is = enumEQTYPE.HPF
                         'Type=HPF
                         Co.CalculateHpf6(freq, mute)
-                    Case Is = 3
+                    Case Is = enumEQTYPE.LPF
                         'Type=LPF
                         Co.CalculateLpf6(freq, mute)
                     Case Else

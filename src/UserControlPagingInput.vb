@@ -114,7 +114,7 @@ Public Class UserControlPagingInput
             UpdateSelectCh(ctrlNo)
             ' Priority 3 (none) gets the BlueSButton image; every other priority gets
             ' Button_Priority.
-            If (m_SetData.Pagings.Item(idx) = 3) Then
+            If (m_SetData.Pagings.Item(idx) = enumPRIORITYPAGING.NONE) Then
                 m_SelRightLowWindowButtonBImg = My.Resources.Resources.BlueSButton
             Else
                 m_SelRightLowWindowButtonBImg = My.Resources.Resources.Button_Priority
@@ -354,7 +354,7 @@ Public Class UserControlPagingInput
             '   Priority=3:N/AのままだとFailSafe OFFなので
             '   1をセット
             '=============================================
-            If m_SetData.InputSetModule(idx) = 2 AndAlso m_SetData.Pagings(idx) = 3 Then
+            If m_SetData.InputSetModule(idx) = 2 AndAlso m_SetData.Pagings(idx) = enumPRIORITYPAGING.NONE Then
                 ' Module type 2 offers no none entry, so a stored 3 is rewritten as 1 (shown as
                 ' "2"). This refresh therefore changes the setting data, not only the display.
                 m_SetData.Pagings(idx) = 1
@@ -500,13 +500,13 @@ ERROR_HANDLER:
             If ((idx Mod 2) <> 0 And m_SetData.Inputs.StereoLink(idx) = True) Then
                 m_SetData.Pagings.TriggerOnOff(idx) = False
                 enableEdit = False
-            ElseIf (m_SetData.Pagings.Item(idx) = 3) Then
+            ElseIf (m_SetData.Pagings.Item(idx) = enumPRIORITYPAGING.NONE) Then
                 m_SetData.Pagings.TriggerOnOff(idx) = False
                 enableEdit = False
             ElseIf (m_SetData.Pagings.Item(idx) <> m_PriorityNoEdit(idx)) Then
                 ' This holds whenever the recorded value is not 4, so the first change after a
                 ' value is recorded turns the trigger on.
-                If m_PriorityNoEdit(idx) = 3 Or m_PriorityNoEdit(idx) <> 4 Then
+                If m_PriorityNoEdit(idx) = enumPRIORITYPAGING.NONE Or m_PriorityNoEdit(idx) <> 4 Then
                     '----- auto set
                     m_SetData.Pagings.TriggerOnOff(idx) = True
                     ' Recording the new value makes the auto-on happen only once per change.
@@ -553,7 +553,7 @@ ERROR_HANDLER:
             ' trigger on.
             If ((idx Mod 2) <> 0 And m_SetData.Inputs.StereoLink(idx) = True) Then
                 enabledEdit = False
-            ElseIf m_SetData.Pagings.Item(idx) = 3 Then
+            ElseIf m_SetData.Pagings.Item(idx) = enumPRIORITYPAGING.NONE Then
                 enabledEdit = False
             ElseIf m_SetData.Pagings.TriggerOnOff(idx) = False Then
                 enabledEdit = False
@@ -594,7 +594,7 @@ ERROR_HANDLER:
             If ((idx Mod 2) <> 0 And m_SetData.Inputs.StereoLink(idx) = True) Then
                 leftComboEdit = False
             Else
-                If m_SetData.Pagings.Item(idx) = 3 Then
+                If m_SetData.Pagings.Item(idx) = enumPRIORITYPAGING.NONE Then
                     leftComboEdit = False
                 End If
 
@@ -707,13 +707,13 @@ ERROR_HANDLER:
                 '--------------
                 '   priority 3 にあがったらGainをON
                 '--------------
-                If m_SetData.Pagings.Item(n) = 3 AndAlso m_PriorityNoEdit(n) <> 3 Then
+                If m_SetData.Pagings.Item(n) = enumPRIORITYPAGING.NONE AndAlso m_PriorityNoEdit(n) <> enumPRIORITYPAGING.NONE Then
                     ' Entering 3 turns on every cross point (0..7) for input n.
                     For m = 0 To 7
                         CType(ctrl, UserControlCrossPoint).UpdateCrossPointOn(n, m)
                     Next
-                    m_PriorityNoEdit(n) = 3
-                ElseIf m_SetData.Pagings.Item(n) <> 3 AndAlso m_PriorityNoEdit(n) = 3 Then
+                    m_PriorityNoEdit(n) = enumPRIORITYPAGING.NONE
+                ElseIf m_SetData.Pagings.Item(n) <> enumPRIORITYPAGING.NONE AndAlso m_PriorityNoEdit(n) = enumPRIORITYPAGING.NONE Then
                     ' Leaving 3 turns the gain off on every cross point for input n.
                     For m = 0 To 7
                         CType(ctrl, UserControlCrossPoint).UpdateCrossPointGainOff(n, m)

@@ -143,7 +143,7 @@ Public Class UserControlRemote
                 ' The default target is the output with the same number as the port: port 1 gets
                 ' Output1 and port 2 gets Output2. ValidFor goes back to its first entry.
                 m_SetData.Remotes(rch).Volume = eRemoteVolume.eRv_Output1 + rch
-                m_SetData.Remotes(rch).ValidFor = 0
+                m_SetData.Remotes(rch).ValidFor = eValidFor.eVf_All
                 ' If that output is not enabled, the first enabled input is used instead.
                 If (m_SetData.EnabledOutputCh(m_SetData.Remotes(rch).Volume - eRemoteVolume.eRv_Output1, True) = False) Then
                     For sp_ch = 0 To gInNum - 1
@@ -206,7 +206,7 @@ Public Class UserControlRemote
         If (m_SetData.Remotes(rch).Volume <> value) Then
             m_SetData.Remotes(rch).Volume = value
             ' Any change of target resets ValidFor to its first entry.
-            m_SetData.Remotes(rch).ValidFor = 0
+            m_SetData.Remotes(rch).ValidFor = eValidFor.eVf_All
             Select Case (m_SetData.Remotes(rch).Volume)
                 Case eRemoteVolume.eRv_Input1 To eRemoteVolume.eRv_Input8
                     out_ch = m_SetData.Remotes(rch).Volume - eRemoteVolume.eRv_Input1
@@ -350,7 +350,7 @@ Public Class UserControlRemote
             ' Fixed set of 32 events. Each event whose Trigger minus 24 equals this row's zidx
             ' follows it, and its BusyInput is kept equal to the new selection.
             For evt = 0 To 31
-                scin = m_SetData.Events(evt).Trigger - 24
+                scin = m_SetData.Events(evt).Trigger - enumTRIGGER.ZMIN1
                 If (scin = zidx) Then
                     m_SetData.Events(evt).BusyInput = value
                 End If
@@ -367,7 +367,7 @@ Public Class UserControlRemote
                 Select Case (value)
                     Case eZminBusyIn.eZb_CIn1 To eZminBusyIn.eZb_CIn12
                         scin = value - 1
-                        m_SetData.Cins(scin).Use = 9
+                        m_SetData.Cins(scin).Use = CIN_USE_BUSY_IN_A
                         If (m_SetData.ExclusiveZmCinSelectBusyInput(zidx, scin) = True) Then
                             excl_fl = True
                         End If

@@ -342,7 +342,7 @@ ErrJump:
         Dim st As New ClassAdjustData
         ' The phantom power packet carries the channel index in Cls and 1 (on) or 0 (off) in Ch,
         ' with no value bytes.
-        st.Command = &H87
+        st.Command = COMM_CMD_PHANTOMPOWER
         st.DataLength = 2
         st.Cls = CByte(chidx)
         st.Ch = 0
@@ -365,7 +365,7 @@ ErrJump:
         If chidx < 0 Or chidx > 7 Then Exit Sub
         If ival < 0 Or ival > 161 Then Exit Sub
         Dim st As New ClassAdjustData
-        st.Command = &H91
+        st.Command = COMM_CMD_CHFADER
         st.DataLength = 3
         st.Cls = 0
         st.Ch = CByte(chidx)
@@ -394,12 +394,12 @@ ErrJump:
         If ival < 0 Or ival > 24 Then Exit Sub
 
         Dim st As New ClassAdjustData
-        st.Command = &HAA
+        st.Command = COMM_CMD_TONE
         st.DataLength = 4
         st.Cls = 0
         st.Ch = CByte(chidx)
         ' Band byte 0 selects bass. Level 12 of 0..24 is flat (0 dB).
-        st.SetVal(0, 0)
+        st.SetVal(0, COMM_TONE_BASS)
         st.SetVal(1, CByte(ival))
         m_AdjustData.AddData(st)
     End Sub
@@ -422,12 +422,12 @@ ErrJump:
         If ival < 0 Or ival > 24 Then Exit Sub
 
         Dim st As New ClassAdjustData
-        st.Command = &HAA
+        st.Command = COMM_CMD_TONE
         st.DataLength = 4
         st.Cls = 0
         st.Ch = CByte(chidx)
         ' Band byte 1 selects treble.
-        st.SetVal(0, 1)
+        st.SetVal(0, COMM_TONE_TREBLE)
         st.SetVal(1, CByte(ival))
         m_AdjustData.AddData(st)
     End Sub
@@ -448,7 +448,7 @@ ErrJump:
         If chidx < 0 Or chidx > 7 Then Exit Sub
 
         Dim st As New ClassAdjustData()
-        st.Command = &HAB
+        st.Command = COMM_CMD_LOUDNESS
         st.DataLength = 3
         st.Cls = 0
         st.Ch = CByte(chidx)
@@ -483,7 +483,7 @@ ErrJump:
         If ival < 0 Or ival > 8 Then Exit Sub
 
         Dim st As New ClassAdjustData()
-        st.Command = &HAC
+        st.Command = COMM_CMD_SENSITIVITY
         st.DataLength = 2
         ' As in the phantom packet, the channel goes in Cls and the level (8 = off) goes in Ch.
         st.Cls = CByte(chidx)

@@ -116,7 +116,7 @@ Public Class UserControlZm9014
             ' Leaving the paging switch (2) needs the user's consent when an event uses this
             ' switch as its trigger. UpdatePagingTriggerClear asks, and on Yes it clears that
             ' trigger.
-            If m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(swNoIdx) = 2 Then
+            If m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(swNoIdx) = enumRmFactorSelect.PAGING_SWITCH Then
                 '' 変更前がページングスイッチの場合、
                 '' 設定されているページングトリガ相当の「イベントの選択トリガ」と異なる場合は「警告メッセージ」を表示する
                 isPaging = UpdatePagingTriggerClear(OwnRmNoIdx, swNoIdx)
@@ -184,7 +184,7 @@ Public Class UserControlZm9014
             func = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(swNoIdx)
 
             ' Scene numbers are stored only while the switch is a scene change (factor 0).
-            If func = 0 Then
+            If func = enumRmFactorSelect.SCENE_CHANGE Then
                 m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.SceneNo(swNoIdx) = comboBoxSceneNos(swNoIdx).SelectedIndex
                 UpdateAllocation(swNoIdx, func)
             End If
@@ -227,7 +227,7 @@ Public Class UserControlZm9014
             func = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(swNoIdx)
 
             ' Count channel and point contact are kept only for factor 3, point contact switch.
-            If func = 3 Then
+            If func = enumRmFactorSelect.POINT_CONTACT_SWITCH Then
                 m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.CoutNo(swNoIdx) = item
                 UpdateAllocation(swNoIdx, func)
             End If
@@ -269,7 +269,7 @@ Public Class UserControlZm9014
         If m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.PointContactSw(swNoIdx) <> item Then
             func = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014(swNoIdx)
 
-            If func = 3 Then
+            If func = enumRmFactorSelect.POINT_CONTACT_SWITCH Then
                 m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.PointContactSw(swNoIdx) = comboBoxPointContacts(swNoIdx).SelectedIndex
                 UpdateAllocation(swNoIdx, func)
             End If
@@ -324,10 +324,10 @@ Public Class UserControlZm9014
     Private Sub RadioButtonVolIn_Click(sender As Object, e As EventArgs) Handles RadioButtonVolIn.Click
 
         '' 入出力ボリューム選択」と「割当てボリューム」の「入力選択ラジオボタン」は相互関連があるので処理を統合する
-        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect = 0 '' Input Volume
+        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect = enumRmInOutVolumeSelect.IN_VOLUME '' Input Volume
         ' InOutVolumeSelect is stored before the loop below, because UpdateAllocationVolSelVisible
         ' reads it to decide which channels are enabled.
-        UpdateInOutVolSelect(0)
+        UpdateInOutVolSelect(enumRmInOutVolumeSelect.IN_VOLUME)
         '' 割当てボリュームのLEDを全てオフに変更する
         ClearAllocationVolLed()
 
@@ -348,10 +348,10 @@ Public Class UserControlZm9014
     Private Sub RadioButtonVolOut_Click(sender As Object, e As EventArgs) Handles RadioButtonVolOut.Click
 
         '' 入出力ボリューム選択」と「割当てボリューム」の「入力選択ラジオボタン」は相互関連があるので処理を統合する
-        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect = 1 '' Output Volume
+        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect = enumRmInOutVolumeSelect.OUT_VOLUME '' Output Volume
         ' Same order as the input side: store the selection, clear all allocations, then evaluate
         ' each channel again.
-        UpdateInOutVolSelect(1)
+        UpdateInOutVolSelect(enumRmInOutVolumeSelect.OUT_VOLUME)
 
         '' 割当てボリューム LEDを全てオフ
         ClearAllocationVolLed()
@@ -502,7 +502,7 @@ Public Class UserControlZm9014
                                                    ButtonRmCrosspoint3, ButtonRmCrosspoint4}
 
         Select Case factor
-            Case 0
+            Case enumRmFactorSelect.SCENE_CHANGE
                 ''シーンチェンジ
                 SetAllocationSceneChangeComboBox(swIdx, comboBoxSceneNos(swIdx))
                 UpdateAllocFormControls(swIdx, factor)
@@ -511,18 +511,18 @@ Public Class UserControlZm9014
                 ' 31.
                 comboBoxSceneNos(swIdx).SelectedIndex = m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.SceneNo(swIdx)
 
-            Case 1
+            Case enumRmFactorSelect.CROSS_POINT_CHANGE
                 ' ｸﾛｽﾎﾟｲﾝﾄ
                 UpdateAllocFormControls(swIdx, factor)
 
                 ' Cross point text is read for switch swIdx + 1, because that lookup is 1-based.
                 inoutLabelList(swIdx).Text = GetRmCrosspointsOnData(OwnRmNo, (swIdx + 1))
 
-            Case 2
+            Case enumRmFactorSelect.PAGING_SWITCH
                 ''ページングスイッチ
                 UpdateAllocFormControls(swIdx, factor)
 
-            Case 3
+            Case enumRmFactorSelect.POINT_CONTACT_SWITCH
                 ''カウントCh コンボ値設定
                 SetCoutChComboBox(swIdx, comboBoxCoutChs(swIdx))
                 UpdateAllocFormControls(swIdx, factor)
@@ -542,7 +542,7 @@ Public Class UserControlZm9014
     ''' <remarks></remarks>
     Private Sub UpdateInOutVolSelect(ByVal VolSel As Integer)
 
-        If VolSel = 0 Then
+        If VolSel = enumRmInOutVolumeSelect.IN_VOLUME Then
             ' Both radios are in GroupBox2. Setting them from code raises no Click, so the stored
             ' InOutVolumeSelect is not written again.
             RadioButtonVolIn.Checked = True
@@ -636,7 +636,7 @@ Public Class UserControlZm9014
         For i = 0 To ZM_9014_SWITCH_IDX_MAX
             ' Every switch starts by showing only the scene combo. UpdateDisplay later switches
             ' each to its stored factor.
-            UpdateAllocFormControls(i, 0)
+            UpdateAllocFormControls(i, enumRmFactorSelect.SCENE_CHANGE)
         Next
 
         '' SW no
@@ -705,28 +705,28 @@ Public Class UserControlZm9014
         ' button; 2 shows none; 3 shows the count channel and point contact combos. Controls in
         ' the same slot overlap, so only one set may be visible at a time.
         Select Case factor
-            Case 0
+            Case enumRmFactorSelect.SCENE_CHANGE
                 ''シーンチェンジ
                 comboBoxSceneNos(slNo).Visible = True
                 comboBoxCoutChs(slNo).Visible = False
                 comboBoxPointContacts(slNo).Visible = False
                 inoutLabelList(slNo).Visible = False
                 rmCrosspointsButtonList(slNo).Visible = False
-            Case 1
+            Case enumRmFactorSelect.CROSS_POINT_CHANGE
                 ''クロスポイント変更
                 comboBoxSceneNos(slNo).Visible = False
                 comboBoxCoutChs(slNo).Visible = False
                 comboBoxPointContacts(slNo).Visible = False
                 inoutLabelList(slNo).Visible = True
                 rmCrosspointsButtonList(slNo).Visible = True
-            Case 2
+            Case enumRmFactorSelect.PAGING_SWITCH
                 ''ページングスイッチ
                 comboBoxSceneNos(slNo).Visible = False
                 comboBoxCoutChs(slNo).Visible = False
                 comboBoxPointContacts(slNo).Visible = False
                 inoutLabelList(slNo).Visible = False
                 rmCrosspointsButtonList(slNo).Visible = False
-            Case 3
+            Case enumRmFactorSelect.POINT_CONTACT_SWITCH
                 ''ポイントコンタクトスイッチ
                 comboBoxSceneNos(slNo).Visible = False
                 comboBoxCoutChs(slNo).Visible = True
@@ -897,13 +897,13 @@ Public Class UserControlZm9014
         If swNoIdx <= ZM_9014_SWITCH_IDX_MAX Then
             ''変更前の機能が ページングで、
             ''該当のリモコンアドレス・タイプ・SWのイベントが有る場合はメッセージを表示する
-            If m_SetData.Rms(rmNoIdx).RmType.Zm9014(swNoIdx) = 2 _
+            If m_SetData.Rms(rmNoIdx).RmType.Zm9014(swNoIdx) = enumRmFactorSelect.PAGING_SWITCH _
                     AndAlso m_SetData.CheckReservedRmAddressSwNoTrigger(rmAdrSwnoIdx, evtIdx) = True Then
                 ' Yes clears the trigger of the event found at evtIdx before the caller stores the
                 ' new factor. No leaves both that event and the paging factor unchanged.
                 If ShowWarning(FormWarning.enumWarning.wngRmTriggerClear, Me) = System.Windows.Forms.DialogResult.Yes Then
                     '' 有り イベントのトリガをクリアする
-                    m_SetData.Events(evtIdx).Trigger = 0
+                    m_SetData.Events(evtIdx).Trigger = enumTRIGGER.NONE
                     isPagingTriggerClear = True
                 Else
                     '' 選択された機能に設定しない
@@ -992,7 +992,7 @@ Public Class UserControlZm9014
                 isChecked = (m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.AllocVolSel(i) <> 0)
 
                 Select Case m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect
-                    Case 0
+                    Case enumRmInOutVolumeSelect.IN_VOLUME
                         ' Case 0 means input channels (EnabledInputCh) and case 1 means output
                         ' channels (EnabledOutputCh).
                         If m_SetData.EnabledInputCh(i, True, False, True, True) Then
@@ -1002,7 +1002,7 @@ Public Class UserControlZm9014
                             cb(i).Checked = False
                             isChecked = False
                         End If
-                    Case 1
+                    Case enumRmInOutVolumeSelect.OUT_VOLUME
                         If m_SetData.EnabledOutputCh(i, True) Then
                             cb(i).Visible = True
                         Else
@@ -1050,14 +1050,14 @@ Public Class UserControlZm9014
         If ch >= 0 And ch <= ZM_9014_VOLUME_CH_IDX_MAX Then
             ''チャンネル割当て可能状態
             Select Case m_SetData.Rms(OwnRmNoIdx).RmType.Zm9014.InOutVolumeSelect
-                Case 0
+                Case enumRmInOutVolumeSelect.IN_VOLUME
                     If m_SetData.EnabledInputCh(ch, True, False, True, True) Then
                         cb(ch).Visible = True
                     Else
                         cb(ch).Visible = False
                         cb(ch).Checked = False
                     End If
-                Case 1
+                Case enumRmInOutVolumeSelect.OUT_VOLUME
                     If m_SetData.EnabledOutputCh(ch, True) Then
                         cb(ch).Visible = True
                     Else
