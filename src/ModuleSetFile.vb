@@ -276,15 +276,13 @@ Friend Module ModuleSetFile
 
         'A9000部のサイズを加算
         slttotalareasiz = GetSlotAreaSize(SLOT_A9000) + 4
-        Dim usrSet = sdat
         'D-001T/AN-001Tのサイズを加算
         For modid = 0 To 7
             ' Each slot adds its area size plus 4 header bytes; an empty or unknown slot adds only
             ' the header. Example: base 16384 + 4 = 16388, one D001T slot 3200 + 4 and seven empty
             ' slots at 4 each give 16388 + 3204 + 28 = 19620 bytes.
-            slttotalareasiz = slttotalareasiz + GetSlotAreaSize(usrSet(CInt(modid))) + 4
+            slttotalareasiz = slttotalareasiz + GetSlotAreaSize(sdat(CInt(modid))) + 4
         Next
-        usrSet = Nothing
 
         ' The buffer is fixed at this size, and a MemoryStream over an array cannot grow. A slot
         ' writer that writes past the end of the last area throws, and bytes a writer leaves out
@@ -359,14 +357,12 @@ Friend Module ModuleSetFile
 
         'A9000部のサイズを加算
         slttotalareasiz = GetSlotSceneAreaSize(SLOT_A9000) + 4
-        Dim usrSet = sdat
         'D-001T/AN-001Tのサイズを加算
         For modid = 0 To 7
             ' Same record layout as WriteMixData but with per-scene sizes: base 321 + 4. A
             ' SLOT_C001T or SLOT_RC001 slot has scene size 0 and adds only its 4-byte header.
-            slttotalareasiz = slttotalareasiz + GetSlotSceneAreaSize(usrSet(CInt(modid))) + 4
+            slttotalareasiz = slttotalareasiz + GetSlotSceneAreaSize(sdat(CInt(modid))) + 4
         Next
-        usrSet = Nothing
 
         ReDim wdat(slttotalareasiz - 1)
         Array.Clear(wdat, 0, CInt(slttotalareasiz))
@@ -3739,15 +3735,11 @@ Friend Module ModuleSetFile
     End Function
 
     Private Function GetGateOnOff(ByVal chIdx As Integer) As Integer
-        Dim rtn As Integer
-        rtn = STS_ON
-        Return (rtn)
+        Return (STS_ON)
     End Function
 
     Private Function GetGateSensitivity(ByVal chIdx As Integer) As Integer
-        Dim rtn As Integer
-        rtn = m_SetData.Inputs.Item(chIdx).D001.Vox.Sensitivity
-        Return (rtn)
+        Return (m_SetData.Inputs.Item(chIdx).D001.Vox.Sensitivity)
     End Function
 
     Private Function GetVoxOnOff(ByVal chIdx As Integer) As Integer
@@ -3763,11 +3755,7 @@ Friend Module ModuleSetFile
     End Function
 
     Private Function GetVoxSensitivity(ByVal chIdx As Integer) As Integer
-        Dim rtn As Integer
-
-        rtn = m_SetData.Pagings.TriggerThreshold(chIdx)
-
-        Return (rtn)
+        Return (m_SetData.Pagings.TriggerThreshold(chIdx))
     End Function
 
     ''' <summary>
