@@ -133,7 +133,7 @@ Public Class CMainUnit
         For i = 0 To m_CtrlOutputs.Length - 1
             m_CtrlOutputs(i) = New CCtrlOutput
         Next
-        'Fix Bug #1 - add cins each time instantiate CMaster module
+        'add cins each time instantiate CMaster module
         For i = 0 To m_CtrlInputs.Length - 1
             m_CtrlInputs(i) = New CCtrlInput
         Next

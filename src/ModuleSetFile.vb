@@ -2675,7 +2675,6 @@ Friend Module ModuleSetFile
                     bw.Write(CByte(dat3))
 
                 Case CIN_USE_NONE
-                    ' Bug : 231314
                     If m_SetData.CheckReservedCinEventTrigger(cinidx, trgNo) = True Then
                         dat2 = trgNo
                         dat3 = 0
@@ -2741,7 +2740,6 @@ Friend Module ModuleSetFile
                     bw.Write(CByte(dat2))
                     bw.Write(CByte(dat3))
                 Case CIN_USE_NONE
-                    'Bug : 231295
                     If m_SetData.CheckReservedZminEventTrigger(zminidx, trgNo) = True Then
                         dat2 = trgNo
                         dat3 = 0
