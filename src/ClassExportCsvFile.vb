@@ -950,7 +950,7 @@ Public Class ClassExportCsvFile
     Private Sub RmCmn(ByVal rmNoIdx As Integer, ByVal arry(,) As Integer, ByRef sdat As ClassRmsData)
 
         Dim rmno As Integer = arry(rmNoIdx, 0)
-        Dim rmidx As Integer = arry(rmNoIdx, 1)
+        Dim rmInUse As Integer = arry(rmNoIdx, 1)
         Dim rm As ClassRmData
         Dim str As String
 
@@ -960,7 +960,7 @@ Public Class ClassExportCsvFile
 
             ' A flag other than 1 writes 0 for RM ON, while flag 1 writes the type plus one, so
             ' type 0 becomes 1. RM ADR is RmId - 1 either way, so id 1 is address 0.
-            If rmidx <> 1 Then
+            If rmInUse <> 1 Then
                 str = String.Format("RM ON ({0})", CObj(rmNoIdx))
                 AddDataTable(CObj(0), str)
 

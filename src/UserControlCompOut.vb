@@ -227,13 +227,13 @@ L0:
 
     Private Sub UpdateSelectCh(ByVal chNo As Integer)
         Dim ButtonOutComp() As Button
-        Dim UCab As UserControlFishBoneMix = Nothing
+        Dim fishBoneMix As UserControlFishBoneMix = Nothing
         Dim bRet As Boolean = False
-        bRet = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, UCab)
+        bRet = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, fishBoneMix)
 
         ButtonOutComp = _
-            New Button() {UCab.ButtonOutComp1, UCab.ButtonOutComp2, UCab.ButtonOutComp3, UCab.ButtonOutComp4, _
-                            UCab.ButtonOutComp5, UCab.ButtonOutComp6, UCab.ButtonOutComp7, UCab.ButtonOutComp8}
+            New Button() {fishBoneMix.ButtonOutComp1, fishBoneMix.ButtonOutComp2, fishBoneMix.ButtonOutComp3, fishBoneMix.ButtonOutComp4, _
+                            fishBoneMix.ButtonOutComp5, fishBoneMix.ButtonOutComp6, fishBoneMix.ButtonOutComp7, fishBoneMix.ButtonOutComp8}
 
         ' Nothing happens when the channel is already selected. Otherwise the old panel is reset
         ' before the new one is marked.
@@ -245,7 +245,7 @@ L0:
             ResetCh("UserControlCompOut", "PanelComp", OldChNo)
             SelectCh("UserControlCompOut", "PanelComp", chNo, True)
             ' chNo is 1-based, and the button array is 0-based.
-            UCab.UpdateDispSelect(ButtonOutComp(chNo - 1))
+            fishBoneMix.UpdateDispSelect(ButtonOutComp(chNo - 1))
         End If
     End Sub
 
@@ -253,7 +253,7 @@ L0:
         If (m_SetData Is Nothing) Then
             Return
         End If
-        Dim UCab As UserControlFishBoneMix = Nothing
+        Dim fishBoneMix As UserControlFishBoneMix = Nothing
         Dim bRet As Boolean = False
         Dim i As Integer
 
@@ -269,9 +269,9 @@ L0:
                 ' A selected output that became disabled loses the selection here and in the
                 ' mixing view.
                 SelectChNo = 0
-                bRet = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, UCab)
+                bRet = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, fishBoneMix)
                 If bRet Then
-                    UCab.UpdateDispNoSelect()
+                    fishBoneMix.UpdateDispNoSelect()
                 End If
             End If
         End If

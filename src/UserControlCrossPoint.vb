@@ -418,12 +418,12 @@ L0:
                                                                      {PictureBoxInOut81, PictureBoxInOut82, PictureBoxInOut83, PictureBoxInOut84, _
                                                                       PictureBoxInOut85, PictureBoxInOut86, PictureBoxInOut87, PictureBoxInOut88}}
         Dim IsVisible As Boolean
-        Dim MInIndex As Integer
+        Dim MOutIndex As Integer
         Dim IsPagingMode As Boolean
         Dim Index As Integer
 
         IsVisible = False
-        MInIndex = -1
+        MOutIndex = -1
         IsPagingMode = False
 
         If m_SetData.Paging.OnOff = True Then
@@ -436,7 +436,7 @@ L0:
             ' The first input whose module type is 1, with An001 on and OutputCh not 8, decides
             ' the monitor output. Later inputs are not checked.
             If m_SetData.InputSetModule(Index) = 1 And m_SetData.Inputs.Item(Index).An001.OnOff And m_SetData.Inputs.Item(Index).An001.OutputCh <> 8 Then
-                MInIndex = m_SetData.Inputs.Item(Index).An001.MonitorOut - 0
+                MOutIndex = m_SetData.Inputs.Item(Index).An001.MonitorOut - 0
                 Exit For
             End If
         Next
@@ -445,7 +445,7 @@ L0:
         ' outputs. Inputs taken by paging are excluded, and so is the monitor output column. Cells
         ' that fail the rules are hidden and never sent.
         If m_SetData.EnabledInputCh(inidx, True, False, True, True) = True And Not IsPagingMode And _
-        m_SetData.EnabledOutputCh(outidx, True) = True And outidx <> MInIndex Then
+        m_SetData.EnabledOutputCh(outidx, True) = True And outidx <> MOutIndex Then
             ' This is the reverse of the name code. Input 2 and output 6 give (3)*10 + 7 = 37. The
             ' selected cell is drawn red whatever its on/off flag is.
             If (inidx + 1) * 10 + outidx + 1 = m_SettingNo Then

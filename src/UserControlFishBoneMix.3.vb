@@ -202,7 +202,7 @@ Err:
         Dim bEnable As Boolean
         Dim bEnableAFDR As Boolean
         Dim iPaging As Integer
-        Dim PagingVol As UserControlPagingInput
+        Dim pagingInput As UserControlPagingInput
         Dim dwPaging As Boolean
 
         Dim dwStatus As Integer
@@ -221,7 +221,7 @@ Err:
 
         bEnable = False
         bEnableAFDR = True
-        PagingVol = Nothing
+        pagingInput = Nothing
         dwPaging = False
         dwStatus = 0
 
@@ -241,7 +241,7 @@ Err:
         If (m_SetData.EnabledInputCh(idx, True, False, True, True)) Then
 
             ' check paging input window exist
-            dwPaging = ClassWindowManager.GetInstance().GetUserControl("UserControlPagingInput", 2, PagingVol)
+            dwPaging = ClassWindowManager.GetInstance().GetUserControl("UserControlPagingInput", 2, pagingInput)
 
             ' Text and background image change only when the paging input window exists. Otherwise
             ' they keep their previous values and only Visible and Enabled are updated below.
@@ -254,7 +254,7 @@ Err:
                         ' SelectChNo is 1-based and idx is 0-based. SelectChNo 3 highlights idx 2,
                         ' but only while window slot 2 holds "UserControlPagingInput" (dwStatus =
                         ' 0).
-                        If ((PagingVol.SelectChNo - 1 = idx) And (dwStatus = 0)) Then
+                        If ((pagingInput.SelectChNo - 1 = idx) And (dwStatus = 0)) Then
                             ctrls(idx).BackgroundImage = My.Resources.Button_Trig_Long
                         Else
                             ctrls(idx).BackgroundImage = My.Resources.BlueSButton
@@ -264,7 +264,7 @@ Err:
                         ' shows "2".
                         ctrls(idx).Text = (iPaging + 1).ToString
 
-                        If ((PagingVol.SelectChNo - 1 = idx) And (dwStatus = 0)) Then
+                        If ((pagingInput.SelectChNo - 1 = idx) And (dwStatus = 0)) Then
                             ctrls(idx).BackgroundImage = My.Resources.Button_Trig_Long
                         Else
                             ctrls(idx).BackgroundImage = My.Resources.Button_Priority

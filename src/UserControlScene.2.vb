@@ -81,7 +81,7 @@ Partial Public Class UserControlScene
         '　チェックボックスがチェックされているシーンの連番をチェックする
 
         ' 連番のエラーの場合
-        If isSpEqOver() = False Then
+        If IsSpEqWithinLimit() = False Then
             ' 本シーンSP範囲の設定の方が正しかった場合、警告表示
             ShowWarning(FormWarning.enumWarning.W613_BeyondSplineNoSpec, Me)
             ' Nothing is written when the numbering check fails, and the editing state is kept.

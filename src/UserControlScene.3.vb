@@ -44,17 +44,17 @@ Partial Public Class UserControlScene
         ' Ducker settings are kept out of scene recall. Each input's ducker is set aside before
         ' the scene data overwrites the input and is put back afterwards, so a load never changes
         ' the ducker.
-        Dim wInputs(7) As ClassDuckerData
+        Dim savedDuckers(7) As ClassDuckerData
 
         ' IN
         For ii As Integer = 0 To 7 Step 1
-            wInputs(ii) = New ClassDuckerData
+            savedDuckers(ii) = New ClassDuckerData
 
-            wInputs(ii).Copy(m_SetData.Inputs(ii).Ducker)
+            savedDuckers(ii).Copy(m_SetData.Inputs(ii).Ducker)
             m_SetData.Inputs(ii).Copy(m_SetData.Scenes.Item(idx)(ii))
             ' This must run after the input copy on the previous line, or the scene's ducker would
             ' replace the live one.
-            m_SetData.Inputs(ii).Ducker.Copy(wInputs(ii))
+            m_SetData.Inputs(ii).Ducker.Copy(savedDuckers(ii))
         Next
 
         ' OUT
@@ -343,8 +343,8 @@ ERROR_HANDLE:
 
 #Region "SpEq"
     ' Validate SpEq
-    Private Function isSpEqOver() As Boolean
-        Dim bNeed As Boolean
+    Private Function IsSpEqWithinLimit() As Boolean
+        Dim bFound As Boolean
 
         Dim idx As Integer
         Dim ii As Integer
@@ -405,18 +405,18 @@ ERROR_HANDLE:
         If curEnabled <> 0 And idx <> 0 Then
             For ii = 0 To idx - 1 Step 1
                 ' Add loop
-                bNeed = False
+                bFound = False
 
                 ' Check Valid
                 For jj = 0 To curEnabled - 1 Step 1
                     If curCode(ii) = lstSpEq(jj) Then
-                        bNeed = True
+                        bFound = True
                         Exit For
                     End If
                 Next
 
                 ' Add ?
-                If bNeed = False Then
+                If bFound = False Then
                     curMax = curMax + 1
                 End If
             Next
