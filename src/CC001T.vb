@@ -149,13 +149,13 @@ Public Class CC001T
         ' Slot numbers start at 1, and slot 0 copies nothing.
         If SlotNo < 1 Then Exit Sub
 
-        Dim startCin As Integer = CInt(src.SlotSetCinChIndex(SlotNo - 1))
+        Dim startCin As Integer = src.SlotSetCinChIndex(SlotNo - 1)
         ' The card maps eight consecutive model channels starting at startCin, and the last one
         ' may be at most 11, so startCin must be 0 to 4. For example, 4 covers 4 to 11, while 5
         ' would need 12. Both range checks run before any copying, so a bad output start also
         ' leaves the inputs untouched.
         If (startCin + 7) > 11 Then Exit Sub
-        Dim startCout As Integer = CInt(src.SlotSetCoutChIndex(SlotNo - 1))
+        Dim startCout As Integer = src.SlotSetCoutChIndex(SlotNo - 1)
         If (startCout + 7) > 11 Then Exit Sub
 
         Dim i As Integer
@@ -174,9 +174,9 @@ Public Class CC001T
     Public Sub ToSetData(ByRef dest As ClassSetData) Implements IModule.ToSetData
         If SlotNo < 1 Then Exit Sub
 
-        Dim startCin As Integer = CInt(dest.SlotSetCinChIndex(SlotNo - 1))
+        Dim startCin As Integer = dest.SlotSetCinChIndex(SlotNo - 1)
         If (startCin + 7) > 11 Then Exit Sub
-        Dim startCout As Integer = CInt(dest.SlotSetCoutChIndex(SlotNo - 1))
+        Dim startCout As Integer = dest.SlotSetCoutChIndex(SlotNo - 1)
         If (startCout + 7) > 11 Then Exit Sub
 
         Dim i As Integer

@@ -138,7 +138,7 @@ Public Class CZP001T
     End Sub
 
     Public Sub FromSetData(ByRef src As ClassSetData) Implements IModule.FromSetData
-        Dim inputStart As Integer = CInt(src.SlotSetInputChIndex(SlotNo - 1))
+        Dim inputStart As Integer = src.SlotSetInputChIndex(SlotNo - 1)
         ' The card uses one input channel, which must be 0 to 7. A larger index copies nothing.
         If (inputStart + 0) > 7 Then Exit Sub
 
@@ -152,7 +152,7 @@ Public Class CZP001T
     End Sub
 
     Public Sub ToSetData(ByRef dest As ClassSetData) Implements IModule.ToSetData
-        Dim inputStart As Integer = CInt(dest.SlotSetInputChIndex(SlotNo - 1))
+        Dim inputStart As Integer = dest.SlotSetInputChIndex(SlotNo - 1)
         If (inputStart + 0) > 7 Then Exit Sub
 
         For Scn As Integer = 0 To 31

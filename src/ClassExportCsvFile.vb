@@ -192,7 +192,7 @@ Public Class ClassExportCsvFile
                 Next
                 AddDataTable(bret, "INPUT ALL")
                 For it = 0 To (8 - 1)
-                    str = String.Format("INPUT {0}", CInt(it + 1))
+                    str = String.Format("INPUT {0}", it + 1)
                     AddDataTable(.Input(it), str)
                 Next
 
@@ -205,7 +205,7 @@ Public Class ClassExportCsvFile
                 Next
                 AddDataTable(bret, "OUTPUT ALL")
                 For it = 0 To (8 - 1)
-                    str = String.Format("OUTPUT {0}", CInt(it + 1))
+                    str = String.Format("OUTPUT {0}", it + 1)
                     AddDataTable(.Output(it), str)
                 Next
 
@@ -364,17 +364,17 @@ Public Class ClassExportCsvFile
                 For cnt As Integer = 0 To (8 - 1)
                     With m_cSetData.Scenes.Item(i).Input(cnt)
 
-                        str = String.Format("Scene InCh Vol Level Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene InCh Vol Level Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Volume.Level, str)
                         ' Scene In クロスポイント
                         For ccnt = 0 To (8 - 1)
-                            str = String.Format("Scene InCh CrossPoint ON/OFF Scene{0}Ch{1}outCh{2}", CInt(i + 1), CInt(cnt + 1), CInt(ccnt + 1))
+                            str = String.Format("Scene InCh CrossPoint ON/OFF Scene{0}Ch{1}outCh{2}", i + 1, cnt + 1, ccnt + 1)
                             AddDataTable(.CrossPoint.Bus(ccnt), str)
                         Next
 
                         ' Scene In クロスポイント レベル
                         For ccnt = 0 To (8 - 1)
-                            str = String.Format("Scene InCh CrossPoint ON/OFF Level Scene{0}Ch{1}outCh{2}", CInt(i + 1), CInt(cnt + 1), CInt(ccnt + 1))
+                            str = String.Format("Scene InCh CrossPoint ON/OFF Level Scene{0}Ch{1}outCh{2}", i + 1, cnt + 1, ccnt + 1)
                             AddDataTable(.CrossPoint.Level(ccnt), str)
                         Next
 
@@ -385,10 +385,10 @@ Public Class ClassExportCsvFile
                 For cnt = 0 To (8 - 1)
                     With m_cSetData.Scenes.Item(i).Output(cnt)
 
-                        str = String.Format("Scene OutCh On/Off Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh On/Off Scene{0}Ch{1}", i + 1, cnt + 1)
                         ' Output On/Off is always written as 1; the scene's own value is not read.
                         AddDataTable(1, str)
-                        str = String.Format("Scene OutCh Level Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh Level Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Volume.Level, str)
 
                     End With
@@ -402,23 +402,23 @@ Public Class ClassExportCsvFile
                     With m_cSetData.Scenes.Item(i).Output(cnt)
                         Call AudTone(.Tone)
 
-                        str = String.Format("Scene OutCh Loudbess Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh Loudbess Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Loudness.OnOff, str)
-                        str = String.Format("Scene OutCh SpPreseteq Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh SpPreseteq Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.SpeakerEq, str)
 
                         Call AudPeq(.Eq)
 
-                        str = String.Format("Scene OutCh HPF Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh HPF Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Filter.Hpf, str)
-                        str = String.Format("Scene OutCh LPF Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh LPF Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Filter.Lpf, str)
-                        str = String.Format("Scene OutCh COMP Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh COMP Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Compressor.Depth, str)
 
-                        str = String.Format("Scene OutCh DELAY On/Off Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh DELAY On/Off Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(ModuleSetFile.ChangeDelayTimeSwW(.Delay.Time), str)
-                        str = String.Format("Scene OutCh DELAY TIME Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh DELAY TIME Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(ModuleSetFile.ChangeDealyTimeTimeW(.Delay.Time), str)
 
                     End With
@@ -533,7 +533,7 @@ Public Class ClassExportCsvFile
         Dim bret As Integer = 0
 
         Dim str As String = Nothing
-        str = String.Format("[PAGING NO {0}]", CInt(num + 1))
+        str = String.Format("[PAGING NO {0}]", num + 1)
         m_cCsvOut.WriteComment(str)
 
 
@@ -546,8 +546,8 @@ Public Class ClassExportCsvFile
 
             Else
                 str = String.Format("InputCh")
-                chino = CInt(.Input - 1)
-                AddDataTable(CInt(chino + 1), str)
+                chino = .Input - 1
+                AddDataTable(chino + 1, str)
 
                 '-----------------------------------------------------------
                 'トリガー処理
@@ -569,27 +569,27 @@ Public Class ClassExportCsvFile
                     Case 4 To 11
                         AddDataTable("ZP=GROUP", str)
                         str = String.Format("GroupNo")
-                        group = CInt(.Trigger - 4)
-                        AddDataTable(CInt(group + 1), str)
+                        group = .Trigger - 4
+                        AddDataTable(group + 1, str)
 
                     ' C-INNo is 1-based here, so Trigger 14 gives C-INNo 3.
                     Case 12 To 23
                         AddDataTable("C-IN", str)
-                        cinno = CInt(.Trigger - 12)
+                        cinno = .Trigger - 12
                         str = String.Format("C-INNo")
-                        AddDataTable(CInt(cinno + 1), str)
+                        AddDataTable(cinno + 1, str)
 
                     Case 24 To 35
                         AddDataTable("ZM", str)
                         str = String.Format("ZM No")
-                        zm = CInt(.Trigger - 24)
-                        AddDataTable(CInt(zm + 1), str)
+                        zm = .Trigger - 24
+                        AddDataTable(zm + 1, str)
                     ' RM No is 1-based: Trigger 36 gives RM No 1 and Trigger 163 gives RM No 128.
                     Case 36 To 163
                         AddDataTable("RM", str)
                         str = String.Format("RM No")
-                        rm = CInt(.Trigger - 36)
-                        AddDataTable(CInt(rm + 1), str)
+                        rm = .Trigger - 36
+                        AddDataTable(rm + 1, str)
                 End Select
 
                 '-----------------------------------------------------------
@@ -613,7 +613,7 @@ Public Class ClassExportCsvFile
                 ' Busy-in columns exist only for ZM triggers, the same 24–35 range as above. zmN
                 ' picks that ZM's C-in entry, so Trigger 26 reads ZmCins item 2.
                 If (.Trigger >= 24) And (.Trigger <= 35) Then
-                    zmN = CInt(.Trigger - 24)
+                    zmN = .Trigger - 24
                     '-------------------------------------------------------
                     '現在のZMにタリーインがアサインされているか確認
                     '-------------------------------------------------------
@@ -637,7 +637,7 @@ Public Class ClassExportCsvFile
                             Case 1 To 12
 
                                 AddDataTable(bret, "BusyIn")
-                                cinno = CInt(.BusyInput - 1)
+                                cinno = .BusyInput - 1
                                 AddDataTable(cinno, "C-INNo")
 
                         End Select
@@ -667,7 +667,7 @@ Public Class ClassExportCsvFile
 
             Exit Function
         End If
-        str = String.Format("[MODULE D001T {0}]", CInt(no))
+        str = String.Format("[MODULE D001T {0}]", no)
         m_cCsvOut.WriteComment(str)
         alloc = m_cSetData.SlotSetInputChIndex(no - 1)
         ' A D001T slot covers two input channels, alloc and alloc + 1, so alloc must be 6 or less
@@ -678,7 +678,7 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
         For i = 0 To (32 - 1)
-            str = String.Format("[SCENE {0}]", CInt(i + 1))
+            str = String.Format("[SCENE {0}]", i + 1)
             m_cCsvOut.WriteComment(str)
             ' Columns are grouped by parameter, not by channel: both channels' phantom and
             ' sensitivity, then both channels' tone, EQ and filters, then VOX, then NOM.
@@ -742,7 +742,7 @@ Public Class ClassExportCsvFile
 
             Exit Function
         End If
-        str = String.Format("[MODULE AN001T {0}]", CInt(no))
+        str = String.Format("[MODULE AN001T {0}]", no)
         m_cCsvOut.WriteComment(str)
 
         alloc = m_cSetData.SlotSetInputChIndex(no - 1)
@@ -752,7 +752,7 @@ Public Class ClassExportCsvFile
 
         For i = 0 To (32 - 1)
 
-            str = String.Format("[SCENE {0}]", CInt(i + 1))
+            str = String.Format("[SCENE {0}]", i + 1)
             m_cCsvOut.WriteComment(str)
 
             For cnt = 0 To (2 - 1)
@@ -798,18 +798,18 @@ Public Class ClassExportCsvFile
         If no < 1 Then
             Exit Function
         End If
-        str = String.Format("[MODULE T001T {0}]", CInt(no))
+        str = String.Format("[MODULE T001T {0}]", no)
         m_cCsvOut.WriteComment(str)
         ' T001T takes its start from the output-channel index and follows the same two-channel
         ' rule as D001T.
-        alloc = m_cSetData.SlotSetOutputChIndex(CInt(no - 1))
+        alloc = m_cSetData.SlotSetOutputChIndex(no - 1)
 
         If (alloc + 1 > 7) Then
             Exit Function
         End If
 
         For i = 0 To (32 - 1)
-            str = String.Format("[SCENE {0}]", CInt(i + 1))
+            str = String.Format("[SCENE {0}]", i + 1)
             m_cCsvOut.WriteComment(str)
 
             For cnt = 0 To (2 - 1)
@@ -842,10 +842,10 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
 
-        Dim str As String = String.Format("[MODULE C001T {0}]", CInt(no))
+        Dim str As String = String.Format("[MODULE C001T {0}]", no)
         m_cCsvOut.WriteComment(str)
 
-        alloc = m_cSetData.SlotSetCinChIndex(CInt(no - 1))
+        alloc = m_cSetData.SlotSetCinChIndex(no - 1)
 
         ' A C001T slot covers eight C-in and eight C-out entries from its start index, and these
         ' must stay within 0–11. alloc 4 covers 4–11.
@@ -853,7 +853,7 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
 
-        allocout = m_cSetData.SlotSetCoutChIndex(CInt(no - 1))
+        allocout = m_cSetData.SlotSetCoutChIndex(no - 1)
         If (allocout + 7 > 11) Then
             Exit Function
         End If
@@ -887,17 +887,17 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
 
-        str = String.Format("[MODULE ZP001T {0}]", CInt(no))
+        str = String.Format("[MODULE ZP001T {0}]", no)
         m_cCsvOut.WriteComment(str)
 
-        alloc = m_cSetData.SlotSetInputChIndex(CInt(no - 1))
+        alloc = m_cSetData.SlotSetInputChIndex(no - 1)
         ' A ZP001T slot uses a single input channel, so alloc may go up to 7.
         If (alloc > 7) Then
             Exit Function
         End If
 
         For ch = 0 To (32 - 1)
-            str = String.Format("[SCENE {0}]", CInt(ch + 1))
+            str = String.Format("[SCENE {0}]", ch + 1)
             m_cCsvOut.WriteComment(str)
 
             For sceChno = 0 To (1 - 1)
@@ -966,7 +966,7 @@ Public Class ClassExportCsvFile
 
                 'No
                 str = String.Format("RM ADR ({0})", CObj(rmNoIdx))
-                AddDataTable(CObj(CInt(rm.RmId - 1)), str)
+                AddDataTable(CObj(rm.RmId - 1), str)
 
                 str = String.Format("RM SW SETTING ({0})", CObj(rmNoIdx))
                 AddDataTable(ModuleSetFile.ChangeRmSwSelectionSystem(.SelectionSystem), str)
@@ -974,11 +974,11 @@ Public Class ClassExportCsvFile
 
                 ' ON
                 str = String.Format("RM ON ({0})", CObj(rmNoIdx))
-                AddDataTable(CObj(CInt(rm.RmType.Type + 1)), str)
+                AddDataTable(CObj(rm.RmType.Type + 1), str)
 
                 '' No
                 str = String.Format("RM ADR ({0})", CObj(rmNoIdx))
-                AddDataTable(CObj(CInt(rm.RmId - 1)), str)
+                AddDataTable(CObj(rm.RmId - 1), str)
 
                 '' Sw
                 str = String.Format("RM SW SETTING ({0})", CObj(rmNoIdx))
