@@ -550,7 +550,7 @@ Public Class ClassCommMng
                     m_Proc = enumProc.PROC_IDLE
                     ' A control command whose first byte is &HF3 gets the callback form that
                     ' carries a value, with 0 when there is no reply.
-                    If m_RetryData(0) = &HF3 Then
+                    If m_RetryData(0) = COMM_CMD_ANC_REQUEST Then
                         Call CommA9k.OnControlEnd(COM_NORES, 0)
                     Else
                         Call CommA9k.OnControlEnd(COM_NORES)
@@ -700,7 +700,7 @@ Public Class ClassCommMng
 
         ' comMode 1 is a full restore. Every other value reaching this point is treated as a scene
         ' restore.
-        If comMode = 1 Then
+        If comMode = MODE_ALL Then
             m_Proc = enumProc.PROC_RESTORE
         Else
             m_Proc = enumProc.PROC_RESTORE_SCENE
@@ -2667,7 +2667,7 @@ Public Class ClassCommMng
             'このコマンドであつかっているslotNoがデバイスの種類に置き換わる
             If m_SeqNo = 0 Then
                 ' The 384-byte preset size is fixed here and is not read from the file.
-                m_SpEqDataSize = 384
+                m_SpEqDataSize = SPEQ_PRESET_AREA_SIZE
             End If
 
             spEqNo = m_SpEqSeqNo
@@ -2821,7 +2821,7 @@ Public Class ClassCommMng
                 ComNo = ComNo + 1
                 ' The index wraps after 11, so the loop visits 12 indexes and stops when it is
                 ' back at the start.
-                If ComNo > 11 Then
+                If ComNo > COM_PORT_IDX_MAX Then
                     ComNo = 0
                 End If
 

@@ -53,7 +53,7 @@ Public Class ClassEqParamData
         If m_Index >= LBound(FREQ_DEFAULT) And m_Index <= UBound(FREQ_DEFAULT) Then
             m_Freq = FREQ_DEFAULT(m_Index)
         End If
-        m_Gain = 12
+        m_Gain = enumGAIN.PM0
         m_Q = 4
     End Sub
 

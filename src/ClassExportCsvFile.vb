@@ -58,7 +58,7 @@ Public Class ClassExportCsvFile
         For j = 0 To 8
             If j = 0 Then
                 AddDataTable(j, "Slot No")
-                a = ModuleSetFile.GetSlotAreaSize(8)
+                a = ModuleSetFile.GetSlotAreaSize(SLOT_A9000)
                 AddDataTable(a, "Size")
                 Write()
                 Call MainframeData()
@@ -77,17 +77,17 @@ Public Class ClassExportCsvFile
                 If sumflg(m) = False Then
                     '設定データの有効／無効チェック
                     Select Case m
-                        Case 0
+                        Case SLOT_D001T
                             alocate = CInt(D001tData(CInt(j)))
-                        Case 1
+                        Case SLOT_AN001T
                             alocate = CInt(An001tData(CInt(j)))
-                        Case 5
+                        Case SLOT_T001T
                             alocate = CInt(T001tData(CInt(j)))
-                        Case 4
+                        Case SLOT_C001T
                             alocate = CInt(C001tData(CInt(j)))
-                        Case 2
+                        Case SLOT_ZP001T
                             alocate = CInt(Zp001tData(CInt(j)))
-                        Case 6
+                        Case SLOT_RC001
                             alocate = CInt(Rc001tData(CInt(j)))
                     End Select
                     sumflg(m) = True
@@ -149,7 +149,7 @@ Public Class ClassExportCsvFile
             'モジュール情報
             '---------------------------------------------------------------------------
             .WriteComment("[MODULE SETTING]")
-            AddDataTable(ModuleSetFile.ChangeModuleW(8), "mainframe")
+            AddDataTable(ModuleSetFile.ChangeModuleW(SLOT_A9000), "mainframe")
             For i = 0 To (8 - 1)
                 str = String.Format("Slot#{0}", i + 1)
                 AddDataTable(ModuleSetFile.ChangeModuleW(m_cSetData.SlotSetModule(i)), str)
@@ -265,7 +265,7 @@ Public Class ClassExportCsvFile
             .WriteComment("[900 MODULE SETTING]")
 
             Dim dcs As ClassSetData = m_cSetData
-            AddDataTable(ModuleSetFile.ChangeAnalogModuleW(8), "Mainframe")
+            AddDataTable(ModuleSetFile.ChangeAnalogModuleW(SLOT_A9000), "Mainframe")
             For i = 0 To (8 - 1)
                 str = String.Format("Slot#{0}", i + 1)
                 AddDataTable(ModuleSetFile.ChangeAnalogModuleW(dcs.SlotSetModule(i)), str)
@@ -1025,19 +1025,19 @@ Public Class ClassExportCsvFile
                 ' For a kind outside 1–4 no Get call runs, so arry keeps the bytes from the
                 ' previous switch.
                 Select Case kinds
-                    Case 1
+                    Case FACTOR_SCENE_CHANGE
                         AddDataTable("CHANGE SCENE", str)
                         Call ModuleSetFile.GetRmSwSceneNo(rmNoIdx, i, sdat.Rms, arry)
 
-                    Case 3
+                    Case FACTOR_CROSS_POINT_CHANGE
                         AddDataTable("CHANGE CROSS POINT", str)
                         Call ModuleSetFile.GetRmSwCrossPointOnOff(rmNoIdx, i, sdat.Rms, arry)
 
-                    Case 2
+                    Case FACTOR_PAGING_SWITCH
                         AddDataTable("INITIATE PAGING", str)
                         Call ModuleSetFile.GetRmSwPagingEventNoIdx(rmNoIdx, i, sdat.Events, arry)
 
-                    Case 4
+                    Case FACTOR_POINT_CONTACT_SWITCH
                         AddDataTable("CHANGE C-OUT", str)
                         Call ModuleSetFile.GetRmSwCout(rmNoIdx, i, sdat.Rms, arry)
                 End Select
@@ -1061,10 +1061,10 @@ Public Class ClassExportCsvFile
         rm = sdat.Rm(rmNoIdx)
         ''kinds
         Select Case rm.RmType.Type
-            Case 0 'zm-9011
+            Case RM_TYPE_ZM_9011 'zm-9011
                 str = String.Format("RM KINDS:(ZM-9011)")
                 AddDataTable("VOL NONE", str)
-            Case 1 'zm-9012
+            Case RM_TYPE_ZM_9012 'zm-9012
                 str = String.Format("RM KINDS:(ZM-9012)  IN/OUT")
                 AddDataTable(rm.RmType.Zm9012.InOutVolumeSelect, str)
 
@@ -1085,11 +1085,11 @@ Public Class ClassExportCsvFile
                 str = String.Format("LED DISP")
                 AddDataTable(rm.RmType.Zm9012.AllocVolLed, str)
 
-            Case 2 'zm-9013
+            Case RM_TYPE_ZM_9013 'zm-9013
                 str = String.Format("RM KINDS(ZM-9013)")
                 AddDataTable("VOL NONE", str)
 
-            Case 3 'zm-9014
+            Case RM_TYPE_ZM_9014 'zm-9014
                 str = String.Format("RM KINDS(ZM-9014)  IN/OUT")
                 AddDataTable(rm.RmType.Zm9014.InOutVolumeSelect, str)
 
@@ -1211,7 +1211,7 @@ Public Class ClassExportCsvFile
         Select Case Local.Use
             Case 1
                 AddDataTable(CObj(Local.Selection), "SceneNo")
-            Case 0
+            Case CIN_USE_NONE
                 If m_cSetData.CheckReservedCinEventTrigger(cinidx, indx) = True Then
                     AddDataTable(CObj(indx), "eventIdx")
                     AddDataTable(CObj(Local.Selection), "CH No")

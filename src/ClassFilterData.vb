@@ -22,9 +22,9 @@
 
 
     Public Sub Clear()
-        m_Hpf = 0
+        m_Hpf = enumHPF.OFF
         ' Reset low-pass to &H1F (31), its top setting; high-pass 0 means off.
-        m_Lpf = &H1F
+        m_Lpf = enumLPF.OFF
     End Sub
 
     Public Sub Copy(ByRef from As ClassFilterData)

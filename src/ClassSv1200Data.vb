@@ -241,7 +241,7 @@ Public Class ClassCrossPointData
                     If Not m_OnOff(idx) Then
                         m_Level(idx) = 0
                     Else
-                        m_Level(idx) = 141
+                        m_Level(idx) = enumFADER.PM0_0
                     End If
                 End If
             End If
@@ -295,7 +295,7 @@ Public Class ClassCrossPointData
         If idx < 0 Or idx > 7 Then Exit Sub
 
         m_OnOff(idx) = True
-        m_Level(idx) = 141
+        m_Level(idx) = enumFADER.PM0_0
     End Sub
 
     ''' <summary>メンバコピー</summary>
@@ -353,7 +353,7 @@ Public Class ClassDelayData
     Public Sub Clear()
         ' Cleared Time is 41, so a cleared instance does not equal one just created with New,
         ' whose Time is 0.
-        m_Time = 41
+        m_Time = enumDELAYTIME.OFF
     End Sub
 
     ''' <summary>メンバコピー</summary>
@@ -418,12 +418,12 @@ Public Class ClassDuckerData
         ' only for module 0 and 3 otherwise. OnOff always starts on.
         m_Module = [mdl]
         m_OnOff = True
-        If [mdl] = 2 Then
+        If [mdl] = enumMODULE.ZP001 Then
             m_Depth = 4
         Else
             m_Depth = 0
         End If
-        If m_Module = 0 Then
+        If m_Module = enumMODULE.D001 Then
             m_Priority = 2
         Else
             m_Priority = 3

@@ -16,11 +16,11 @@ Public Class ClassVolumeData
     Public Sub Clear(ByVal type As Integer)
         Select Case type
             Case INPUT
-                Me.Level = 141
+                Me.Level = enumFADER.PM0_0
             Case OUTPUT
-                Me.Level = 101
+                Me.Level = enumFADER.M20_0
             Case Else
-                Me.Level = 141
+                Me.Level = enumFADER.PM0_0
         End Select
     End Sub
 

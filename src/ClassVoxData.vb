@@ -26,7 +26,7 @@ Public Class ClassVoxData
     ''' </summary>
     Public Sub Clear()
         Me.OnOff = False
-        Me.m_Sensitivity = 5
+        Me.m_Sensitivity = enumVOXSENSITIVITY.M30
     End Sub
 
     Public Sub Copy(ByRef from As ClassVoxData)

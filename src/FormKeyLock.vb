@@ -5,7 +5,7 @@ Public Class FormKeyLock
     ''' <summary>
     ''' Read by FormClosing. Each button sets it before calling Close.
     ''' </summary>
-    Private m_FormCloseFrom As Integer = 0 ' 0 :NONE, 1 :ok, and 2 :cancel
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE ' 0 :NONE, 1 :ok, and 2 :cancel
 
 #End Region
 
@@ -30,7 +30,7 @@ Public Class FormKeyLock
         End If
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 0 'NONE
+        m_FormCloseFrom = enumFormCloseFrom.NONE 'NONE
 
         ' Serialize SetData
         ret = SerializeSetData(enumSetDataSaveType.SETDATA)
@@ -46,9 +46,9 @@ Public Class FormKeyLock
         modeCheck = CheckSerializeSetData(enumSetDataSaveType.SETDATA)
         If (modeCheck = True) Then
             Select Case (m_FormCloseFrom)
-                Case 1 'ok
+                Case enumFormCloseFrom.OK 'ok
                     Exit Select
-                Case 2 ' cancel
+                Case enumFormCloseFrom.CANCEL ' cancel
                     ' Deserialize SetData
                     retDeserialize = DeserializeSetData(enumSetDataSaveType.SETDATA)
                     Exit Select
@@ -77,7 +77,7 @@ Public Class FormKeyLock
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 2 'cancel
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL 'cancel
 
         Me.Close()
     End Sub
@@ -85,7 +85,7 @@ Public Class FormKeyLock
     Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOk.Click
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 1 'ok
+        m_FormCloseFrom = enumFormCloseFrom.OK 'ok
 
         Me.Close()
     End Sub

@@ -84,7 +84,7 @@ Public Class UserControlAn
                             ' entry of m_MonitorOutItems.
                             If m_SetData.Inputs(idx).An001.MonitorOut = wkout And _
                                m_SetData.Inputs(idx).An001.OnOff = True Then
-                                m_SetData.Inputs(idx).An001.MonitorOut = 8
+                                m_SetData.Inputs(idx).An001.MonitorOut = enumMONITOROUT.OFF
                             End If
                         Next
                         Exit For
@@ -95,7 +95,7 @@ Public Class UserControlAn
                         For idx = 0 To 7
                             If m_SetData.Inputs(idx).An001.MonitorOut = tmp_int And _
                                m_SetData.Inputs(idx).An001.OnOff = True Then
-                                m_SetData.Inputs(idx).An001.MonitorOut = 8
+                                m_SetData.Inputs(idx).An001.MonitorOut = enumMONITOROUT.OFF
                             End If
                         Next
                         Exit For
@@ -113,7 +113,7 @@ Public Class UserControlAn
                 'monitorouputの排他処理
                 '------------------------------------------------
                 wkout = m_SetData.Inputs(m_Index).An001.MonitorOut
-                If wkout <> 8 Then
+                If wkout <> enumMONITOROUT.OFF Then
                     For tmp_int = 0 To 7
                         ' Other switched-on inputs whose output channel equals this input's
                         ' monitor channel are switched off. The input being edited is skipped.
@@ -295,7 +295,7 @@ NOT_POSSIBLE:
             For i = 0 To 7
                 ' Every other input whose monitor is not Off is given this input's monitor
                 ' channel, so all inputs with a monitor share one channel.
-                If (Not i = m_Index) And m_SetData.Inputs(i).An001.MonitorOut <> 8 Then
+                If (Not i = m_Index) And m_SetData.Inputs(i).An001.MonitorOut <> enumMONITOROUT.OFF Then
                     m_SetData.Inputs(i).An001.MonitorOut = m_SetData.Inputs(m_Index).An001.MonitorOut
                 End If
             Next i
@@ -348,7 +348,7 @@ NOT_POSSIBLE:
         '    Byte0: CH
         '    Byte1: Level
         '***************************************************************
-        data.Command = &HAE
+        data.Command = COMM_CMD_ANC_SETTING
         data.DataLength = 2
         data(0) = CByte(m_Index)
         ' Byte1 is the list index from 0 to 20, not the dB figure. For example, 0dB is sent as 10.
@@ -372,7 +372,7 @@ NOT_POSSIBLE:
         ''DataLength: 0x01
         ''   Byte0: CH
         '***************************************************************
-        data.Command = &HF3
+        data.Command = COMM_CMD_ANC_REQUEST
         data.DataLength = 1
         data(0) = CByte(m_Index)
         m_AdjustData.AddData(data)
@@ -394,7 +394,7 @@ NOT_POSSIBLE:
         ' Status 1 carries a reading. Statuses 2 and 3 show the adjust-error and no-response
         ' messages. Statuses 4 to 6 do nothing beyond the steps after this block.
         Select Case status
-            Case 1
+            Case enumCOMMRESULT.OK
                 ' A reading outside 0 to 92 is dropped and the label keeps its old text, but the
                 ' control is still re-enabled.
                 If ReferenceLevel >= 0 AndAlso ReferenceLevel <= 92 Then
@@ -405,25 +405,25 @@ NOT_POSSIBLE:
                 ' handler may run on another thread.
                 Me.AdjustFormEnable()
 
-            Case 2
+            Case enumCOMMRESULT.NG
                 Me.AdjustFormEnable()
                 Dim msg As String = My.Resources.key_MessageAdjustError
                 MessageBox.Show(msg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
-            Case 3
+            Case enumCOMMRESULT.NORES
                 Me.AdjustFormEnable()
                 Dim msg As String = My.Resources.key_MessageNoResponse
                 MessageBox.Show(msg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
-            Case 4
-            Case 5
-            Case 6
+            Case enumCOMMRESULT.CANCEL
+            Case enumCOMMRESULT.NG_MODE
+            Case enumCOMMRESULT.NG_DATA
         End Select
 
         FormBase.Enabled = True
 
         ' The port is left open only after a successful reply.
-        If status <> 1 Then
+        If status <> enumCOMMRESULT.OK Then
             CloseCommPort()
         End If
     End Sub
@@ -509,7 +509,7 @@ NOT_POSSIBLE:
         For ii = 0 To 7
             m_MonitorOutItems(ii) = My.Resources.Key_Out & (ii + 1).ToString
         Next ii
-        m_MonitorOutItems(8) = My.Resources.key_Off
+        m_MonitorOutItems(enumMONITOROUT.OFF) = My.Resources.key_Off
 
         ' 21 entries. Index ii is ii-10 dB, so the range is -10 to +10dB and index 10 is 0dB.
         ReDim m_AncAdjustItems(20)
@@ -524,7 +524,7 @@ NOT_POSSIBLE:
         Next
 
         For ii = LBound(m_AncAdjust) To UBound(m_AncAdjust)
-            m_AncAdjust(ii) = 10 '0db
+            m_AncAdjust(ii) = enumANCADJUST.PM0
         Next ii
 
     End Sub
@@ -737,7 +737,7 @@ MONITOR_OUT_ERROR:
 
             .Items.Clear()
             ' Off is always offered first, followed by the enabled outputs.
-            .Items.Add(Me.m_MonitorOutItems(8))
+            .Items.Add(Me.m_MonitorOutItems(enumMONITOROUT.OFF))
 
             For ii = 0 To 7
                 If m_SetData.EnabledOutputCh(ii, True) = True Then
@@ -833,7 +833,7 @@ ANCADJUST_ERROR:
 
         ' With no module counted for slot 1 this panel is not shown. The VolIn window is shown
         ' instead, and Index is reset to 0.
-        If m_SetData.SlotSetModuleCount(1) <= 0 Then
+        If m_SetData.SlotSetModuleCount(enumMODULE.AN001) <= 0 Then
             existed = ClassWindowManager.GetInstance.GetUserControl("UserControlVolIn", 2, uc_volin)
             If existed Then
                 uc_volin.UpdateDisplay()

@@ -130,7 +130,7 @@ Public Class UserControlCrossPoint
         For Index1 = 0 To 7
             ' This is the same monitor search as UpdateCrossPoint. Its MonitorOut column is left
             ' out of the send.
-            If m_SetData.InputSetModule(Index1) = 1 And m_SetData.Inputs.Item(Index1).An001.OnOff And m_SetData.Inputs.Item(Index1).An001.OutputCh <> 8 Then
+            If m_SetData.InputSetModule(Index1) = enumMODULE.AN001 And m_SetData.Inputs.Item(Index1).An001.OnOff And m_SetData.Inputs.Item(Index1).An001.OutputCh <> 8 Then
                 MOutIndex = m_SetData.Inputs.Item(Index1).An001.MonitorOut - 0
                 Exit For
             End If
@@ -177,7 +177,7 @@ Public Class UserControlCrossPoint
             Exit Sub
         End If
         Dim AdjustData As New ClassAdjustData
-        AdjustData.Command = &H95
+        AdjustData.Command = COMM_CMD_CROSSPOINT
         AdjustData.DataLength = 5
         AdjustData(0) = &H0
         AdjustData(1) = inidx
@@ -435,7 +435,7 @@ L0:
         For Index = 0 To 7
             ' The first input whose module type is 1, with An001 on and OutputCh not 8, decides
             ' the monitor output. Later inputs are not checked.
-            If m_SetData.InputSetModule(Index) = 1 And m_SetData.Inputs.Item(Index).An001.OnOff And m_SetData.Inputs.Item(Index).An001.OutputCh <> 8 Then
+            If m_SetData.InputSetModule(Index) = enumMODULE.AN001 And m_SetData.Inputs.Item(Index).An001.OnOff And m_SetData.Inputs.Item(Index).An001.OutputCh <> 8 Then
                 MOutIndex = m_SetData.Inputs.Item(Index).An001.MonitorOut - 0
                 Exit For
             End If

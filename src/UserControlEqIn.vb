@@ -155,7 +155,7 @@ Public Class UserControlEqIn
                     Case EQITEM_TYPE_PEQ
                         ' This test must match the one in SetEqData, or the device would receive a
                         ' band that the set data does not contain.
-                        If .Item(i).Enable And (.Item(i).Gain <> 12) Then
+                        If .Item(i).Enable And (.Item(i).Gain <> enumGAIN.PM0) Then
                             ' The band number is the running count of enabled PEQ slots, not the
                             ' slot number. Bands are therefore packed from 0 in slot order,
                             ' exactly as SetEqData packs them into Eq.Item.
@@ -1314,7 +1314,7 @@ ERROR_HANDLER:
                 ' whatever the band data holds.
                 For widx = EQPEQ_TOTAL_MIN To EQPEQ_TOTAL_MAX
                     ' check for gain flat
-                    If (.Eq.Item(widx).Gain <> 12) Then
+                    If (.Eq.Item(widx).Gain <> enumGAIN.PM0) Then
                         ' index = idx
                         m_EqWork.Item(idx).Index = widx             ' index ported from PEQ
                         m_EqWork.Item(idx).Type = EQITEM_TYPE_PEQ
@@ -1333,7 +1333,7 @@ ERROR_HANDLER:
             End If
 
             ' eq HPF data
-            If (.Filter.Hpf <> 0) Then
+            If (.Filter.Hpf <> enumHPF.OFF) Then
                 m_EqWork.Item(idx).Type = EQITEM_TYPE_HPF
                 ' This undoes the +1 applied in SetEqData and ButtonAdjust, so device value 5
                 ' becomes frequency index 4.
@@ -1345,7 +1345,7 @@ ERROR_HANDLER:
             End If
 
             ' eq LPF data
-            If (.Filter.Lpf <> 31) Then
+            If (.Filter.Lpf <> enumLPF.OFF) Then
                 m_EqWork.Item(idx).Type = EQITEM_TYPE_LPF
                 m_EqWork.Item(idx).Freq = .Filter.Lpf
                 m_EqWork.Item(idx).Enable = True
@@ -1393,7 +1393,7 @@ ERROR_HANDLER:
                 Select Case m_EqWork.Item(widx).Type
                     Case EQITEM_TYPE_PEQ
                         ' check for gain flat
-                        If (m_EqWork.Item(widx).Enable) And (m_EqWork.Item(widx).Gain <> 12) Then
+                        If (m_EqWork.Item(widx).Enable) And (m_EqWork.Item(widx).Gain <> enumGAIN.PM0) Then
                             .Eq.Item(idx).Freq = m_EqWork.Item(widx).Freq
                             .Eq.Item(idx).Gain = m_EqWork.Item(widx).Gain
                             .Eq.Item(idx).Q = m_EqWork.Item(widx).Q
@@ -1563,7 +1563,7 @@ ERROR_HANDLER:
                 ' PEQ
             Case EQITEM_TYPE_PEQ
                 ' At most 10 slots may hold PEQ at once.
-                cnt = 10
+                cnt = EQ_MAX
                 Return cnt
 
                 ' HPF,LPF

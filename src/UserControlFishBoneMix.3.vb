@@ -227,8 +227,8 @@ Err:
 
         ' A module of type 2 cannot keep paging value 3. It is forced to 1 and written back into
         ' m_SetData, so this display refresh also changes the setting data.
-        If (m_SetData.InputSetModule(idx) = 2) AndAlso (m_SetData.Pagings(idx) = 3) Then
-            m_SetData.Pagings(idx) = 1
+        If (m_SetData.InputSetModule(idx) = enumMODULE.ZP001) AndAlso (m_SetData.Pagings(idx) = enumPRIORITYPAGING.NONE) Then
+            m_SetData.Pagings(idx) = enumPRIORITYPAGING.P02
             iPaging = m_SetData.Pagings(idx)
         End If
 
@@ -249,7 +249,7 @@ Err:
                 dwStatus = ClassWindowManager.GetInstance().Item(2).CompareTo("UserControlPagingInput")
 
                 Select Case iPaging
-                    Case 3
+                    Case enumPRIORITYPAGING.NONE
                         ctrls(idx).Text = My.Resources.Key_PriorityNone
                         ' SelectChNo is 1-based and idx is 0-based. SelectChNo 3 highlights idx 2,
                         ' but only while window slot 2 holds "UserControlPagingInput" (dwStatus =
@@ -322,7 +322,7 @@ Err:
             ' Module type decides which buttons show. 0 shows priority, volume, EQ, compressor and
             ' gate. 1 shows only An. 2 shows priority, volume and Zp. 3 shows priority and volume.
             ' Any other value hides all.
-            Case 0
+            Case enumMODULE.D001
                 ctrls(idx).Visible = True
                 ctrlsVol(idx).Visible = True
                 ctrlsEq(idx).Visible = True
@@ -330,7 +330,7 @@ Err:
                 ctrlsGate(idx).Visible = True
                 ctrlsAn(idx).Visible = False
                 ctrlsZp(idx).Visible = False
-            Case 1
+            Case enumMODULE.AN001
                 ctrls(idx).Visible = False
                 ctrlsVol(idx).Visible = False
                 ctrlsEq(idx).Visible = False
@@ -338,7 +338,7 @@ Err:
                 ctrlsGate(idx).Visible = False
                 ctrlsAn(idx).Visible = True
                 ctrlsZp(idx).Visible = False
-            Case 2
+            Case enumMODULE.ZP001
                 ctrls(idx).Visible = True
                 ctrlsVol(idx).Visible = True
                 ctrlsEq(idx).Visible = False
@@ -346,7 +346,7 @@ Err:
                 ctrlsGate(idx).Visible = False
                 ctrlsAn(idx).Visible = False
                 ctrlsZp(idx).Visible = True
-            Case 3
+            Case enumMODULE.M900
                 ctrls(idx).Visible = True
                 ctrlsVol(idx).Visible = True
                 ctrlsEq(idx).Visible = False
@@ -423,12 +423,12 @@ Err:
         Select Case m_SetData.OutputSetModule(idx)
             ' Only output modules 5 and 8 show the four buttons. 6, 7 and any other value hide
             ' them all.
-            Case 5, 8
+            Case enumMODULE.T001, enumMODULE.INTERNAL
                 ctrlsVol(idx).Visible = True
                 ctrlsEq(idx).Visible = True
                 ctrlsComp(idx).Visible = True
                 ctrlsDelay(idx).Visible = True
-            Case 6, 7
+            Case enumMODULE.RC001, enumMODULE.NONE
                 ctrlsVol(idx).Visible = False
                 ctrlsEq(idx).Visible = False
                 ctrlsComp(idx).Visible = False

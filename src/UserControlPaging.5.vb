@@ -80,7 +80,7 @@ Partial Public Class UserControlPaging
         ' means no priority.
         For k As Integer = 0 To 3
             Select Case k
-                Case 3
+                Case enumPRIORITYPAGING.NONE
                     ' --- Priority None ---
                     m_PriorityItems(k) = My.Resources.Key_PriorityNone     ' 3 : none
                 Case Else
@@ -90,9 +90,9 @@ Partial Public Class UserControlPaging
         ' --- PriorityLevel Items ---
         ReDim m_PriorityLevelItems(2)
         ' The order fixes the stored value: 0 is fifo, 1 is lifo and 2 is mix.
-        m_PriorityLevelItems(0) = My.Resources.key_Fifo    ' 0 : fifo
-        m_PriorityLevelItems(1) = My.Resources.key_Lifo    ' 1 : lifo
-        m_PriorityLevelItems(2) = My.Resources.key_Mix     ' 2 : mix
+        m_PriorityLevelItems(enumPRIORITYLEVEL.FIFO) = My.Resources.key_Fifo    ' 0 : fifo
+        m_PriorityLevelItems(enumPRIORITYLEVEL.LIFO) = My.Resources.key_Lifo    ' 1 : lifo
+        m_PriorityLevelItems(enumPRIORITYLEVEL.MIX) = My.Resources.key_Mix     ' 2 : mix
 
     End Sub
 

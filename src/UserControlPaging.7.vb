@@ -35,28 +35,28 @@ Partial Public Class UserControlPaging
             ' other module starts with "none" (value 0).
             If w_Module = ModuleCommon.ModuleKindNo.ZP Then
                 Select Case m_SetData.Pagings.Common.ZpModulePaging.PagingMode
-                    Case 0 'ZpModulePagingTypeConstants.Manual(0)　手動
-                        Call .Items.Add(New CmbItemPlus(2, My.Resources.Key_ZpTriggerManual, ""))
-                    Case 1 'ZpModulePagingTypeConstants.Auto(1)　自動
-                        Call .Items.Add(New CmbItemPlus(3, My.Resources.Key_ZpTriggerAuto, ""))
-                    Case 2 'ZpModulePagingTypeConstants.Group(2)　グループ
+                    Case enumZpModeSelect.MANUAL 'ZpModulePagingTypeConstants.Manual(0)　手動
+                        Call .Items.Add(New CmbItemPlus(enumTRIGGER.ZP_MANUAL, My.Resources.Key_ZpTriggerManual, ""))
+                    Case enumZpModeSelect.AUTO 'ZpModulePagingTypeConstants.Auto(1)　自動
+                        Call .Items.Add(New CmbItemPlus(enumTRIGGER.ZP_AUTO, My.Resources.Key_ZpTriggerAuto, ""))
+                    Case enumZpModeSelect.GROUP 'ZpModulePagingTypeConstants.Group(2)　グループ
                         ' Group triggers take the values 4 to 4 + PAGING_MODE_GROUP_IDX_MAX, and
                         ' the label shows a one-based group number. Index 0 gives value 4 and
                         ' group 1.
                         For w_idx = 0 To ModuleCommon.PAGING_MODE_GROUP_IDX_MAX
-                            Call .Items.Add(New CmbItemPlus(4 + w_idx, String.Format(My.Resources.Key_ZpTriggerGroup, w_idx + 1), ""))
+                            Call .Items.Add(New CmbItemPlus(enumTRIGGER.ZP_GROUP1 + w_idx, String.Format(My.Resources.Key_ZpTriggerGroup, w_idx + 1), ""))
                         Next
                     ' Any other paging mode leaves the list empty.
                     Case Else
                 End Select
             Else
-                Call .Items.Add(New CmbItemPlus(0, My.Resources.key_None, ""))
+                Call .Items.Add(New CmbItemPlus(enumTRIGGER.NONE, My.Resources.key_None, ""))
                 '---------------------------------------------------
                 '   入力種類が「ベットモジュール」の場合
                 '---------------------------------------------------
                 If w_Module = ModuleCommon.ModuleKindNo.Bet Then
                     ' The VOX trigger (value 1) is offered only for a Bet module.
-                    Call .Items.Add(New CmbItemPlus(1, My.Resources.key_Vox, ""))
+                    Call .Items.Add(New CmbItemPlus(enumTRIGGER.VOX, My.Resources.key_Vox, ""))
                 End If
                 '--------------------------------------------------------
                 '   カメラのループ(CinCh m_SetData.EnabledCinCh(ch))
@@ -246,7 +246,7 @@ ErrorHandler:
         wSdat = sdat.Item(rmNoIdx)
 
         Select Case wSdat.RmType.Type 'ZM型式選択確認
-            Case 0 'RM9011
+            Case RM_TYPE_ZM_9011 'RM9011
                 ' A switch index beyond this model's last switch returns False.
                 If swNoIdx <= ModuleCommon.ZM_9011_SWITCH_IDX_MAX Then
                     If wSdat.RmType.Zm9011(swNoIdx) = ModuleCommon.RM_SwType9011_Constants.Paging Then
@@ -254,14 +254,14 @@ ErrorHandler:
                     End If
                 End If
             ' RM9012 never offers a paging switch, and unknown types also return False.
-            Case 1 'RM9012
-            Case 2 'RM9013
+            Case RM_TYPE_ZM_9012 'RM9012
+            Case RM_TYPE_ZM_9013 'RM9013
                 If swNoIdx <= ModuleCommon.ZM_9013_SWITCH_IDX_MAX Then
                     If wSdat.RmType.Zm9013(swNoIdx) = ModuleCommon.RM_SwType9013_Constants.Paging Then
                         bRet = True
                     End If
                 End If
-            Case 3 'RM9014
+            Case RM_TYPE_ZM_9014 'RM9014
                 If swNoIdx <= ModuleCommon.ZM_9014_SWITCH_IDX_MAX Then
                     If wSdat.RmType.Zm9014(swNoIdx) = ModuleCommon.RM_SwType9014_Constants.Paging Then
                         bRet = True

@@ -26,21 +26,21 @@ Partial Public Class UserControlPaging
         Dim ret As Boolean = False
         Dim cnt As Integer
         Select Case m_SetData.Pagings.Common.ZpModulePaging.PagingMode
-            Case 0
+            Case ModuleCommon.enumZpModeSelect.MANUAL
                 '手動
                 trg = ModuleCommon.enumTRIGGER.ZP_MANUAL
                 cnt = CountSameTrigger(eidx, trg)
                 If cnt = 0 Then
                     ret = True
                 End If
-            Case 1
+            Case ModuleCommon.enumZpModeSelect.AUTO
                 '自動
                 trg = ModuleCommon.enumTRIGGER.ZP_AUTO
                 cnt = CountSameTrigger(eidx, trg)
                 If cnt = 0 Then
                     ret = True
                 End If
-            Case 2
+            Case ModuleCommon.enumZpModeSelect.GROUP
                 'グループ切替モード
                 trg = ModuleCommon.enumTRIGGER.ZP_GROUP1
                 Do
@@ -50,7 +50,7 @@ Partial Public Class UserControlPaging
                         Exit Do
                     End If
                     trg += 1
-                Loop While trg <= 11
+                Loop While trg <= ModuleCommon.enumTRIGGER.ZP_GROUP8
             ' Other modes need no free-trigger check, and trg is left as passed in.
             Case Else
                 ret = True
@@ -64,15 +64,15 @@ Partial Public Class UserControlPaging
         Dim inMdl As Integer = m_SetData.InputSetModule(m_SetData.Events(eIdx).Input - 1)
         If inMdl = ModuleCommon.enumMODULE.eZPOS Then
             Select Case m_SetData.Pagings.Common.ZpModulePaging.PagingMode
-                Case 0
+                Case ModuleCommon.enumZpModeSelect.MANUAL
                     '手動モード
-                    ret = 2
-                Case 1
+                    ret = ModuleCommon.enumTRIGGER.ZP_MANUAL
+                Case ModuleCommon.enumZpModeSelect.AUTO
                     '自動モード
-                    ret = 3
-                Case 2
+                    ret = ModuleCommon.enumTRIGGER.ZP_AUTO
+                Case ModuleCommon.enumZpModeSelect.GROUP
                     'グループ切り替えモード
-                    ret = 4
+                    ret = ModuleCommon.enumTRIGGER.ZP_GROUP1
                 ' Returns 0 for non-ZPOS modules or an unknown mode.
                 Case Else
             End Select

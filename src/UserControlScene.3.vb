@@ -375,7 +375,7 @@ ERROR_HANDLE:
                         ' Add SpEq No
                         curCode(idx) = ii
                         idx = idx + 1
-                        If idx > 10 Then
+                        If idx > SPEQ_PRESET_COMM_MAX Then
                             ' This leaves only the inner loop. The outer loop repeats the same
                             ' check to stop scanning.
                             Exit For
@@ -387,14 +387,14 @@ ERROR_HANDLE:
                 End If
             Next
 
-            If idx > 10 Then
+            If idx > SPEQ_PRESET_COMM_MAX Then
                 Exit For
             End If
         Next
 
         ' More than ten distinct presets across the enabled outputs is over the limit, whatever is
         ' already in the list.
-        If idx > 10 Then
+        If idx > SPEQ_PRESET_COMM_MAX Then
             Return False
         End If
 
@@ -423,7 +423,7 @@ ERROR_HANDLE:
         End If
 
         ' Check
-        If curMax > 10 Then
+        If curMax > SPEQ_PRESET_COMM_MAX Then
             Return False
         Else
             Return True
