@@ -34,7 +34,7 @@ Public Class FormStartMenu
         If strSetFileName <> "" Then
 
             'リモートHMIからの起動されていない場合はセットデータの変更チェック
-            If m_StartMenuFrom <> enumStartMenuFrom.START_REMOTE_HMI Then
+            If m_StartMenuFrom <> enumStartMenuFrom.UNUSED Then
                 'SetDataの変更チェック
                 ret = CheckSerializeSetDataNoEdit(m_SetData)
 

@@ -525,7 +525,7 @@ ErrorHandler:
                 For i = 0 To 31       'イベント数32であることに注意
                     'Vox Source=CH(=0) ,かつ CHナンバーがIdx=CH-1と一致すれば
                     If (m_SetData.Events(i).Input = idx + 1 AndAlso _
-                            m_SetData.Events(i).Trigger = Device01Trigger.VOX) Then
+                            m_SetData.Events(i).Trigger = enumTRIGGER.VOX) Then
                         'Vox OnOff=off
                         toEnabled = False   'チェックボックスEnable=false(変更不可)にする
                         m_SetData.Inputs(idx).D001.Vox.OnOff = False   'チェックフラグをOFFにする

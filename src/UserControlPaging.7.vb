@@ -33,7 +33,7 @@ Partial Public Class UserControlPaging
             w_Module = m_SetData.InputSetModule(m_SetData.Events(idx).Input - 1)
             ' A ZP module gets only the triggers for its paging mode, with no "none" entry. Every
             ' other module starts with "none" (value 0).
-            If w_Module = ModuleCommon.ModuleKindNo.ZP Then
+            If w_Module = ModuleCommon.enumMODULE.ZP001 Then
                 Select Case m_SetData.Pagings.Common.ZpModulePaging.PagingMode
                     Case enumZpModeSelect.MANUAL 'ZpModulePagingTypeConstants.Manual(0)　手動
                         Call .Items.Add(New CmbItemPlus(enumTRIGGER.ZP_MANUAL, My.Resources.Key_ZpTriggerManual, ""))
@@ -54,8 +54,8 @@ Partial Public Class UserControlPaging
                 '---------------------------------------------------
                 '   入力種類が「ベットモジュール」の場合
                 '---------------------------------------------------
-                If w_Module = ModuleCommon.ModuleKindNo.Bet Then
-                    ' The VOX trigger (value 1) is offered only for a Bet module.
+                If w_Module = ModuleCommon.enumMODULE.D001 Then
+                    ' The VOX trigger (value 1) is offered only for a D001 module.
                     Call .Items.Add(New CmbItemPlus(enumTRIGGER.VOX, My.Resources.key_Vox, ""))
                 End If
                 '--------------------------------------------------------
@@ -63,7 +63,7 @@ Partial Public Class UserControlPaging
                 '--------------------------------------------------------
                 For w_idx = 0 To 11
                     If m_SetData.EnabledCinCh(w_idx, True) = True Then
-                        Call .Items.Add(New CmbItemPlus(ModuleCommon.TriggerEventConstants.CINx1 + w_idx, My.Resources.key_CIn & (w_idx + 1).ToString, ""))
+                        Call .Items.Add(New CmbItemPlus(ModuleCommon.enumTRIGGER.CIN1 + w_idx, My.Resources.key_CIn & (w_idx + 1).ToString, ""))
                     End If
                 Next
                 '--------------------------------------------------------
@@ -71,26 +71,26 @@ Partial Public Class UserControlPaging
                 '--------------------------------------------------------
                 For w_idx = 0 To 11
                     If m_SetData.EnabledZminCh(w_idx, True, True) = True Then
-                        Call .Items.Add(New CmbItemPlus(ModuleCommon.TriggerEventConstants.ZminX1 + w_idx, My.Resources.Key_Zmin & (w_idx + 1).ToString, ""))
+                        Call .Items.Add(New CmbItemPlus(ModuleCommon.enumTRIGGER.ZMIN1 + w_idx, My.Resources.Key_Zmin & (w_idx + 1).ToString, ""))
                     End If
                 Next
 
                 '---------------------------------------------------
                 '   RmSwTriger固有のループ(RmNo,RmSwNo,PagingMode)
                 '---------------------------------------------------
-                If m_SetData.SlotSetModuleCount(ModuleCommon.ModuleKindNo.ZM) > 0 Then
+                If m_SetData.SlotSetModuleCount(ModuleCommon.enumMODULE.RC001) > 0 Then
                     slot = 0
                     For w_idx = 0 To ModuleCommon.RM_NUM_IDX_MAX 'RM装着枚数
                         For i = 0 To ModuleCommon.RM_SW_IDX_MAX
                             If m_SetData.EnabledRmSwNo(w_idx, i) = True Then
                                 If CheckRmPagingSwitch(w_idx, i, m_SetData.Rms) = True Then
-                                    Call .Items.Add(New CmbItemPlus(ModuleCommon.TriggerEventConstants.RmSwTrigger1 + slot, String.Format(My.Resources.Key_RmSwTrigger, m_SetData.Rms(w_idx).RmId - 1, i + 1), ""))
+                                    Call .Items.Add(New CmbItemPlus(ModuleCommon.enumTRIGGER.RM1SW1 + slot, String.Format(My.Resources.Key_RmSwTrigger, m_SetData.Rms(w_idx).RmId - 1, i + 1), ""))
                                 End If
                             End If
                             ' The slot counter advances for every rack and switch pair, even ones
                             ' that add no item, so a switch's trigger value depends only on its
-                            ' position: RmSwTrigger1 + rack index * (RM_SW_IDX_MAX + 1) + switch
-                            ' index. Rack 1, switch 0 always maps to RmSwTrigger1 + RM_SW_IDX_MAX
+                            ' position: RM1SW1 + rack index * (RM_SW_IDX_MAX + 1) + switch
+                            ' index. Rack 1, switch 0 always maps to RM1SW1 + RM_SW_IDX_MAX
                             ' + 1.
                             slot = slot + 1
                         Next
@@ -213,11 +213,11 @@ ErrorHandler:
             Else
                 wModule = m_SetData.InputSetModule(.Events(eidx).Input - 1)
                 Select Case wModule
-                    Case ModuleCommon.ModuleKindNo.ZP
+                    Case ModuleCommon.enumMODULE.ZP001
                         Select Case .Events(eidx).Trigger
                             ' With a ZP module, only the manual trigger hides the output. All
                             ' other triggers keep it visible.
-                            Case ModuleCommon.TriggerEventConstants.ZP_Manual
+                            Case ModuleCommon.enumTRIGGER.ZP_MANUAL
                                 bRet = False
                             Case Else
                         End Select
@@ -249,7 +249,7 @@ ErrorHandler:
             Case RM_TYPE_ZM_9011 'RM9011
                 ' A switch index beyond this model's last switch returns False.
                 If swNoIdx <= ModuleCommon.ZM_9011_SWITCH_IDX_MAX Then
-                    If wSdat.RmType.Zm9011(swNoIdx) = ModuleCommon.RM_SwType9011_Constants.Paging Then
+                    If wSdat.RmType.Zm9011(swNoIdx) = ModuleCommon.enumRmFactorSelect.PAGING_SWITCH Then
                         bRet = True
                     End If
                 End If
@@ -257,13 +257,13 @@ ErrorHandler:
             Case RM_TYPE_ZM_9012 'RM9012
             Case RM_TYPE_ZM_9013 'RM9013
                 If swNoIdx <= ModuleCommon.ZM_9013_SWITCH_IDX_MAX Then
-                    If wSdat.RmType.Zm9013(swNoIdx) = ModuleCommon.RM_SwType9013_Constants.Paging Then
+                    If wSdat.RmType.Zm9013(swNoIdx) = ModuleCommon.enumRmFactorSelect.PAGING_SWITCH Then
                         bRet = True
                     End If
                 End If
             Case RM_TYPE_ZM_9014 'RM9014
                 If swNoIdx <= ModuleCommon.ZM_9014_SWITCH_IDX_MAX Then
-                    If wSdat.RmType.Zm9014(swNoIdx) = ModuleCommon.RM_SwType9014_Constants.Paging Then
+                    If wSdat.RmType.Zm9014(swNoIdx) = ModuleCommon.enumRmFactorSelect.PAGING_SWITCH Then
                         bRet = True
                     End If
                 End If

@@ -62,7 +62,7 @@ Partial Public Class UserControlPaging
         Dim ret As Integer = 0
         ' Input is 1-based here, so callers must only pass events with Input > 0.
         Dim inMdl As Integer = m_SetData.InputSetModule(m_SetData.Events(eIdx).Input - 1)
-        If inMdl = ModuleCommon.enumMODULE.eZPOS Then
+        If inMdl = ModuleCommon.enumMODULE.ZP001 Then
             Select Case m_SetData.Pagings.Common.ZpModulePaging.PagingMode
                 Case ModuleCommon.enumZpModeSelect.MANUAL
                     '手動モード
@@ -73,7 +73,7 @@ Partial Public Class UserControlPaging
                 Case ModuleCommon.enumZpModeSelect.GROUP
                     'グループ切り替えモード
                     ret = ModuleCommon.enumTRIGGER.ZP_GROUP1
-                ' Returns 0 for non-ZPOS modules or an unknown mode.
+                ' Returns 0 for non-ZP001 modules or an unknown mode.
                 Case Else
             End Select
         End If
