@@ -58,7 +58,7 @@ Public Class ClassExportCsvFile
         For j = 0 To 8
             If j = 0 Then
                 AddDataTable(j, "Slot No")
-                a = ModuleSetFile.GetSlotAreaSize(8)
+                a = ModuleSetFile.GetSlotAreaSize(SLOT_A9000)
                 AddDataTable(a, "Size")
                 Write()
                 Call MainframeData()
@@ -77,17 +77,17 @@ Public Class ClassExportCsvFile
                 If sumflg(m) = False Then
                     '設定データの有効／無効チェック
                     Select Case m
-                        Case 0
+                        Case SLOT_D001T
                             alocate = CInt(D001tData(CInt(j)))
-                        Case 1
+                        Case SLOT_AN001T
                             alocate = CInt(An001tData(CInt(j)))
-                        Case 5
+                        Case SLOT_T001T
                             alocate = CInt(T001tData(CInt(j)))
-                        Case 4
+                        Case SLOT_C001T
                             alocate = CInt(C001tData(CInt(j)))
-                        Case 2
+                        Case SLOT_ZP001T
                             alocate = CInt(Zp001tData(CInt(j)))
-                        Case 6
+                        Case SLOT_RC001
                             alocate = CInt(Rc001tData(CInt(j)))
                     End Select
                     sumflg(m) = True
@@ -149,7 +149,7 @@ Public Class ClassExportCsvFile
             'モジュール情報
             '---------------------------------------------------------------------------
             .WriteComment("[MODULE SETTING]")
-            AddDataTable(ModuleSetFile.ChangeModuleW(8), "mainframe")
+            AddDataTable(ModuleSetFile.ChangeModuleW(SLOT_A9000), "mainframe")
             For i = 0 To (8 - 1)
                 str = String.Format("Slot#{0}", i + 1)
                 AddDataTable(ModuleSetFile.ChangeModuleW(m_cSetData.SlotSetModule(i)), str)
@@ -192,7 +192,7 @@ Public Class ClassExportCsvFile
                 Next
                 AddDataTable(bret, "INPUT ALL")
                 For it = 0 To (8 - 1)
-                    str = String.Format("INPUT {0}", CInt(it + 1))
+                    str = String.Format("INPUT {0}", it + 1)
                     AddDataTable(.Input(it), str)
                 Next
 
@@ -205,7 +205,7 @@ Public Class ClassExportCsvFile
                 Next
                 AddDataTable(bret, "OUTPUT ALL")
                 For it = 0 To (8 - 1)
-                    str = String.Format("OUTPUT {0}", CInt(it + 1))
+                    str = String.Format("OUTPUT {0}", it + 1)
                     AddDataTable(.Output(it), str)
                 Next
 
@@ -265,7 +265,7 @@ Public Class ClassExportCsvFile
             .WriteComment("[900 MODULE SETTING]")
 
             Dim dcs As ClassSetData = m_cSetData
-            AddDataTable(ModuleSetFile.ChangeAnalogModuleW(8), "Mainframe")
+            AddDataTable(ModuleSetFile.ChangeAnalogModuleW(SLOT_A9000), "Mainframe")
             For i = 0 To (8 - 1)
                 str = String.Format("Slot#{0}", i + 1)
                 AddDataTable(ModuleSetFile.ChangeAnalogModuleW(dcs.SlotSetModule(i)), str)
@@ -364,17 +364,17 @@ Public Class ClassExportCsvFile
                 For cnt As Integer = 0 To (8 - 1)
                     With m_cSetData.Scenes.Item(i).Input(cnt)
 
-                        str = String.Format("Scene InCh Vol Level Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene InCh Vol Level Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Volume.Level, str)
                         ' Scene In クロスポイント
                         For ccnt = 0 To (8 - 1)
-                            str = String.Format("Scene InCh CrossPoint ON/OFF Scene{0}Ch{1}outCh{2}", CInt(i + 1), CInt(cnt + 1), CInt(ccnt + 1))
+                            str = String.Format("Scene InCh CrossPoint ON/OFF Scene{0}Ch{1}outCh{2}", i + 1, cnt + 1, ccnt + 1)
                             AddDataTable(.CrossPoint.Bus(ccnt), str)
                         Next
 
                         ' Scene In クロスポイント レベル
                         For ccnt = 0 To (8 - 1)
-                            str = String.Format("Scene InCh CrossPoint ON/OFF Level Scene{0}Ch{1}outCh{2}", CInt(i + 1), CInt(cnt + 1), CInt(ccnt + 1))
+                            str = String.Format("Scene InCh CrossPoint ON/OFF Level Scene{0}Ch{1}outCh{2}", i + 1, cnt + 1, ccnt + 1)
                             AddDataTable(.CrossPoint.Level(ccnt), str)
                         Next
 
@@ -385,10 +385,10 @@ Public Class ClassExportCsvFile
                 For cnt = 0 To (8 - 1)
                     With m_cSetData.Scenes.Item(i).Output(cnt)
 
-                        str = String.Format("Scene OutCh On/Off Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh On/Off Scene{0}Ch{1}", i + 1, cnt + 1)
                         ' Output On/Off is always written as 1; the scene's own value is not read.
                         AddDataTable(1, str)
-                        str = String.Format("Scene OutCh Level Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh Level Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Volume.Level, str)
 
                     End With
@@ -402,23 +402,23 @@ Public Class ClassExportCsvFile
                     With m_cSetData.Scenes.Item(i).Output(cnt)
                         Call AudTone(.Tone)
 
-                        str = String.Format("Scene OutCh Loudbess Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh Loudbess Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Loudness.OnOff, str)
-                        str = String.Format("Scene OutCh SpPreseteq Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh SpPreseteq Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.SpeakerEq, str)
 
                         Call AudPeq(.Eq)
 
-                        str = String.Format("Scene OutCh HPF Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh HPF Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Filter.Hpf, str)
-                        str = String.Format("Scene OutCh LPF Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh LPF Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Filter.Lpf, str)
-                        str = String.Format("Scene OutCh COMP Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh COMP Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(.Compressor.Depth, str)
 
-                        str = String.Format("Scene OutCh DELAY On/Off Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh DELAY On/Off Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(ModuleSetFile.ChangeDelayTimeSwW(.Delay.Time), str)
-                        str = String.Format("Scene OutCh DELAY TIME Scene{0}Ch{1}", CInt(i + 1), CInt(cnt + 1))
+                        str = String.Format("Scene OutCh DELAY TIME Scene{0}Ch{1}", i + 1, cnt + 1)
                         AddDataTable(ModuleSetFile.ChangeDealyTimeTimeW(.Delay.Time), str)
 
                     End With
@@ -533,7 +533,7 @@ Public Class ClassExportCsvFile
         Dim bret As Integer = 0
 
         Dim str As String = Nothing
-        str = String.Format("[PAGING NO {0}]", CInt(num + 1))
+        str = String.Format("[PAGING NO {0}]", num + 1)
         m_cCsvOut.WriteComment(str)
 
 
@@ -546,8 +546,8 @@ Public Class ClassExportCsvFile
 
             Else
                 str = String.Format("InputCh")
-                chino = CInt(.Input - 1)
-                AddDataTable(CInt(chino + 1), str)
+                chino = .Input - 1
+                AddDataTable(chino + 1, str)
 
                 '-----------------------------------------------------------
                 'トリガー処理
@@ -569,27 +569,27 @@ Public Class ClassExportCsvFile
                     Case 4 To 11
                         AddDataTable("ZP=GROUP", str)
                         str = String.Format("GroupNo")
-                        group = CInt(.Trigger - 4)
-                        AddDataTable(CInt(group + 1), str)
+                        group = .Trigger - 4
+                        AddDataTable(group + 1, str)
 
                     ' C-INNo is 1-based here, so Trigger 14 gives C-INNo 3.
                     Case 12 To 23
                         AddDataTable("C-IN", str)
-                        cinno = CInt(.Trigger - 12)
+                        cinno = .Trigger - 12
                         str = String.Format("C-INNo")
-                        AddDataTable(CInt(cinno + 1), str)
+                        AddDataTable(cinno + 1, str)
 
                     Case 24 To 35
                         AddDataTable("ZM", str)
                         str = String.Format("ZM No")
-                        zm = CInt(.Trigger - 24)
-                        AddDataTable(CInt(zm + 1), str)
+                        zm = .Trigger - 24
+                        AddDataTable(zm + 1, str)
                     ' RM No is 1-based: Trigger 36 gives RM No 1 and Trigger 163 gives RM No 128.
                     Case 36 To 163
                         AddDataTable("RM", str)
                         str = String.Format("RM No")
-                        rm = CInt(.Trigger - 36)
-                        AddDataTable(CInt(rm + 1), str)
+                        rm = .Trigger - 36
+                        AddDataTable(rm + 1, str)
                 End Select
 
                 '-----------------------------------------------------------
@@ -613,7 +613,7 @@ Public Class ClassExportCsvFile
                 ' Busy-in columns exist only for ZM triggers, the same 24–35 range as above. zmN
                 ' picks that ZM's C-in entry, so Trigger 26 reads ZmCins item 2.
                 If (.Trigger >= 24) And (.Trigger <= 35) Then
-                    zmN = CInt(.Trigger - 24)
+                    zmN = .Trigger - 24
                     '-------------------------------------------------------
                     '現在のZMにタリーインがアサインされているか確認
                     '-------------------------------------------------------
@@ -637,7 +637,7 @@ Public Class ClassExportCsvFile
                             Case 1 To 12
 
                                 AddDataTable(bret, "BusyIn")
-                                cinno = CInt(.BusyInput - 1)
+                                cinno = .BusyInput - 1
                                 AddDataTable(cinno, "C-INNo")
 
                         End Select
@@ -667,7 +667,7 @@ Public Class ClassExportCsvFile
 
             Exit Function
         End If
-        str = String.Format("[MODULE D001T {0}]", CInt(no))
+        str = String.Format("[MODULE D001T {0}]", no)
         m_cCsvOut.WriteComment(str)
         alloc = m_cSetData.SlotSetInputChIndex(no - 1)
         ' A D001T slot covers two input channels, alloc and alloc + 1, so alloc must be 6 or less
@@ -678,7 +678,7 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
         For i = 0 To (32 - 1)
-            str = String.Format("[SCENE {0}]", CInt(i + 1))
+            str = String.Format("[SCENE {0}]", i + 1)
             m_cCsvOut.WriteComment(str)
             ' Columns are grouped by parameter, not by channel: both channels' phantom and
             ' sensitivity, then both channels' tone, EQ and filters, then VOX, then NOM.
@@ -742,7 +742,7 @@ Public Class ClassExportCsvFile
 
             Exit Function
         End If
-        str = String.Format("[MODULE AN001T {0}]", CInt(no))
+        str = String.Format("[MODULE AN001T {0}]", no)
         m_cCsvOut.WriteComment(str)
 
         alloc = m_cSetData.SlotSetInputChIndex(no - 1)
@@ -752,7 +752,7 @@ Public Class ClassExportCsvFile
 
         For i = 0 To (32 - 1)
 
-            str = String.Format("[SCENE {0}]", CInt(i + 1))
+            str = String.Format("[SCENE {0}]", i + 1)
             m_cCsvOut.WriteComment(str)
 
             For cnt = 0 To (2 - 1)
@@ -798,18 +798,18 @@ Public Class ClassExportCsvFile
         If no < 1 Then
             Exit Function
         End If
-        str = String.Format("[MODULE T001T {0}]", CInt(no))
+        str = String.Format("[MODULE T001T {0}]", no)
         m_cCsvOut.WriteComment(str)
         ' T001T takes its start from the output-channel index and follows the same two-channel
         ' rule as D001T.
-        alloc = m_cSetData.SlotSetOutputChIndex(CInt(no - 1))
+        alloc = m_cSetData.SlotSetOutputChIndex(no - 1)
 
         If (alloc + 1 > 7) Then
             Exit Function
         End If
 
         For i = 0 To (32 - 1)
-            str = String.Format("[SCENE {0}]", CInt(i + 1))
+            str = String.Format("[SCENE {0}]", i + 1)
             m_cCsvOut.WriteComment(str)
 
             For cnt = 0 To (2 - 1)
@@ -842,10 +842,10 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
 
-        Dim str As String = String.Format("[MODULE C001T {0}]", CInt(no))
+        Dim str As String = String.Format("[MODULE C001T {0}]", no)
         m_cCsvOut.WriteComment(str)
 
-        alloc = m_cSetData.SlotSetCinChIndex(CInt(no - 1))
+        alloc = m_cSetData.SlotSetCinChIndex(no - 1)
 
         ' A C001T slot covers eight C-in and eight C-out entries from its start index, and these
         ' must stay within 0–11. alloc 4 covers 4–11.
@@ -853,7 +853,7 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
 
-        allocout = m_cSetData.SlotSetCoutChIndex(CInt(no - 1))
+        allocout = m_cSetData.SlotSetCoutChIndex(no - 1)
         If (allocout + 7 > 11) Then
             Exit Function
         End If
@@ -887,17 +887,17 @@ Public Class ClassExportCsvFile
             Exit Function
         End If
 
-        str = String.Format("[MODULE ZP001T {0}]", CInt(no))
+        str = String.Format("[MODULE ZP001T {0}]", no)
         m_cCsvOut.WriteComment(str)
 
-        alloc = m_cSetData.SlotSetInputChIndex(CInt(no - 1))
+        alloc = m_cSetData.SlotSetInputChIndex(no - 1)
         ' A ZP001T slot uses a single input channel, so alloc may go up to 7.
         If (alloc > 7) Then
             Exit Function
         End If
 
         For ch = 0 To (32 - 1)
-            str = String.Format("[SCENE {0}]", CInt(ch + 1))
+            str = String.Format("[SCENE {0}]", ch + 1)
             m_cCsvOut.WriteComment(str)
 
             For sceChno = 0 To (1 - 1)
@@ -950,7 +950,7 @@ Public Class ClassExportCsvFile
     Private Sub RmCmn(ByVal rmNoIdx As Integer, ByVal arry(,) As Integer, ByRef sdat As ClassRmsData)
 
         Dim rmno As Integer = arry(rmNoIdx, 0)
-        Dim rmidx As Integer = arry(rmNoIdx, 1)
+        Dim rmInUse As Integer = arry(rmNoIdx, 1)
         Dim rm As ClassRmData
         Dim str As String
 
@@ -960,13 +960,13 @@ Public Class ClassExportCsvFile
 
             ' A flag other than 1 writes 0 for RM ON, while flag 1 writes the type plus one, so
             ' type 0 becomes 1. RM ADR is RmId - 1 either way, so id 1 is address 0.
-            If rmidx <> 1 Then
+            If rmInUse <> 1 Then
                 str = String.Format("RM ON ({0})", CObj(rmNoIdx))
                 AddDataTable(CObj(0), str)
 
                 'No
                 str = String.Format("RM ADR ({0})", CObj(rmNoIdx))
-                AddDataTable(CObj(CInt(rm.RmId - 1)), str)
+                AddDataTable(CObj(rm.RmId - 1), str)
 
                 str = String.Format("RM SW SETTING ({0})", CObj(rmNoIdx))
                 AddDataTable(ModuleSetFile.ChangeRmSwSelectionSystem(.SelectionSystem), str)
@@ -974,11 +974,11 @@ Public Class ClassExportCsvFile
 
                 ' ON
                 str = String.Format("RM ON ({0})", CObj(rmNoIdx))
-                AddDataTable(CObj(CInt(rm.RmType.Type + 1)), str)
+                AddDataTable(CObj(rm.RmType.Type + 1), str)
 
                 '' No
                 str = String.Format("RM ADR ({0})", CObj(rmNoIdx))
-                AddDataTable(CObj(CInt(rm.RmId - 1)), str)
+                AddDataTable(CObj(rm.RmId - 1), str)
 
                 '' Sw
                 str = String.Format("RM SW SETTING ({0})", CObj(rmNoIdx))
@@ -1025,19 +1025,19 @@ Public Class ClassExportCsvFile
                 ' For a kind outside 1–4 no Get call runs, so arry keeps the bytes from the
                 ' previous switch.
                 Select Case kinds
-                    Case 1
+                    Case FACTOR_SCENE_CHANGE
                         AddDataTable("CHANGE SCENE", str)
                         Call ModuleSetFile.GetRmSwSceneNo(rmNoIdx, i, sdat.Rms, arry)
 
-                    Case 3
+                    Case FACTOR_CROSS_POINT_CHANGE
                         AddDataTable("CHANGE CROSS POINT", str)
                         Call ModuleSetFile.GetRmSwCrossPointOnOff(rmNoIdx, i, sdat.Rms, arry)
 
-                    Case 2
+                    Case FACTOR_PAGING_SWITCH
                         AddDataTable("INITIATE PAGING", str)
                         Call ModuleSetFile.GetRmSwPagingEventNoIdx(rmNoIdx, i, sdat.Events, arry)
 
-                    Case 4
+                    Case FACTOR_POINT_CONTACT_SWITCH
                         AddDataTable("CHANGE C-OUT", str)
                         Call ModuleSetFile.GetRmSwCout(rmNoIdx, i, sdat.Rms, arry)
                 End Select
@@ -1061,10 +1061,10 @@ Public Class ClassExportCsvFile
         rm = sdat.Rm(rmNoIdx)
         ''kinds
         Select Case rm.RmType.Type
-            Case 0 'zm-9011
+            Case RM_TYPE_ZM_9011 'zm-9011
                 str = String.Format("RM KINDS:(ZM-9011)")
                 AddDataTable("VOL NONE", str)
-            Case 1 'zm-9012
+            Case RM_TYPE_ZM_9012 'zm-9012
                 str = String.Format("RM KINDS:(ZM-9012)  IN/OUT")
                 AddDataTable(rm.RmType.Zm9012.InOutVolumeSelect, str)
 
@@ -1085,11 +1085,11 @@ Public Class ClassExportCsvFile
                 str = String.Format("LED DISP")
                 AddDataTable(rm.RmType.Zm9012.AllocVolLed, str)
 
-            Case 2 'zm-9013
+            Case RM_TYPE_ZM_9013 'zm-9013
                 str = String.Format("RM KINDS(ZM-9013)")
                 AddDataTable("VOL NONE", str)
 
-            Case 3 'zm-9014
+            Case RM_TYPE_ZM_9014 'zm-9014
                 str = String.Format("RM KINDS(ZM-9014)  IN/OUT")
                 AddDataTable(rm.RmType.Zm9014.InOutVolumeSelect, str)
 
@@ -1211,7 +1211,7 @@ Public Class ClassExportCsvFile
         Select Case Local.Use
             Case 1
                 AddDataTable(CObj(Local.Selection), "SceneNo")
-            Case 0
+            Case CIN_USE_NONE
                 If m_cSetData.CheckReservedCinEventTrigger(cinidx, indx) = True Then
                     AddDataTable(CObj(indx), "eventIdx")
                     AddDataTable(CObj(Local.Selection), "CH No")
