@@ -1160,7 +1160,7 @@ Public Class FormBase
                 CommA9k.SpEqFilePath = sPathSpEqData
                 CommA9k.SpEqPresetNum = spEqPresetNum
 
-                CommA9k.Restore(sPathSetData, CType(m_SetData.Mode, Short), CByte(enumRestoreKind.KIND_FROMEPROM))
+                CommA9k.Restore(sPathSetData, CType(m_SetData.Mode, Short), CByte(SETTING_MODE_ALL))
 
                 ' The main form stays disabled until RestoreEnd calls SetFormEnable after the last
                 ' stage or on a failure.
@@ -1284,30 +1284,30 @@ Public Class FormBase
                         MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End Select
 
-            Case enumCOMMRESULT.FILE_ERR
+            Case enumCOMMRESULT.NG
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageDownloadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.NO_ACK
+            Case enumCOMMRESULT.NORES
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.BUSY
+            Case enumCOMMRESULT.CANCEL
                 progressbar.FormClose()
-            Case enumCOMMRESULT.VER_ERR
+            Case enumCOMMRESULT.NG_MODE
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageReadFileErrorMode
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.EEPROM_ERR
+            Case enumCOMMRESULT.NG_DATA
                 progressbar.FormClose()
-            Case enumCOMMRESULT.DEV_ERR
+            Case enumCOMMRESULT.NG_A9000
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageIllegalA900
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Case Else
                 progressbar.FormClose()
         End Select
-        ' The port is closed and the flag cleared for every status, including BUSY and EEPROM_ERR,
+        ' The port is closed and the flag cleared for every status, including CANCEL and NG_DATA,
         ' which show no message.
         CloseCommPort()
         m_Communication = False
@@ -1328,23 +1328,23 @@ Public Class FormBase
 
         Select Case status
             Case enumCOMMRESULT.OK
-            Case enumCOMMRESULT.FILE_ERR
+            Case enumCOMMRESULT.NG
                 sTemp = Reso.key_MessageUploadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.NO_ACK
+            Case enumCOMMRESULT.NORES
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.BUSY
-            Case enumCOMMRESULT.VER_ERR
+            Case enumCOMMRESULT.CANCEL
+            Case enumCOMMRESULT.NG_MODE
                 sTemp = Reso.key_MessageReadFileErrorMode
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.EEPROM_ERR
+            Case enumCOMMRESULT.NG_DATA
                 sTemp = Reso.key_MessageUploadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.VOL_ERR
+            Case enumCOMMRESULT.COMPOSITION_NG
                 sTemp = Reso.Key_MessageCompositionError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.DEV_ERR
+            Case enumCOMMRESULT.NG_A9000
                 sTemp = Reso.key_MessageIllegalA900
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Select
@@ -1358,7 +1358,7 @@ Public Class FormBase
             m_RestoreProc = enumRestoreProc.PROC_RESTORE_SPEQ
 
             CommA9k.FormSetting = Me
-            CommA9k.Restore(sPath, CType(m_SetData.Mode, Short), CByte(enumRestoreKind.KIND_FROMSPEQ))
+            CommA9k.Restore(sPath, CType(m_SetData.Mode, Short), CByte(SETTIMG_MODE_SPEQ))
 
         Else
             progressbar.FormClose()
@@ -1380,24 +1380,24 @@ Public Class FormBase
         Select Case status
             Case enumCOMMRESULT.OK
                 SendData()
-            Case enumCOMMRESULT.FILE_ERR
+            Case enumCOMMRESULT.NG
                 AdjustFormEnable()
                 sTemp = Reso.key_MessageAdjustError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.NO_ACK
+            Case enumCOMMRESULT.NORES
                 AdjustFormEnable()
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.BUSY
+            Case enumCOMMRESULT.CANCEL
                 AdjustFormEnable()
-            Case enumCOMMRESULT.VER_ERR
+            Case enumCOMMRESULT.NG_MODE
                 AdjustFormEnable()
-            Case enumCOMMRESULT.EEPROM_ERR
+            Case enumCOMMRESULT.NG_DATA
                 AdjustFormEnable()
         End Select
 
-        ' Any non-OK status closes the port and re-enables the main form. BUSY, VER_ERR and
-        ' EEPROM_ERR do this without a message.
+        ' Any non-OK status closes the port and re-enables the main form. CANCEL, NG_MODE and
+        ' NG_DATA do this without a message.
         If Not status = enumCOMMRESULT.OK Then
             CloseCommPort()
             Me.Enabled = True
@@ -1614,7 +1614,7 @@ Public Class FormBase
 
 
         CommA9k.FormSetting = Me
-        CommA9k.Backup(sPath, CType(m_SetData.Mode, Short), CInt(enumBackupKind.KIND_ALL))
+        CommA9k.Backup(sPath, CType(m_SetData.Mode, Short), CInt(SETTING_MODE_ALL))
 
 
         ' When the download was started from the start menu, the progress form is owned by that

@@ -81,10 +81,10 @@ Public Class FormSendScene
         ' byte 4.
         ret = Form.WriteSceneSetFile(tmpPath, (m_SceneNoSelectIdx + 1))
 
-        ' Only OK and ErrorWriteFile are handled. Any other result ends silently, with no upload
+        ' Only RET_WT_OK and RET_WT_NG are handled. Any other result ends silently, with no upload
         ' and no message.
         Select Case ret
-            Case CommCore.EnumRecv.OK
+            Case RET_WT_OK
                 m_Communication = True
                 Form.InitProgress()
                 m_RestoreProc = enumRestoreProc.PROC_RESTORE_SCENE
@@ -94,7 +94,7 @@ Public Class FormSendScene
                 ' This blocks until the progress dialog closes, so Restore has to be started
                 ' before it.
                 Form.progressbar.ShowDialog()
-            Case CommCore.EnumRecv.ErrorWriteFile
+            Case RET_WT_NG
                 CloseCommPort()
                 Dim strMsg = My.Resources.Key_MessageSceneWriteFileError
                 MessageBox.Show(strMsg, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -1825,21 +1825,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         NG_DATA
         COMPOSITION_NG
         NG_A9000
-        ' Names FormBase reads the ClassCommMng status codes (COM_*) under.
-        FILE_ERR = NG
-        NO_ACK = NORES
-        BUSY = CANCEL
-        VER_ERR = NG_MODE
-        EEPROM_ERR = NG_DATA
-        VOL_ERR = COMPOSITION_NG
-        DEV_ERR = NG_A9000
-    End Enum
-    Public Enum enumBackupKind
-        KIND_ALL = SETTING_MODE_ALL
-    End Enum
-    Public Enum enumRestoreKind
-        KIND_FROMEPROM = SETTING_MODE_ALL
-        KIND_FROMSPEQ = SETTIMG_MODE_SPEQ
     End Enum
     Public Enum enumCOMPDEPTH
         OFF
@@ -2536,9 +2521,6 @@ GETSPEQNUMBER_LOOP_EXIT:
     Public Enum enumMODE
         MATRIX
         MIXER
-        ' Bounds of an input's paging priority that is set (enumPRIORITYPAGING P01..P03).
-        CONSECUTIVE = enumPRIORITYPAGING.P01
-        BROADCAST = enumPRIORITYPAGING.P03
     End Enum
     Public Enum enumMODULE
         D001
@@ -2942,7 +2924,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         MAX
         Start = NO1
         [End] = NO32
-        Sub1 = NO1                                              'PowerOn holds the plain scene index
     End Enum
     Public Enum enumSENSITIVITY
         M10
@@ -3224,14 +3205,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         RM16SW7
         RM16SW8
         MAX
-        CIN_1To_12 = CIN1
-        CIN_9To_12 = CIN12
-        ZMIN_1To_12 = ZMIN1
-        ZMIN_9To_12 = ZMIN12
-        PMG_CONSECUTIVE = ZP_GROUP1                             'paging mode group triggers
-        PMG_BROADCAST = ZP_GROUP8
-        RM_CH1_ASW_01 = RM1SW1
-        RM_CH16_CSW_08 = RM16SW8
     End Enum
     Public Enum TriggerEventConstants
         ZP_Manual = enumTRIGGER.ZP_MANUAL
@@ -3248,13 +3221,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         ERR_OPEN_FILE_MODE = RET_RD_NG_APLMOD
         ERR_USE_NEW_VERSION = RET_RD_NG_VERSION
     End Enum
-    Public Class CommCore
-        ' Results of FormBase.WriteSceneSetFile.
-        Public Enum EnumRecv
-            OK = RET_WT_OK
-            ErrorWriteFile = RET_WT_NG
-        End Enum
-    End Class
     Public Enum enumVOXRELEASETIME
         P01
         P02

@@ -463,10 +463,10 @@ NOT_EXIST:
                 Select Case j
                     Case enumMODULE.ZP001
                         If m_SetData.EnabledInputCh(i - 1, True, False, True, True) = True Then
-                            ' Any mode whose value lies between CONSECUTIVE and BROADCAST
+                            ' Any mode whose value lies between P01 and P03
                             ' qualifies, including any enum members placed between them.
-                            If m_SetData.Pagings(i - 1) >= enumMODE.CONSECUTIVE AndAlso _
-                               m_SetData.Pagings(i - 1) <= enumMODE.BROADCAST Then
+                            If m_SetData.Pagings(i - 1) >= enumPRIORITYPAGING.P01 AndAlso _
+                               m_SetData.Pagings(i - 1) <= enumPRIORITYPAGING.P03 Then
                                 ' Inputs on the ZP module also need CheckInputZp to pass for this
                                 ' event. The call does not take i, so it gives the same answer for
                                 ' every ZP input in one pass.
@@ -478,8 +478,8 @@ NOT_EXIST:
                         End If
                     Case Else
                         If m_SetData.EnabledInputCh(i - 1, True, False, True, True) = True Then
-                            If m_SetData.Pagings(i - 1) >= enumMODE.CONSECUTIVE AndAlso _
-                               m_SetData.Pagings(i - 1) <= enumMODE.BROADCAST Then
+                            If m_SetData.Pagings(i - 1) >= enumPRIORITYPAGING.P01 AndAlso _
+                               m_SetData.Pagings(i - 1) <= enumPRIORITYPAGING.P03 Then
                                 .Items.Add(m_InputItems(i - 1 + 1))
                             End If
                         End If
@@ -573,46 +573,46 @@ NOT_EXIST:
                                 oItem.Ext = RESERVED
                             End If
                         End If
-                    Case enumTRIGGER.CIN_1To_12 To enumTRIGGER.CIN_9To_12
+                    Case enumTRIGGER.CIN1 To enumTRIGGER.CIN12
                         ' The event's own current trigger is never marked, so it does not show as
                         ' reserved against itself.
                         If m_SetData.Events(idx).Trigger <> oItem.Value Then
-                            ' The channel index is the offset from CIN_1To_12, so the CIN members
+                            ' The channel index is the offset from CIN1, so the CIN members
                             ' must be consecutive, and the first member gives channel 0. A direct
                             ' CIN reservation takes precedence and shows RESERVED_CIN. Use as
                             ' another event's trigger or as a busy input shows only RESERVED.
-                            If m_SetData.CheckReservedCin(oItem.Value - enumTRIGGER.CIN_1To_12) = True Then
+                            If m_SetData.CheckReservedCin(oItem.Value - enumTRIGGER.CIN1) = True Then
                                 oItem.Ext = RESERVED_CIN
-                            ElseIf m_SetData.CheckReservedCinEventTrigger(oItem.Value - enumTRIGGER.CIN_1To_12) = True Then
+                            ElseIf m_SetData.CheckReservedCinEventTrigger(oItem.Value - enumTRIGGER.CIN1) = True Then
                                 oItem.Ext = RESERVED
-                            ElseIf m_SetData.CheckReservedCinEventBusyInput(oItem.Value - enumTRIGGER.CIN_1To_12) = True Then
+                            ElseIf m_SetData.CheckReservedCinEventBusyInput(oItem.Value - enumTRIGGER.CIN1) = True Then
                                 oItem.Ext = RESERVED
                             End If
                         End If
-                    Case enumTRIGGER.ZMIN_1To_12 To enumTRIGGER.ZMIN_9To_12
+                    Case enumTRIGGER.ZMIN1 To enumTRIGGER.ZMIN12
                         If m_SetData.Events(idx).Trigger <> oItem.Value Then
-                            ' The index is the offset from ZMIN_1To_12. A direct Zmin reservation
+                            ' The index is the offset from ZMIN1. A direct Zmin reservation
                             ' shows RESERVED_ZMIN and wins over use as another event's trigger.
-                            If m_SetData.CheckReservedZmin(oItem.Value - enumTRIGGER.ZMIN_1To_12) = True Then
+                            If m_SetData.CheckReservedZmin(oItem.Value - enumTRIGGER.ZMIN1) = True Then
                                 oItem.Ext = RESERVED_ZMIN
-                            ElseIf m_SetData.CheckReservedZminEventTrigger(oItem.Value - enumTRIGGER.ZMIN_1To_12) = True Then
+                            ElseIf m_SetData.CheckReservedZminEventTrigger(oItem.Value - enumTRIGGER.ZMIN1) = True Then
                                 oItem.Ext = RESERVED
                             End If
                         End If
-                    Case enumTRIGGER.PMG_CONSECUTIVE To enumTRIGGER.PMG_BROADCAST
+                    Case enumTRIGGER.ZP_GROUP1 To enumTRIGGER.ZP_GROUP8
                         If m_SetData.Events(idx).Trigger <> oItem.Value Then
-                            ' The group index is the offset from PMG_CONSECUTIVE, so the first
+                            ' The group index is the offset from ZP_GROUP1, so the first
                             ' group gives 0.
-                            If m_SetData.CheckReservedPagingModeGroupTrigger(oItem.Value - enumTRIGGER.PMG_CONSECUTIVE) = True Then
+                            If m_SetData.CheckReservedPagingModeGroupTrigger(oItem.Value - enumTRIGGER.ZP_GROUP1) = True Then
                                 oItem.Ext = RESERVED
                             End If
                         End If
-                    Case enumTRIGGER.RM_CH1_ASW_01 To enumTRIGGER.RM_CH16_CSW_08
+                    Case enumTRIGGER.RM1SW1 To enumTRIGGER.RM16SW8
                         If m_SetData.Events(idx).Trigger <> oItem.Value Then
                             ' This is one flat index across all remote channels and switches,
-                            ' counted from RM_CH1_ASW_01. An enum member inserted inside the range
+                            ' counted from RM1SW1. An enum member inserted inside the range
                             ' shifts every later index.
-                            If m_SetData.CheckReservedRmAddressSwNoTrigger(oItem.Value - enumTRIGGER.RM_CH1_ASW_01) = True Then
+                            If m_SetData.CheckReservedRmAddressSwNoTrigger(oItem.Value - enumTRIGGER.RM1SW1) = True Then
                                 oItem.Ext = RESERVED
                             End If
 

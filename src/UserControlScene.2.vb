@@ -181,8 +181,8 @@ Partial Public Class UserControlScene
         ' one updates PowerOn.
         If power.Checked = False Then Exit Sub
         If m_SetData.Scenes.PowerOn <> idx Then
-            ' PowerOn holds the scene index shifted by enumScene.Sub1, not the plain index.
-            m_SetData.Scenes.PowerOn = idx + CInt(enumScene.Sub1)
+            ' PowerOn holds the plain scene index (offset NO1 = 0).
+            m_SetData.Scenes.PowerOn = idx + CInt(enumScene.NO1)
             ' A previous value inside Start..End names a scene row; otherwise the Last button is
             ' refreshed instead.
             If dispidx >= enumScene.Start And dispidx <= enumScene.End Then
