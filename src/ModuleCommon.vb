@@ -1523,7 +1523,7 @@ Module ModuleCommon
         ' inputs and in every SIMULTANEOUS remote switch. At the end, Paging.OnOff is set from
         ' EnabledPagingCh so that both agree.
         Dim i As Integer
-        Dim nValise As Integer = 0
+        Dim nCleared As Integer = 0
         ' A ZP001 input whose trigger is still MAX, which is outside the valid triggers, is set to
         ' ZP.
         If m_SetData.InputSetModule(idx) = enumMODULE.ZP001 AndAlso m_SetData.Pagings(idx) = enumPAGINGTRIGGER.MAX Then
@@ -1536,7 +1536,7 @@ Module ModuleCommon
                 If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                     m_SetData.EnabledOutputCh(i, True) = True Then
                     If m_SetData.Inputs.Item(idx).CrossPoint(i) Then
-                        nValise = nValise + 1
+                        nCleared = nCleared + 1
                     End If
                     m_SetData.Inputs.Item(idx).CrossPoint(i) = False
                 End If
@@ -1558,7 +1558,7 @@ Module ModuleCommon
                                     If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                                        m_SetData.EnabledOutputCh(i, True) = True Then
                                         If m_SetData.Rms(rmCount)(swCount)(idx)(i) Then
-                                            nValise = nValise + 1
+                                            nCleared = nCleared + 1
                                         End If
                                         m_SetData.Rms(rmCount)(swCount)(idx)(i) = False
                                     End If
@@ -1572,7 +1572,7 @@ Module ModuleCommon
                                     If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                                        m_SetData.EnabledOutputCh(i, True) = True Then
                                         If m_SetData.Rms(rmCount)(swCount)(idx)(i) Then
-                                            nValise = nValise + 1
+                                            nCleared = nCleared + 1
                                         End If
                                         m_SetData.Rms(rmCount)(swCount)(idx)(i) = False
                                     End If
@@ -1586,7 +1586,7 @@ Module ModuleCommon
                                     If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                                        m_SetData.EnabledOutputCh(i, True) = True Then
                                         If m_SetData.Rms(rmCount)(swCount)(idx)(i) Then
-                                            nValise = nValise + 1
+                                            nCleared = nCleared + 1
                                         End If
                                         m_SetData.Rms(rmCount)(swCount)(idx)(i) = False
                                     End If

@@ -656,13 +656,13 @@ L0:
 
     Private Sub UpdateSelectCh(ByVal chNo As Integer)
         'btn channel number
-        Dim chagne_ch As UserControlFishBoneMix = Nothing
-        Dim find_chage_ch As Boolean = False
-        find_chage_ch = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, chagne_ch)
-        Dim ButtonVol() As System.Windows.Forms.Button = {chagne_ch.ButtonOutVol1, chagne_ch.ButtonOutVol2, _
-                                                          chagne_ch.ButtonOutVol3, chagne_ch.ButtonOutVol4, _
-                                                          chagne_ch.ButtonOutVol5, chagne_ch.ButtonOutVol6, _
-                                                          chagne_ch.ButtonOutVol7, chagne_ch.ButtonOutVol8}
+        Dim fishBoneMix As UserControlFishBoneMix = Nothing
+        Dim fishBoneMixFound As Boolean = False
+        fishBoneMixFound = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, fishBoneMix)
+        Dim ButtonVol() As System.Windows.Forms.Button = {fishBoneMix.ButtonOutVol1, fishBoneMix.ButtonOutVol2, _
+                                                          fishBoneMix.ButtonOutVol3, fishBoneMix.ButtonOutVol4, _
+                                                          fishBoneMix.ButtonOutVol5, fishBoneMix.ButtonOutVol6, _
+                                                          fishBoneMix.ButtonOutVol7, fishBoneMix.ButtonOutVol8}
 
         ' Reselecting the current channel does nothing. Otherwise the previous highlight is
         ' cleared before the new one is set. chNo is 1-based, hence ButtonVol(chNo - 1).
@@ -680,14 +680,14 @@ L0:
         SelectCh("UserControlVolOut", "PanelVol", chNo, True)
 
         'btn channel number
-        chagne_ch.UpdateDispSelect(ButtonVol(chNo - 1))
+        fishBoneMix.UpdateDispSelect(ButtonVol(chNo - 1))
     End Sub
 
     Public Sub UpdateDisplay()
         If m_SetData Is Nothing Then Exit Sub
 
-        Dim chagne_ch As UserControlFishBoneMix = Nothing
-        Dim find_chage_ch As Boolean = False
+        Dim fishBoneMix As UserControlFishBoneMix = Nothing
+        Dim fishBoneMixFound As Boolean = False
         For idx As Integer = 0 To 7 Step 1
             UpdateVolume(idx)
             UpdateToneBass(idx)
@@ -707,9 +707,9 @@ L0:
         Else
             'condition reset
             SelectChNo = 0
-            find_chage_ch = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, chagne_ch)
-            If find_chage_ch Then
-                chagne_ch.UpdateDispNoSelect()
+            fishBoneMixFound = ClassWindowManager.GetInstance.GetUserControl("UserControlFishBoneMix", 1, fishBoneMix)
+            If fishBoneMixFound Then
+                fishBoneMix.UpdateDispNoSelect()
             End If
         End If
     End Sub
