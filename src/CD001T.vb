@@ -206,7 +206,7 @@ Public Class COutputChParam
   Public Sub FromSetData(ByRef src As ClassOutputData)
     ' outputData is the same object as src. Every value read below must lie in 0 to 255, or the
     ' CType to Byte fails.
-    Dim outputData As ClassOutputData = CType(src, ClassOutputData)
+    Dim outputData As ClassOutputData = src
 
 
     '---------------------------------------------------------------
@@ -278,7 +278,7 @@ Public Class COutputChParam
   Public Sub ToSetData(ByRef dest As ClassOutputData)
     ' outputData refers to dest itself, so the assignments below write straight into the caller's
     ' object.
-    Dim outputData As ClassOutputData = CType(dest, ClassOutputData)
+    Dim outputData As ClassOutputData = dest
 
 
     '---------------------------------------------------------------
@@ -825,7 +825,7 @@ Public Class CPagingEvent
     '※OFFは除く
     'バイナリは00->1 01->2 02->1+2 ・・・0C->1+2+3+4+5+6+7+8
     'IDは0->1 1->2 2->1+2 ・・・11->1+2+3+4+5+6+7+8
-    dest.Events(idx).Input = CInt(m_SoundSource + 1)
+    dest.Events(idx).Input = m_SoundSource + 1
 
     'ソースインデックス（０ベース）
     Dim zmIdx As Integer
@@ -840,7 +840,7 @@ Public Class CPagingEvent
 
         '接点No、閾値取得
         'ソースインデックス（０ベース）
-        zmIdx = CInt(m_SoundSource + 1 - 1)
+        zmIdx = m_SoundSource + 1 - 1
 
         '接点のON/OFF
         If m_TriggerNo1 = 1 Then
@@ -865,16 +865,16 @@ Public Class CPagingEvent
           Case 1    'ZP-CIN
             dest.Events(idx).Trigger = 3
           Case 2    'ZP-IN
-            dest.Events(idx).Trigger = CType((m_TriggerNo2 + 4), Integer)
+            dest.Events(idx).Trigger = m_TriggerNo2 + 4
         End Select
 
       Case 3    'ZP-CIN VOL WakeUp & Assign Enable & 接点入力
-        dest.Events(idx).Trigger = CType((m_TriggerNo1 + 12), Integer)
+        dest.Events(idx).Trigger = m_TriggerNo1 + 12
 
       Case 4    'ZM9001 & ZM9002
         Select Case m_TriggerNo1
           Case 0
-            dest.Events(idx).Trigger = CType((m_TriggerNo2 + 24), Integer)
+            dest.Events(idx).Trigger = m_TriggerNo2 + 24
           ' The offset mirrors the block size GetZmNoSwNo gives remote 0: six switches for Use 2
           ' and four for Use 3. Example: Use 2 and TriggerNo2 2 give Trigger 32.
           Case 1
@@ -925,7 +925,7 @@ Public Class CPagingEvent
       Case 0   '接点No.もしUSEが0ならBusyTriggerは常にOFF
         dest.Events(idx).BusyInput = 0
       Case 1
-        dest.Events(idx).BusyInput = CInt(m_BusyIn.Value + 1)
+        dest.Events(idx).BusyInput = m_BusyIn.Value + 1
     End Select
 
   End Sub

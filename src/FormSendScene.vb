@@ -117,7 +117,7 @@ Public Class FormSendScene
         ' Items.Clear in SetSceneSelectionComboBox raises this with index -1. Ignoring it keeps
         ' the stored selection for reloading.
         If cmb.SelectedIndex() < 0 Then Exit Sub
-        iScene = CType(cmb.SelectedIndex(), Integer)
+        iScene = cmb.SelectedIndex()
         '
 
         If m_SceneNoSelectIdx <> iScene Then

@@ -1304,7 +1304,6 @@ Module ModuleCommon
     End Function
     Public Function GetZmTitle(ByVal rmType As enumRmTypeItem, ByVal rmNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
         Dim resultNo As Integer
         Dim resultMaxNo As Integer
         Dim rm() As String
@@ -1319,19 +1318,14 @@ Module ModuleCommon
 
         ' Fills the resource format with the type name, rmNo and RmNum. Returns Nothing until
         ' m_SetData is loaded.
-        resultString = String.Format(My.Resources.Key_ZmLItem, rm(rmType), rmNo, resultMaxNo)
-
-        Return resultString
+        Return String.Format(My.Resources.Key_ZmLItem, rm(rmType), rmNo, resultMaxNo)
 
     End Function
     Public Function GetZmAdrCurrent(ByVal rmNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
 
         ' rmNo is one-based, so Rms is indexed with rmNo - 1.
-        resultString = String.Format(My.Resources.Key_ZmAdrCurrent, m_SetData.Rms(rmNo - 1).RmId - 1) 'ID=0入れる際は、-1してナサイ
-
-        Return resultString
+        Return String.Format(My.Resources.Key_ZmAdrCurrent, m_SetData.Rms(rmNo - 1).RmId - 1) 'ID=0入れる際は、-1してナサイ
     End Function
     ''' <summary>
     ''' rmNo and SwNo are one-based. Lists the switch's crosspoints that are on, skipping disabled
@@ -1498,23 +1492,17 @@ Module ModuleCommon
     End Function
     Public Function GetZmSlotNo(ByVal slNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
 
         ' slNo is zero-based and shown plus one. This returns Nothing until m_SetData is loaded,
         ' though the text does not use it.
-        resultString = String.Format(My.Resources.Key_ZmSlotNo, slNo + 1)
-
-        Return resultString
+        Return String.Format(My.Resources.Key_ZmSlotNo, slNo + 1)
     End Function
     Public Function GetCommComNo(ByVal comNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
 
         ' comNo is zero-based and shown plus one. This returns Nothing until m_SetData is loaded,
         ' which makes OpenCommPort fail before that.
-        resultString = String.Format(My.Resources.Key_CommCOM, comNo + 1)
-
-        Return resultString
+        Return String.Format(My.Resources.Key_CommCOM, comNo + 1)
     End Function
     '  Paging CH切替時の処理を行う（OnOffの状態に寄らず処理を行う）
     Public Sub UpdatePagingCh(ByVal idx As Integer)

@@ -116,7 +116,7 @@ Public Class UserControlPagingVol
         End If
         Dim cmb As ComboBox = CType(sender, ComboBox)
         Dim num As Integer = ModuleCommon.GetStringNumber(cmb.Name)
-        Dim idx As Integer = CInt(num - 1)
+        Dim idx As Integer = num - 1
         ' A cleared or empty list reports -1. Returning here keeps that from being stored as a
         ' tone value.
         If (cmb.SelectedIndex < 0) Then
@@ -144,7 +144,7 @@ Public Class UserControlPagingVol
         End If
         Dim cmb As ComboBox = CType(sender, ComboBox)
         Dim num As Integer = ModuleCommon.GetStringNumber(cmb.Name)
-        Dim idx As Integer = CInt(num - 1)
+        Dim idx As Integer = num - 1
         If (cmb.SelectedIndex < 0) Then
             Return
         End If
@@ -167,7 +167,7 @@ Public Class UserControlPagingVol
         End If
         Dim chk As CheckBox = CType(sender, CheckBox)
         Dim num As Integer = ModuleCommon.GetStringNumber(chk.Name)
-        Dim idx As Integer = CInt((num - 1))
+        Dim idx As Integer = num - 1
         ' Writing only on change stops re-entry when UpdateLoudness sets the partner's Checked.
         If (m_SetData.Pagings.Outputs.Item(idx).Loudness.OnOff <> chk.Checked) Then
             m_SetData.Pagings.Outputs.Item(idx).Loudness.OnOff = chk.Checked
@@ -185,7 +185,7 @@ Public Class UserControlPagingVol
         End If
         Dim box As PictureBox = CType(sender, PictureBox)
         Dim num As Integer = ModuleCommon.GetStringNumber(box.Name)
-        Dim idx As Integer = CInt((num - 1))
+        Dim idx As Integer = num - 1
         ' On the odd channel of a linked pair the slider follows the even channel, so input here
         ' is ignored. And evaluates both sides, so StereoLink is read for every channel.
         If Not ((idx Mod 2) = 0) And m_SetData.Outputs.StereoLink(idx) Then
@@ -212,7 +212,7 @@ Public Class UserControlPagingVol
         End If
         Dim box As PictureBox = CType(sender, PictureBox)
         Dim num As Integer = ModuleCommon.GetStringNumber(box.Name)
-        Dim idx As Integer = CInt((num - 1))
+        Dim idx As Integer = num - 1
         If Not ((idx Mod 2) = 0) And m_SetData.Outputs.StereoLink(idx) Then
             Return
         End If
@@ -247,7 +247,7 @@ Public Class UserControlPagingVol
         End If
         Dim panel As Panel = CType(sender, Panel)
         Dim num As Integer = ModuleCommon.GetStringNumber(panel.Name)
-        Dim idx As Integer = CInt((num - 1))
+        Dim idx As Integer = num - 1
         ' Same rule as dragging: the odd channel of a linked pair does not take clicks.
         If Not ((idx Mod 2) = 0) And m_SetData.Outputs.StereoLink(idx) Then
             Return

@@ -45,7 +45,7 @@ Partial Public Class UserControlScene
     Private Sub ButtonLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLoad.Click
         If m_SetData Is Nothing Then Exit Sub
         ' An m_SceneIndex outside Start..End means no scene is selected, so Load does nothing.
-        If CInt(m_SceneIndex) < enumScene.Start Or CInt(m_SceneIndex) > enumScene.End Then Exit Sub
+        If m_SceneIndex < enumScene.Start Or m_SceneIndex > enumScene.End Then Exit Sub
 
         '画面に編集データがある
         Editing = CheckEditingScenesData()
@@ -73,7 +73,7 @@ Partial Public Class UserControlScene
 
         If m_SetData Is Nothing Then Exit Sub
         ' An m_SceneIndex outside Start..End means no scene is selected, so Save does nothing.
-        If CInt(m_SceneIndex) < enumScene.Start Or CInt(m_SceneIndex) > enumScene.End Then Exit Sub
+        If m_SceneIndex < enumScene.Start Or m_SceneIndex > enumScene.End Then Exit Sub
 
         'SPLINEの連番チェック
         '　その画面にある連番と
@@ -206,7 +206,7 @@ Partial Public Class UserControlScene
         sidx = GetStringNumber(scene.Name)
         ' Control numbers in names start at 1, so Scene1 is slot 0.
         idx = sidx - 1
-        b = CInt(m_SceneIndex)
+        b = m_SceneIndex
 
         ' 表示なので
         ' シーンインデックスは表示上の位置から求める
@@ -279,7 +279,7 @@ Partial Public Class UserControlScene
         Dim lbl As Label = CType(sender, Label)
         sidx = GetStringNumber(lbl.Name)
         idx = sidx - 1
-        b = CInt(m_SceneIndex)
+        b = m_SceneIndex
 
         ' 表示なので
         ' シーンインデックスは表示上の位置から求める
@@ -477,7 +477,7 @@ Partial Public Class UserControlScene
         End If
 
         ' The enabled state of the names depends on the selected scene, not on idx.
-        Call UpdateSceneNameEnabled(CInt(m_SceneIndex))
+        Call UpdateSceneNameEnabled(m_SceneIndex)
     End Sub
 
     Private Sub UpdateSceneNo(ByVal idx As Integer)

@@ -68,7 +68,7 @@ Public Class UserControlZm9012
         ' Array order is channel 1 to 8, so the position equals the 0-based channel index.
         Dim CheckBackAlloc() As CheckBox = {CheckBoxAlloc1, CheckBoxAlloc2, CheckBoxAlloc3, CheckBoxAlloc4, CheckBoxAlloc5, CheckBoxAlloc6, CheckBoxAlloc7, CheckBoxAlloc8}
 
-        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.Volume(chIdx) = CBool(CheckBackAlloc(chIdx).Checked)
+        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.Volume(chIdx) = CheckBackAlloc(chIdx).Checked
         ' Stored data is written before this call, because the automatic LED choice inside reads
         ' Volume.
         UpdateAllocateVolLed(chIdx, CheckBackAlloc(chIdx).Checked)
@@ -435,7 +435,7 @@ Public Class UserControlZm9012
         ' Clears both the checkboxes and the stored Volume flags for all eight channels.
         For chIdx = LBound(Alllocated) To UBound(Alllocated)
             Alllocated(chIdx).Checked = False
-            m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.Volume(chIdx) = CBool(Alllocated(chIdx).Checked)
+            m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.Volume(chIdx) = Alllocated(chIdx).Checked
         Next
 
         For chIdx = LBound(AllocVolLed) To UBound(AllocVolLed)
