@@ -258,7 +258,7 @@ Public Class COutputChParam
     'Delay
     '41msは OFF
     '---------------------------------------------------------------
-    If outputData.Delay.Time = 41 Then
+    If outputData.Delay.Time = enumDELAYTIME.OFF Then
       ' A delay of 41 ms is the set data's off value. It is stored as switch 0 with time 0, and
       ' any other time turns the delay on.
       m_DelaySW = 0
@@ -331,7 +331,7 @@ Public Class COutputChParam
     If m_DelaySW = 0 Then
       ' With the switch off the time byte is ignored and the set data gets 41, so a nonzero stored
       ' time with switch 0 does not survive the round trip.
-      outputData.Delay.Time = 41
+      outputData.Delay.Time = enumDELAYTIME.OFF
     Else
       outputData.Delay.Time = m_DelayTime
     End If
@@ -590,7 +590,7 @@ Public Class CPagingEvent
       '----------------------------------
       m_Switch = 0
       m_SoundSource = CType(src.Events(idx).Input, Byte)
-      m_TriggerKind = 0
+      m_TriggerKind = TRIGGER_NONE
       m_TriggerNo1 = 0
       m_TriggerNo2 = 0
       For i As Integer = 0 To 7
@@ -625,12 +625,12 @@ Public Class CPagingEvent
     ' so both Select blocks must change together.
     Select Case src.Events(idx).Trigger
       Case 0      '無効 VOL WakeUp & Assign Inhibit
-        m_TriggerKind = 0
+        m_TriggerKind = TRIGGER_NONE
         m_TriggerNo1 = 0
         m_TriggerNo2 = 0
 
       Case 1      'VOX VOL WakeUp Inhibit
-        m_TriggerKind = 1
+        m_TriggerKind = TRIGGER_VOX
 
         '接点No、閾値取得
         'ソースインデックス（０ベース）
@@ -647,31 +647,31 @@ Public Class CPagingEvent
 
 
       Case 2      'ZP VOL WakeUp & Assign Enable
-        m_TriggerKind = 2
+        m_TriggerKind = TRIGGER_ZP
         m_TriggerNo1 = 0
         m_TriggerNo2 = 0
 
 
       Case 3      'ZP-CIN VOL WakeUp & Assign Enable & 接点入力
-        m_TriggerKind = 2
+        m_TriggerKind = TRIGGER_ZP
         m_TriggerNo1 = 1
         m_TriggerNo2 = 0
 
       Case 4 To 11    'ZP-IN VOL WakeUp & Assign Enable & SW入力
 
-        m_TriggerKind = 2
+        m_TriggerKind = TRIGGER_ZP
         m_TriggerNo1 = 2
         m_TriggerNo2 = CType((src.Events(idx).Trigger - 4), Byte)
 
 
       Case 12 To 23   'ZP-CIN VOL WakeUp & Assign Enable & 接点入力
-        m_TriggerKind = 3
+        m_TriggerKind = TRIGGER_CIN
         m_TriggerNo1 = CType((src.Events(idx).Trigger - 12), Byte)
         m_TriggerNo2 = 0
 
       Case 24 To 35   'ZM9001 & ZM9002
 
-        m_TriggerKind = 4
+        m_TriggerKind = TRIGGER_ZM9001_ZM9002
         ' m_TriggerNo1 and m_TriggerNo2 are Byte fields passed to ByRef Integer parameters, so VB
         ' copies them in and converts the results back to Byte on return.
         GetZmNoSwNo(src, src.Events(idx).Trigger - 24, m_TriggerNo1, m_TriggerNo2)
@@ -682,7 +682,7 @@ Public Class CPagingEvent
       Case 36 To 163  'RM用スイッチ
 
         '種別
-        m_TriggerKind = 5
+        m_TriggerKind = TRIGGER_ZM9011_ZM9014
         'RM ID（０ベース）
         m_TriggerNo1 = CType((m_SetData.Rms(CType(Math.Floor((src.Events(idx).Trigger - 36) / RM_SW_MAX), Integer)).RmId - 1), Byte)
         m_TriggerNo2 = CType(((src.Events(idx).Trigger - 36) Mod RM_SW_MAX), Byte)
@@ -832,10 +832,10 @@ Public Class CPagingEvent
 
     'トリガー種別
     Select Case m_TriggerKind
-      Case 0    '無効 VOL WakeUp & Assign Inhibit
+      Case TRIGGER_NONE    '無効 VOL WakeUp & Assign Inhibit
         dest.Events(idx).Trigger = 0
 
-      Case 1    'VOX VOL WakeUp Inhibit
+      Case TRIGGER_VOX    'VOX VOL WakeUp Inhibit
         dest.Events(idx).Trigger = 1
 
         '接点No、閾値取得
@@ -858,7 +858,7 @@ Public Class CPagingEvent
           dest.Pagings.TriggerThreshold(zmIdx) = 5
         End If
 
-      Case 2    'ZP VOL WakeUp & Assign Enable
+      Case TRIGGER_ZP    'ZP VOL WakeUp & Assign Enable
         Select Case m_TriggerNo1
           Case 0    'ZP
             dest.Events(idx).Trigger = 2
@@ -868,10 +868,10 @@ Public Class CPagingEvent
             dest.Events(idx).Trigger = m_TriggerNo2 + 4
         End Select
 
-      Case 3    'ZP-CIN VOL WakeUp & Assign Enable & 接点入力
+      Case TRIGGER_CIN    'ZP-CIN VOL WakeUp & Assign Enable & 接点入力
         dest.Events(idx).Trigger = m_TriggerNo1 + 12
 
-      Case 4    'ZM9001 & ZM9002
+      Case TRIGGER_ZM9001_ZM9002    'ZM9001 & ZM9002
         Select Case m_TriggerNo1
           Case 0
             dest.Events(idx).Trigger = m_TriggerNo2 + 24
@@ -888,7 +888,7 @@ Public Class CPagingEvent
             End Select
         End Select
 
-      Case 5  'RM用スイッチ
+      Case TRIGGER_ZM9011_ZM9014  'RM用スイッチ
         Dim rmIdx As Integer
         ' If no Rms entry has a matching ID, Trigger keeps its previous value.
         For rmIdx = 0 To RM_NUM_IDX_MAX
@@ -1330,7 +1330,7 @@ Public Class CD001T
     chIdx = src.SlotSetInputChIndex(SlotNo - 1)
     ' The module uses channels chIdx and chIdx + 1, so chIdx must be 6 or less to keep both within
     ' 0 to 7.
-    If chIdx + 1 > 7 Then Exit Sub
+    If chIdx + 1 > INPUT_CH_NO_MAX Then Exit Sub
 
 
     '---------------------------------------------------------------
@@ -1364,7 +1364,7 @@ Public Class CD001T
     'チャンネルの利用状況から取り込み先のインデックスに変換
     '---------------------------------------------------------------
     chIdx = dest.SlotSetInputChIndex(SlotNo - 1)
-    If chIdx + 1 > 7 Then Exit Sub
+    If chIdx + 1 > INPUT_CH_NO_MAX Then Exit Sub
 
 
     '---------------------------------------------------------------

@@ -295,12 +295,12 @@ Public Class ClassCommDrv
         ' frame is left incomplete.
         m_SendTimeOut = False
 
-        sendData(0) = &H10
+        sendData(0) = DLE
         If SendByte(sendData) = False Then
             Return False
         End If
 
-        sendData(0) = &H2
+        sendData(0) = STX
         If SendByte(sendData) = False Then
             Return False
         End If
@@ -313,18 +313,18 @@ Public Class ClassCommDrv
             ' The checksum covers data bytes only, not control bytes. A doubled DLE adds &H10
             ' twice, so data &H10 &H05 gives &H25.
             checksum += (sendData(0) And &HFF)
-            If sendData(0) = &H10 Then
-                checksum += &H10
+            If sendData(0) = DLE Then
+                checksum += DLE
                 If SendByte(sendData) = False Then
                     Return False
                 End If
             End If
         Next
-        sendData(0) = &H10
+        sendData(0) = DLE
         If SendByte(sendData) = False Then
             Return False
         End If
-        sendData(0) = &H3
+        sendData(0) = ETX
         If SendByte(sendData) = False Then
             Return False
         End If
@@ -471,7 +471,7 @@ Public Class ClassCommDrv
                             m_RcvData(m_RcvLen) = rcvByte
                             m_RcvState = enumRcvState.WAIT_DATA
                             m_RcvLen += 1
-                            m_AddData += &H10
+                            m_AddData += DLE
                             m_AddData += rcvByte And &HFF
 
                             If (m_AddData And &HF0000) Then

@@ -351,8 +351,8 @@ Public Class FormBase
 
         bResult = SerializeSetData(enumSetDataSaveType.SETDATA)
 
-        m_ModuleSetting = 0
-        m_InitWizardFrom = 1
+        m_ModuleSetting = enumModuleSetting.INITWIZARD
+        m_InitWizardFrom = enumInitWizardFrom.MENU
         FormInitWizard.StartInitWizard(m_SetData, Me)
 
     End Sub
@@ -363,7 +363,7 @@ Public Class FormBase
 
         Dim oFormModuleSetting As FormModuleSetting = New FormModuleSetting()
 
-        m_ModuleSetting = 1
+        m_ModuleSetting = enumModuleSetting.MODULESETTING
 
         With oFormModuleSetting
             .ShowDialog(Me)

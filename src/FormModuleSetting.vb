@@ -3,7 +3,7 @@ Public Class FormModuleSetting
     ''' 0 means closed some other way, 1 by OK, 2 by Cancel. FormClosing uses it to choose between
     ''' keeping, restoring or asking.
     ''' </summary>
-    Dim m_FormCloseFrom As Integer = 0
+    Dim m_FormCloseFrom As Integer = enumFormCloseFrom.NONE
 
     Public Sub New()
 
@@ -18,7 +18,7 @@ Public Class FormModuleSetting
         If m_SetData Is Nothing Then Exit Sub
 
         Dim bRet As Boolean = True
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         ' Saves the SETDATA state on open. FormClosing checks it and deserializes it when changes
         ' are discarded.
@@ -34,8 +34,8 @@ Public Class FormModuleSetting
         ' Nothing happens on close unless CheckSerializeSetData returns True.
         If bRet1 = True Then
             Select Case m_FormCloseFrom
-                Case 1
-                Case 2
+                Case enumFormCloseFrom.OK
+                Case enumFormCloseFrom.CANCEL
 
                     bRet = DeserializeSetData(enumSetDataSaveType.SETDATA)
 
@@ -57,7 +57,7 @@ Public Class FormModuleSetting
     End Sub
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
-        m_FormCloseFrom = 2
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL
         Me.Close()
     End Sub
 
@@ -68,7 +68,7 @@ Public Class FormModuleSetting
         Dim bRet As Boolean = False
 
         ' Must be set before Close so FormClosing keeps the edits without asking.
-        m_FormCloseFrom = 1
+        m_FormCloseFrom = enumFormCloseFrom.OK
 
         ' Pushes all 8 paging channels and the 8x8 crosspoint gains before the display is redrawn.
         For i = 0 To 7

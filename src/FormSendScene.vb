@@ -15,7 +15,7 @@ Public Class FormSendScene
 #End Region
 
 #Region "---- Form variables ----"
-    Private m_FormCloseFrom As Integer = 0
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE
 
     Private m_SceneSelectionItems() As String   'scene no
     Private m_SceneNoSelectIdx As Integer = 0
@@ -47,7 +47,7 @@ Public Class FormSendScene
             Exit Sub
         End If
 
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         UpdateDisplay()
         Exit Sub
@@ -64,9 +64,9 @@ Public Class FormSendScene
     Private Sub ButtonStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStart.Click
         Dim ret As Integer
 
-        m_FormCloseFrom = 4
+        m_FormCloseFrom = enumFormCloseFrom.START
         Dim tmpPath As String = ""
-        m_FormCloseFrom = 4
+        m_FormCloseFrom = enumFormCloseFrom.START
 
         Call OpenCommPort()
         If m_Connect = False Then
@@ -89,7 +89,7 @@ Public Class FormSendScene
                 Form.InitProgress()
                 m_RestoreProc = enumRestoreProc.PROC_RESTORE_SCENE
                 CommA9k.FormSetting = Me
-                CommA9k.Restore(tmpPath, CType(m_SetData.Mode, Short), 2, CByte(m_SceneNoSelectIdx))
+                CommA9k.Restore(tmpPath, CType(m_SetData.Mode, Short), SETTIMG_MODE_SCENE, CByte(m_SceneNoSelectIdx))
 
                 ' This blocks until the progress dialog closes, so Restore has to be started
                 ' before it.
@@ -102,7 +102,7 @@ Public Class FormSendScene
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
-        m_FormCloseFrom = 5
+        m_FormCloseFrom = enumFormCloseFrom.CLOSE
         Me.Close()
     End Sub
 

@@ -64,7 +64,7 @@ Public Class UserControlCout
 
                 ' Selection 8 is the first output entry (OUT1) and is kept only when none of
                 ' inputs 0-7 passes the same filter used to build the channel list.
-                Case 3
+                Case enumCOUTUSE.CHON
                     ' should be first item that can be changed to MixerPlay
                     m_SetData.Couts(idx).Selection = 8
                     For input = 0 To 7
@@ -74,7 +74,7 @@ Public Class UserControlCout
                         End If
                     Next
 
-                Case 2
+                Case enumCOUTUSE.LOADBANK
                     m_SetData.Couts(idx).Selection = 0
 
             End Select
@@ -98,7 +98,7 @@ Public Class UserControlCout
         If cmb.SelectedIndex < 0 Then
             Exit Sub
         End If
-        If m_SetData.Couts(idx).Use = 2 Then
+        If m_SetData.Couts(idx).Use = enumCOUTUSE.LOADBANK Then
             ' The channel list holds only enabled entries, so the combo index differs from
             ' Selection; matching the text against the full array recovers the 0-15 or 0-31 value.
             chbank_new = Array.IndexOf(m_BankSelectionItems, cmb.SelectedItem)
@@ -215,14 +215,14 @@ ErrHandle:
         If m_SetData.EnabledCoutCh(idx, True) Then
             Select Case (m_SetData.Couts(idx).Use)
 
-                Case 2
+                Case enumCOUTUSE.LOADBANK
                     ' Load Bank
                     SetBankSelectionComboBox(idx, cmbs(idx))
                     ' Selection must be 0-31 here; a larger value falls through to ErrHandle.
                     cmbs(idx).SelectedItem = m_BankSelectionItems(m_SetData.Couts(idx).Selection)
                     isup = True
 
-                Case 3
+                Case enumCOUTUSE.CHON
                     ' Mixer/Play
                     For input = 0 To 7
                         ' Entries are matched by text, so two channels with the same name both
@@ -344,7 +344,7 @@ ErrHandle:
 
             If (m_SetData.EnabledCoutCh(i, True)) Then
                 Select Case (m_SetData.Couts(i).Use)
-                    Case 3
+                    Case enumCOUTUSE.CHON
                         chsel = m_SetData.Couts(i).Selection
                         ' Only output targets 8-15 are passed on, shifted to 0-7; Selection 11
                         ' becomes output index 3.

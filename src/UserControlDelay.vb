@@ -64,7 +64,7 @@ Public Class UserControlDelay
             End If
             ' Time 41 is the OFF entry, so the combined 40 ms limit applies only when both
             ' channels of the pair carry a delay.
-            If Not (m_SetData.Outputs(idx).Delay.Time = 41) And Not (m_SetData.Outputs(idxLink).Delay.Time = 41) Then
+            If Not (m_SetData.Outputs(idx).Delay.Time = enumDELAYTIME.OFF) And Not (m_SetData.Outputs(idxLink).Delay.Time = enumDELAYTIME.OFF) Then
                 If (m_SetData.Outputs(idx).Delay.Time + m_SetData.Outputs(idxLink).Delay.Time) > 40 Then
                     ' The channel just set keeps its value and the partner absorbs the excess,
                     ' e.g. 30 ms here with 25 ms on the partner leaves the partner at 10 ms.
@@ -140,11 +140,11 @@ Public Class UserControlDelay
         Next
 
         ' ReDim with 41 gives 42 entries, indices 0 to 41.
-        ReDim m_DelayTimeItems(41)
+        ReDim m_DelayTimeItems(enumDELAYTIME.OFF)
         For i = 0 To 40
             m_DelayTimeItems(i) = i.ToString + My.Resources.key_Msec
         Next
-        m_DelayTimeItems(41) = My.Resources.key_Off
+        m_DelayTimeItems(enumDELAYTIME.OFF) = My.Resources.key_Off
     End Sub
 
     Private Sub UpdateDelayTime(ByVal idx As Integer)
@@ -202,7 +202,7 @@ ERR_H:
             For i = 20 To 0 Step -1
                 .Items.Add(m_DelayTimeItems(i))
             Next
-            .Items.Add(m_DelayTimeItems(41))
+            .Items.Add(m_DelayTimeItems(enumDELAYTIME.OFF))
             .EndUpdate()
         End With
     End Sub

@@ -103,7 +103,7 @@ Public Class UserControlEqOut
         ' Flat設定以外のEQ分の設定
         For idx = 0 To 11
             Select Case m_EqWork(idx).Type
-                Case 1	' PEQ
+                Case EQITEM_TYPE_PEQ	' PEQ
                     ' Gain index 12, the middle of the 25 gain steps, counts as flat. Flat or
                     ' disabled PEQ bands take no device slot.
                     If m_EqWork(idx).Enable = True And m_EqWork(idx).Gain <> 12 Then
@@ -115,7 +115,7 @@ Public Class UserControlEqOut
                                         m_EqWork(idx).Freq)
                         idxEq += 1
                     End If
-                Case 2	' HPF
+                Case EQITEM_TYPE_HPF	' HPF
                     If m_EqWork(idx).Enable = True Then
                         ' The device's HPF value 0 means off, so frequency index n is sent as n +
                         ' 1. For example, index 0 is sent as 1. GetEqData subtracts the 1 again.
@@ -123,7 +123,7 @@ Public Class UserControlEqOut
                                                m_EqWork(idx).Freq + 1)
                         idxHpf += 1
                     End If
-                Case 3	' LPF
+                Case EQITEM_TYPE_LPF	' LPF
                     If m_EqWork(idx).Enable = True Then
                         ' LPF frequency indexes 0-30 are sent unchanged. 31 is the off value, used
                         ' below.
@@ -160,12 +160,12 @@ Public Class UserControlEqOut
 
         ' With no enabled HPF band, 0 is sent so the device filter is switched off.
         If (idxHpf = 0) Then
-            AdjustFilterSettingHpf(m_Index, 0)
+            AdjustFilterSettingHpf(m_Index, enumHPF.OFF)
         End If
 
         ' With no enabled LPF band, 31 is sent so the device filter is switched off.
         If (idxLpf = 0) Then
-            AdjustFilterSettingLpf(m_Index, 31)
+            AdjustFilterSettingLpf(m_Index, enumLPF.OFF)
         End If
 
         AdjustSpeakerEqSetting(m_Index, m_SetData.Outputs.Item(m_Index).SpeakerEq)
@@ -237,20 +237,20 @@ Public Class UserControlEqOut
             cnt_max = GetTypeMax(val)
 
             Select Case val
-                Case 0  ' THROUGH
+                Case EQITEM_TYPE_THR  ' THROUGH
                     m_EqWork(idx).Type = val
-                Case 1  ' PEQ
+                Case EQITEM_TYPE_PEQ  ' PEQ
                     If cnt < cnt_max Then
                         ' The PEQ band takes the next free PEQ number, which equals the count of
                         ' other PEQ bands.
                         m_EqWork(idx).Index = cnt
                         m_EqWork(idx).Type = val
                     End If
-                Case 2  ' HPF
+                Case EQITEM_TYPE_HPF  ' HPF
                     If cnt < cnt_max Then
                         m_EqWork(idx).Type = val
                     End If
-                Case 3  ' LPF
+                Case EQITEM_TYPE_LPF  ' LPF
                     If cnt < cnt_max Then
                         m_EqWork(idx).Type = val
                     End If
@@ -577,7 +577,7 @@ Public Class UserControlEqOut
             ComboBoxQ1.Visible = False
             CheckBoxEnable1.Visible = False
             Select Case m_SpEqFixData.GetSpEqTYpe(spidx, idx)
-                Case 1  ' PEQ
+                Case EQITEM_TYPE_PEQ  ' PEQ
                     LabelTypeValue.Visible = True
                     PictureBoxType1.Visible = True
                     LabelFreqValue.Visible = True
@@ -585,7 +585,7 @@ Public Class UserControlEqOut
                     LabelQValue.Visible = True
 
                     UpdateSpEqFixData(idx)
-                Case 2  ' HPF
+                Case EQITEM_TYPE_HPF  ' HPF
                     LabelTypeValue.Visible = True
                     PictureBoxType1.Visible = True
                     LabelFreqValue.Visible = True
@@ -593,7 +593,7 @@ Public Class UserControlEqOut
                     LabelQValue.Visible = False
 
                     UpdateSpEqFixData(idx)
-                Case 3  ' LPF
+                Case EQITEM_TYPE_LPF  ' LPF
                     LabelTypeValue.Visible = True
                     PictureBoxType1.Visible = True
                     LabelFreqValue.Visible = True
@@ -653,13 +653,13 @@ Public Class UserControlEqOut
         End If
         ' 表示を更新
         Select Case itype
-            Case 1  ' PEQ
+            Case EQITEM_TYPE_PEQ  ' PEQ
                 LabelTypeValue.Text = My.Resources.key_Peq
                 PictureBoxType1.BackgroundImage = My.Resources.PEQ
-            Case 2  ' HPF
+            Case EQITEM_TYPE_HPF  ' HPF
                 LabelTypeValue.Text = My.Resources.key_Hpf6dB
                 PictureBoxType1.BackgroundImage = My.Resources.HPF6dB
-            Case 3  ' LPF
+            Case EQITEM_TYPE_LPF  ' LPF
                 LabelTypeValue.Text = My.Resources.key_Lpf6dB
                 PictureBoxType1.BackgroundImage = My.Resources.Lpf6dB
             Case Else
@@ -699,13 +699,13 @@ ERROR_:
         On Error GoTo ERROR_
 
         Select Case m_EqWork(idx).Type
-            Case 1	' PEQ
+            Case EQITEM_TYPE_PEQ	' PEQ
                 PictureBoxType1.BackgroundImage = My.Resources.PEQ
                 PictureBoxType1.Visible = True
-            Case 2	' HPF
+            Case EQITEM_TYPE_HPF	' HPF
                 PictureBoxType1.BackgroundImage = My.Resources.HPF6dB
                 PictureBoxType1.Visible = True
-            Case 3	' LPF
+            Case EQITEM_TYPE_LPF	' LPF
                 PictureBoxType1.BackgroundImage = My.Resources.Lpf6dB
                 PictureBoxType1.Visible = True
             Case Else
@@ -725,21 +725,21 @@ ERROR_:
         On Error GoTo ERROR_
 
         Select Case m_EqWork(idx).Type
-            Case 1	' PEQ, THROUGHの場合選択できないようにする。
+            Case EQITEM_TYPE_PEQ	' PEQ, THROUGHの場合選択できないようにする。
                 ' コンボボックスのアイテム設定
                 SetFreqComboBox(idx, ComboBoxFreq1)
 
                 ' User controlの表示を更新
                 ComboBoxFreq1.SelectedItem = m_FreqItems(m_EqWork(idx).Freq)
                 ComboBoxFreq1.Visible = True
-            Case 2	' HPF, THROUGHの場合選択できないようにする。
+            Case EQITEM_TYPE_HPF	' HPF, THROUGHの場合選択できないようにする。
                 ' コンボボックスのアイテム設定
                 SetFreqComboBox(idx, ComboBoxFreq1)
 
                 ' User controlの表示を更新
                 ComboBoxFreq1.SelectedItem = m_FreqItems(m_EqWork(idx).Freq)
                 ComboBoxFreq1.Visible = True
-            Case 3	' LPF, THROUGHの場合選択できないようにする。
+            Case EQITEM_TYPE_LPF	' LPF, THROUGHの場合選択できないようにする。
                 ' コンボボックスのアイテム設定
                 SetFreqComboBox(idx, ComboBoxFreq1)
 
@@ -764,7 +764,7 @@ ERROR_:
 
         ' PEQ以外の場合選択できないようにする。
         Select Case m_EqWork(idx).Type
-            Case 1  ' PEQ
+            Case EQITEM_TYPE_PEQ  ' PEQ
                 ' コンボボックスのアイテム設定
                 SetGainComboBox(idx, ComboBoxGain1)
 
@@ -788,7 +788,7 @@ ERROR_:
         On Error GoTo ERROR_
 
         Select Case m_EqWork(idx).Type
-            Case 1  ' PEQ
+            Case EQITEM_TYPE_PEQ  ' PEQ
                 ' コンボボックスのアイテム設定
                 SetQComboBox(idx, ComboBoxQ1)
 
@@ -813,7 +813,7 @@ ERROR_:
 
         ' THROUGHの場合選択できないようにする。
         Select Case m_EqWork(idx).Type
-            Case 1, 2, 3    ' PEQ, HPF, LPF以外の場合選択できない
+            Case EQITEM_TYPE_PEQ, EQITEM_TYPE_HPF, EQITEM_TYPE_LPF    ' PEQ, HPF, LPF以外の場合選択できない
                 ' User controlの表示を更新
                 CheckBoxEnable1.Checked = m_EqWork(idx).Enable
                 CheckBoxEnable1.Visible = True
@@ -880,17 +880,17 @@ ERROR_:
             .BeginUpdate()
             .Items.Clear()
             Select Case m_EqWork(idx).Type
-                Case 0	' THROUGH
-                Case 1  ' PEQ
+                Case EQITEM_TYPE_THR	' THROUGH
+                Case EQITEM_TYPE_PEQ  ' PEQ
                     ' Listed from index 30 down to 0, so the highest value appears first.
                     For i = 30 To 0 Step -1
                         .Items.Add(m_FreqItems(i))
                     Next
-                Case 2	' HPF
+                Case EQITEM_TYPE_HPF	' HPF
                     For i = 30 To 0 Step -1
                         .Items.Add(m_FreqItems(i))
                     Next
-                Case 3	' LPF
+                Case EQITEM_TYPE_LPF	' LPF
                     For i = 30 To 0 Step -1
                         .Items.Add(m_FreqItems(i))
                     Next
@@ -976,7 +976,7 @@ ERROR_:
                         m_EqWork(idx).Index = idxfrom
                         ' Load order is always PEQ bands, then HPF, then LPF. Earlier user
                         ' ordering is not kept.
-                        m_EqWork(idx).Type = 1 ' PEQ
+                        m_EqWork(idx).Type = EQITEM_TYPE_PEQ ' PEQ
                         m_EqWork(idx).Freq = .Eq(idxfrom).Freq
                         m_EqWork(idx).Gain = .Eq(idxfrom).Gain
                         m_EqWork(idx).Q = .Eq(idxfrom).Q
@@ -987,8 +987,8 @@ ERROR_:
             End If
 
             ' set hpf.
-            If (.Filter.Hpf <> 0) Then
-                m_EqWork(idx).Type = 2 ' HPF
+            If (.Filter.Hpf <> enumHPF.OFF) Then
+                m_EqWork(idx).Type = EQITEM_TYPE_HPF ' HPF
                 ' Reverses the +1 offset: device value 5 becomes frequency index 4.
                 m_EqWork(idx).Freq = .Filter.Hpf - 1
                 m_EqWork(idx).Enable = True
@@ -996,8 +996,8 @@ ERROR_:
             End If
 
             ' set lpf.
-            If .Filter.Lpf <> 31 Then
-                m_EqWork(idx).Type = 3 ' LPF
+            If .Filter.Lpf <> enumLPF.OFF Then
+                m_EqWork(idx).Type = EQITEM_TYPE_LPF ' LPF
                 m_EqWork(idx).Freq = .Filter.Lpf
                 m_EqWork(idx).Enable = True
                 idx = idx + 1
@@ -1026,7 +1026,7 @@ ERROR_:
             .Filter.Clear()
             For idx = 0 To 11
                 Select Case m_EqWork(idx).Type
-                    Case 1	' PEQ
+                    Case EQITEM_TYPE_PEQ	' PEQ
                         If (m_EqWork(idx).Enable = True _
                                 And m_EqWork(idx).Gain <> 12) Then
                             .Eq(idxto).Freq = m_EqWork(idx).Freq
@@ -1036,11 +1036,11 @@ ERROR_:
                             .Eq.OnOff = True
                             idxto = idxto + 1
                         End If
-                    Case 2 'HPF
+                    Case EQITEM_TYPE_HPF 'HPF
                         If (m_EqWork(idx).Enable = True) Then
                             .Filter.Hpf = m_EqWork(idx).Freq + 1
                         End If
-                    Case 3 'LPF
+                    Case EQITEM_TYPE_LPF 'LPF
                         If (m_EqWork(idx).Enable = True) Then
                             .Filter.Lpf = m_EqWork(idx).Freq
                         End If
@@ -1129,20 +1129,20 @@ ERROR_:
         Dim speakercntTemp As Integer
 
         Select Case iType
-            Case 0  'THROUGH
+            Case EQITEM_TYPE_THR  'THROUGH
                 ' THROUGH has no limit beyond the 12 bands.
                 cnt = 12
-            Case 1  'PEQ
+            Case EQITEM_TYPE_PEQ  'PEQ
                 ' スピーカーが決定してないと値がない 
                 speakercnt = m_SetData.Outputs.Item(m_Index).SpeakerEq
                 m_SpEqFixData.GetSpEqItemNumber(speakercnt, speakercntTemp)
                 ' PEQ bands share the device slots with the preset's reserved bands. For example,
                 ' a maximum of 10 with 3 reserved allows 7.
                 cnt = m_SpEqFixData.GetPeqItemMax() - speakercntTemp
-            Case 2
+            Case EQITEM_TYPE_HPF
                 ' At most one HPF and one LPF, matching the single device filter of each kind.
                 cnt = 1
-            Case 3
+            Case EQITEM_TYPE_LPF
                 cnt = 1
         End Select
 
@@ -1196,7 +1196,7 @@ ERROR_:
         Dim ClassEqUpdate As New ClassAdjustData
         ' データ作成.
 
-        ClassEqUpdate.Command = 161
+        ClassEqUpdate.Command = COMM_CMD_EQ
         ClassEqUpdate.DataLength = 7
         ClassEqUpdate(0) = 1
         ClassEqUpdate(1) = CByte(chidx)
@@ -1248,7 +1248,7 @@ ERROR_:
         Dim ClassEqUpdate As New ClassAdjustData
         ' データ作成.
 
-        ClassEqUpdate.Command = 161
+        ClassEqUpdate.Command = COMM_CMD_EQ
         ClassEqUpdate.DataLength = 7
         ClassEqUpdate(0) = 1
         ClassEqUpdate(1) = CByte(chidx)
@@ -1282,7 +1282,7 @@ ERROR_:
         Dim ClassEqUpdate As New ClassAdjustData
         ' データ作成.
 
-        ClassEqUpdate.Command = 162
+        ClassEqUpdate.Command = COMM_CMD_FILTER
         ClassEqUpdate.DataLength = 4
         ClassEqUpdate(0) = 1
         ClassEqUpdate(1) = CByte(chidx)
@@ -1313,7 +1313,7 @@ ERROR_:
         Dim ClassEqUpdate As New ClassAdjustData
         ' データ作成.
 
-        ClassEqUpdate.Command = 162
+        ClassEqUpdate.Command = COMM_CMD_FILTER
         ClassEqUpdate.DataLength = 4
         ClassEqUpdate(0) = 1
         ClassEqUpdate(1) = CByte(chidx)
@@ -1344,7 +1344,7 @@ ERROR_:
         Dim ClassEqUpdate As New ClassAdjustData
         ' データ作成.
 
-        ClassEqUpdate.Command = 173
+        ClassEqUpdate.Command = COMM_CMD_SPEAKEREQ
         ClassEqUpdate.DataLength = 2
         ClassEqUpdate(0) = CByte(chidx)
         ClassEqUpdate(1) = CByte(ival)

@@ -773,7 +773,7 @@ Partial Public Class UserControlPaging
         ' Trigger is reset only in the shared settings held in ModuleCommon.m_SetData. Hiding the
         ' combo box on the next line does not change its selected item, so the box still shows its
         ' old choice if it is made visible again without being set from Trigger.
-        ModuleCommon.m_SetData.Events(eidx).Trigger = 0
+        ModuleCommon.m_SetData.Events(eidx).Trigger = enumTRIGGER.NONE
         ComboBoxTrigger(eidx).Visible = False
 
         ' This loop clears the event's output flags Events(eidx)(0 to InputNo - 1), as the other

@@ -640,7 +640,7 @@ ErrHndl:
         cdata = New ClassAdjustData
 
         ' The payload is 1, the channel index 0..7, and the table entry for the fader.
-        cdata.Command = 150
+        cdata.Command = COMM_CMD_CHFADER_PERDB
         cdata.DataLength = 3
         cdata(0) = 1
         cdata(1) = CByte(chidx)
@@ -659,7 +659,7 @@ ErrHndl:
         End If
         cdata = New ClassAdjustData
 
-        cdata.Command = 170
+        cdata.Command = COMM_CMD_TONE
         cdata.DataLength = 4
         cdata(0) = 1
         cdata(1) = CByte(chidx)
@@ -680,7 +680,7 @@ ErrHndl:
         End If
         cdata = New ClassAdjustData
 
-        cdata.Command = 170
+        cdata.Command = COMM_CMD_TONE
         cdata.DataLength = 4
         cdata(0) = 1
         cdata(1) = CByte(chidx)
@@ -698,7 +698,7 @@ ErrHndl:
 
         cdata = New ClassAdjustData
 
-        cdata.Command = 171
+        cdata.Command = COMM_CMD_LOUDNESS
         cdata.DataLength = 3
         cdata(0) = 1
         cdata(1) = CByte(chidx)

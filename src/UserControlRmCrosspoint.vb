@@ -312,7 +312,7 @@ Public Class UserControlRmCrosspoint
         ' Only the first matching input counts: its MonitorOut value names the output column to
         ' hide for every input. If none matches, inputSetting stays -1 and no column is hidden.
         For chIdx = 0 To 7
-            If m_SetData.InputSetModule(chIdx) = 1 Then
+            If m_SetData.InputSetModule(chIdx) = enumMODULE.AN001 Then
                 If m_SetData.Inputs(chIdx).An001.OnOff = True Then
                     If m_SetData.Inputs(chIdx).An001.OutputCh <> 8 Then
                         inputSetting = m_SetData.Inputs(chIdx).An001.MonitorOut - 0

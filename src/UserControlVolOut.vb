@@ -580,7 +580,7 @@ L0:
 
         ' Command 145 with three bytes: 1, the channel index 0..7, then the table position. For
         ' example, fader 161 sends 126.
-        adj.Command = 145
+        adj.Command = COMM_CMD_CHFADER
         adj.DataLength = 3
         adj(0) = 1  '7set
         adj(1) = CByte(chidx)   '7set
@@ -602,7 +602,7 @@ L0:
 
         ' Command 170 carries both tone controls. Byte 2 picks bass (0) or treble (1, in
         ' AdjustToneControlTreble), and byte 3 is the value 0..24, where 12 is 0 dB.
-        adj.Command = 170
+        adj.Command = COMM_CMD_TONE
         adj.DataLength = 4
         adj(0) = 1  '7set
         adj(1) = CByte(chidx)       '7set
@@ -622,7 +622,7 @@ L0:
 
         Dim adj As New ClassAdjustData
 
-        adj.Command = 170
+        adj.Command = COMM_CMD_TONE
         adj.DataLength = 4
         adj(0) = 1  '7set
         adj(1) = CByte(chidx)       '7set
@@ -639,7 +639,7 @@ L0:
 
         Dim adj As New ClassAdjustData
 
-        adj.Command = 171
+        adj.Command = COMM_CMD_LOUDNESS
         adj.DataLength = 3
         adj(0) = 1  '7set
         adj(1) = CByte(chidx)    '7set

@@ -21,8 +21,8 @@ Public Class UserControlZm9012
     Private Sub RadioButtonVolIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonVolIn.Click
         ' Stored before the redraw because UpdateAllocationVolSelVisible reads InOutVolumeSelect
         ' to choose between the input and output enabled channels.
-        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect = 0
-        UpdateInOutVolSelect(0)
+        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect = enumRmInOutVolumeSelect.IN_VOLUME
+        UpdateInOutVolSelect(enumRmInOutVolumeSelect.IN_VOLUME)
 
         'アロケーションクリア
         ClearAllocationVolLed()
@@ -36,8 +36,8 @@ Public Class UserControlZm9012
     Private Sub RadioButtonVolOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonVolOut.Click
         ' Stored before the redraw for the same reason as the input case; 1 selects the output
         ' enabled channels.
-        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect = 1
-        UpdateInOutVolSelect(1)
+        m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect = enumRmInOutVolumeSelect.OUT_VOLUME
+        UpdateInOutVolSelect(enumRmInOutVolumeSelect.OUT_VOLUME)
 
         'アロケーションクリア
         ClearAllocationVolLed()
@@ -118,7 +118,7 @@ Public Class UserControlZm9012
     '==========================================================
     Private Sub UpdateInOutVolSelect(ByVal VolSel As Integer)
         ' Any value other than 0 shows as output.
-        If VolSel = 0 Then
+        If VolSel = enumRmInOutVolumeSelect.IN_VOLUME Then
             RadioButtonVolIn.Checked = True
             RadioButtonVolOut.Checked = False
         Else
@@ -340,7 +340,7 @@ Public Class UserControlZm9012
                 Alllocated(chIdx).Checked = allocated
 
                 Select Case m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect
-                    Case 0
+                    Case enumRmInOutVolumeSelect.IN_VOLUME
                         If m_SetData.EnabledInputCh(chIdx) = True Then
                             Alllocated(chIdx).Visible = True
                         Else
@@ -348,7 +348,7 @@ Public Class UserControlZm9012
                             Alllocated(chIdx).Checked = False
                         End If
 
-                    Case 1
+                    Case enumRmInOutVolumeSelect.OUT_VOLUME
                         If m_SetData.EnabledOutputCh(chIdx) = True Then
                             Alllocated(chIdx).Visible = True
                         Else
@@ -386,7 +386,7 @@ Public Class UserControlZm9012
         If ch >= 0 And ch <= ZM_9012_VOLUME_CH_IDX_MAX Then
             'select allocated device displaying switch
             Select Case m_SetData.Rms(OwnRmNoIdx).RmType.Zm9012.InOutVolumeSelect
-                Case 0
+                Case enumRmInOutVolumeSelect.IN_VOLUME
                     If m_SetData.EnabledInputCh(ch) = True Then
                         Alllocated(ch).Visible = True
                     Else
@@ -394,7 +394,7 @@ Public Class UserControlZm9012
                         Alllocated(ch).Checked = False
                     End If
 
-                Case 1
+                Case enumRmInOutVolumeSelect.OUT_VOLUME
                     If m_SetData.EnabledOutputCh(ch) = True Then
                         Alllocated(ch).Visible = True
                     Else
