@@ -8,11 +8,11 @@ Public Class ClassZp001Data
     '*********************************************************************************************
     '*  2005.02.07
     '*      コンソールモードの新しい基板が追加されたので機能をZP-001に移す
-    '*         @Source Improvement program 1 Output of the beige tone during phaser block splitting          @BO1-205-011
-    '*         @Operation display after restart improvement program                          @BO1-205-015
-    '*         @Support processing of the 2-point contact control                          @BO1-205-016
+    '*         @Source Improvement program 1 Output of the beige tone during phaser block splitting
+    '*         @Operation display after restart improvement program
+    '*         @Support processing of the 2-point contact control
     '*********************************************************************************************
-    '   ブロック分割中のPhaserの Tone音をモジュール優先に(bo1_205_011)
+    '   ブロック分割中のPhaserの Tone音をモジュール優先に
     Private m_PrepageTone As Boolean
     Public Property PrepageTone() As Boolean
         Get
@@ -23,7 +23,7 @@ Public Class ClassZp001Data
         End Set
     End Property
 
-    '   再起動後のオペレーション表示の改善プログラム(bo1_205_015)
+    '   再起動後のオペレーション表示の改善プログラム
     Private m_OperationMode As Integer
     Public Property OperationMode() As Integer
         Get

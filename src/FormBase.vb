@@ -843,7 +843,7 @@ Public Class FormBase
         sFileName = ShowOpenDialog(Reso.Key_FileOpenDialogSetDataTitle, Reso.Key_FileSetDataFilter, Me)
         ' An empty name means the dialog was cancelled.
         If Not sFileName = "" Then
-            ' 2016/01/20 eigen2 変更による引数を追加
+            ' 2016/01/20 変更による引数を追加
             Select Case ReadSetFile(sFileName)
                 Case 0
                     m_SetFileName = sFileName
@@ -1095,7 +1095,7 @@ Public Class FormBase
         ' 通信失敗
         If Not m_Connect Then
             sTemp = Reso.key_MessageCommunicationError
-            ' 2016/01/20 eigen2 変更対応による引数変更
+            ' 2016/01/20 変更対応による引数変更
             MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -1260,7 +1260,7 @@ Public Class FormBase
         Select Case status
             Case enumCOMMRESULT.OK
                 sPath = m_FolderTmp & Path.DirectorySeparatorChar & "SetDataAll.bin"
-                ' 2016/01/20 eigen2 変更対応による引数変更
+                ' 2016/01/20 変更対応による引数変更
                 Dim ret As Integer = ReadSetFile(sPath, True)
 
                 ' The progress form is closed before any message box is shown, in every branch
@@ -1551,7 +1551,7 @@ Public Class FormBase
         '
         If Not m_Connect Then
             sTemp = Reso.key_MessageCommunicationError
-            ' 2016/01/20 eigen2 変更対応による引数変更
+            ' 2016/01/20 変更対応による引数変更
             MessageBox.Show(sTemp, CStr(frm.Text), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.Enabled = True
             Exit Sub
@@ -1560,7 +1560,7 @@ Public Class FormBase
         ' Both fields must be set before SendData, because AdjustFormEnable and AdjustFormDesable
         ' act on m_AdjustForm and SendData reads m_AdjustData.
         m_AdjustData = datas
-        ' 2015/02/20 変更理由#1136対応 Add
+        ' 2015/02/20 Add
         m_AdjustForm = frm
 
         SendData()
@@ -1582,7 +1582,7 @@ Public Class FormBase
         '
         If Not m_Connect Then
             sTemp = Reso.key_MessageCommunicationError
-            ' 2016/01/20 eigen2 変更対応による引数変更
+            ' 2016/01/20 変更対応による引数変更
             MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
