@@ -351,8 +351,8 @@ Public Class FormBase
 
         bResult = SerializeSetData(enumSetDataSaveType.SETDATA)
 
-        m_ModuleSetting = 0
-        m_InitWizardFrom = 1
+        m_ModuleSetting = enumModuleSetting.INITWIZARD
+        m_InitWizardFrom = enumInitWizardFrom.MENU
         FormInitWizard.StartInitWizard(m_SetData, Me)
 
     End Sub
@@ -363,7 +363,7 @@ Public Class FormBase
 
         Dim oFormModuleSetting As FormModuleSetting = New FormModuleSetting()
 
-        m_ModuleSetting = 1
+        m_ModuleSetting = enumModuleSetting.MODULESETTING
 
         With oFormModuleSetting
             .ShowDialog(Me)
@@ -843,7 +843,7 @@ Public Class FormBase
         sFileName = ShowOpenDialog(Reso.Key_FileOpenDialogSetDataTitle, Reso.Key_FileSetDataFilter, Me)
         ' An empty name means the dialog was cancelled.
         If Not sFileName = "" Then
-            ' 2016/01/20 eigen2 変更による引数を追加
+            ' 2016/01/20 変更による引数を追加
             Select Case ReadSetFile(sFileName)
                 Case 0
                     m_SetFileName = sFileName
@@ -1095,7 +1095,7 @@ Public Class FormBase
         ' 通信失敗
         If Not m_Connect Then
             sTemp = Reso.key_MessageCommunicationError
-            ' 2016/01/20 eigen2 変更対応による引数変更
+            ' 2016/01/20 変更対応による引数変更
             MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -1160,7 +1160,7 @@ Public Class FormBase
                 CommA9k.SpEqFilePath = sPathSpEqData
                 CommA9k.SpEqPresetNum = spEqPresetNum
 
-                CommA9k.Restore(sPathSetData, CType(m_SetData.Mode, Short), CByte(enumRestoreKind.KIND_FROMEPROM))
+                CommA9k.Restore(sPathSetData, CType(m_SetData.Mode, Short), CByte(SETTING_MODE_ALL))
 
                 ' The main form stays disabled until RestoreEnd calls SetFormEnable after the last
                 ' stage or on a failure.
@@ -1260,7 +1260,7 @@ Public Class FormBase
         Select Case status
             Case enumCOMMRESULT.OK
                 sPath = m_FolderTmp & Path.DirectorySeparatorChar & "SetDataAll.bin"
-                ' 2016/01/20 eigen2 変更対応による引数変更
+                ' 2016/01/20 変更対応による引数変更
                 Dim ret As Integer = ReadSetFile(sPath, True)
 
                 ' The progress form is closed before any message box is shown, in every branch
@@ -1284,30 +1284,30 @@ Public Class FormBase
                         MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End Select
 
-            Case enumCOMMRESULT.FILE_ERR
+            Case enumCOMMRESULT.NG
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageDownloadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.NO_ACK
+            Case enumCOMMRESULT.NORES
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.BUSY
+            Case enumCOMMRESULT.CANCEL
                 progressbar.FormClose()
-            Case enumCOMMRESULT.VER_ERR
+            Case enumCOMMRESULT.NG_MODE
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageReadFileErrorMode
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.EEPROM_ERR
+            Case enumCOMMRESULT.NG_DATA
                 progressbar.FormClose()
-            Case enumCOMMRESULT.DEV_ERR
+            Case enumCOMMRESULT.NG_A9000
                 progressbar.FormClose()
                 sTemp = Reso.key_MessageIllegalA900
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Case Else
                 progressbar.FormClose()
         End Select
-        ' The port is closed and the flag cleared for every status, including BUSY and EEPROM_ERR,
+        ' The port is closed and the flag cleared for every status, including CANCEL and NG_DATA,
         ' which show no message.
         CloseCommPort()
         m_Communication = False
@@ -1328,23 +1328,23 @@ Public Class FormBase
 
         Select Case status
             Case enumCOMMRESULT.OK
-            Case enumCOMMRESULT.FILE_ERR
+            Case enumCOMMRESULT.NG
                 sTemp = Reso.key_MessageUploadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.NO_ACK
+            Case enumCOMMRESULT.NORES
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.BUSY
-            Case enumCOMMRESULT.VER_ERR
+            Case enumCOMMRESULT.CANCEL
+            Case enumCOMMRESULT.NG_MODE
                 sTemp = Reso.key_MessageReadFileErrorMode
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.EEPROM_ERR
+            Case enumCOMMRESULT.NG_DATA
                 sTemp = Reso.key_MessageUploadError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.VOL_ERR
+            Case enumCOMMRESULT.COMPOSITION_NG
                 sTemp = Reso.Key_MessageCompositionError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.DEV_ERR
+            Case enumCOMMRESULT.NG_A9000
                 sTemp = Reso.key_MessageIllegalA900
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Select
@@ -1358,7 +1358,7 @@ Public Class FormBase
             m_RestoreProc = enumRestoreProc.PROC_RESTORE_SPEQ
 
             CommA9k.FormSetting = Me
-            CommA9k.Restore(sPath, CType(m_SetData.Mode, Short), CByte(enumRestoreKind.KIND_FROMSPEQ))
+            CommA9k.Restore(sPath, CType(m_SetData.Mode, Short), CByte(SETTIMG_MODE_SPEQ))
 
         Else
             progressbar.FormClose()
@@ -1380,24 +1380,24 @@ Public Class FormBase
         Select Case status
             Case enumCOMMRESULT.OK
                 SendData()
-            Case enumCOMMRESULT.FILE_ERR
+            Case enumCOMMRESULT.NG
                 AdjustFormEnable()
                 sTemp = Reso.key_MessageAdjustError
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.NO_ACK
+            Case enumCOMMRESULT.NORES
                 AdjustFormEnable()
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.BUSY
+            Case enumCOMMRESULT.CANCEL
                 AdjustFormEnable()
-            Case enumCOMMRESULT.VER_ERR
+            Case enumCOMMRESULT.NG_MODE
                 AdjustFormEnable()
-            Case enumCOMMRESULT.EEPROM_ERR
+            Case enumCOMMRESULT.NG_DATA
                 AdjustFormEnable()
         End Select
 
-        ' Any non-OK status closes the port and re-enables the main form. BUSY, VER_ERR and
-        ' EEPROM_ERR do this without a message.
+        ' Any non-OK status closes the port and re-enables the main form. CANCEL, NG_MODE and
+        ' NG_DATA do this without a message.
         If Not status = enumCOMMRESULT.OK Then
             CloseCommPort()
             Me.Enabled = True
@@ -1551,7 +1551,7 @@ Public Class FormBase
         '
         If Not m_Connect Then
             sTemp = Reso.key_MessageCommunicationError
-            ' 2016/01/20 eigen2 変更対応による引数変更
+            ' 2016/01/20 変更対応による引数変更
             MessageBox.Show(sTemp, CStr(frm.Text), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.Enabled = True
             Exit Sub
@@ -1560,7 +1560,7 @@ Public Class FormBase
         ' Both fields must be set before SendData, because AdjustFormEnable and AdjustFormDesable
         ' act on m_AdjustForm and SendData reads m_AdjustData.
         m_AdjustData = datas
-        ' 2015/02/20 変更理由#1136対応 Add
+        ' 2015/02/20 Add
         m_AdjustForm = frm
 
         SendData()
@@ -1582,7 +1582,7 @@ Public Class FormBase
         '
         If Not m_Connect Then
             sTemp = Reso.key_MessageCommunicationError
-            ' 2016/01/20 eigen2 変更対応による引数変更
+            ' 2016/01/20 変更対応による引数変更
             MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -1614,7 +1614,7 @@ Public Class FormBase
 
 
         CommA9k.FormSetting = Me
-        CommA9k.Backup(sPath, CType(m_SetData.Mode, Short), CInt(enumBackupKind.KIND_ALL))
+        CommA9k.Backup(sPath, CType(m_SetData.Mode, Short), CInt(SETTING_MODE_ALL))
 
 
         ' When the download was started from the start menu, the progress form is owned by that

@@ -15,7 +15,7 @@ Public Class FormSendScene
 #End Region
 
 #Region "---- Form variables ----"
-    Private m_FormCloseFrom As Integer = 0
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE
 
     Private m_SceneSelectionItems() As String   'scene no
     Private m_SceneNoSelectIdx As Integer = 0
@@ -47,7 +47,7 @@ Public Class FormSendScene
             Exit Sub
         End If
 
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         UpdateDisplay()
         Exit Sub
@@ -64,9 +64,9 @@ Public Class FormSendScene
     Private Sub ButtonStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStart.Click
         Dim ret As Integer
 
-        m_FormCloseFrom = 4
+        m_FormCloseFrom = enumFormCloseFrom.START
         Dim tmpPath As String = ""
-        m_FormCloseFrom = 4
+        m_FormCloseFrom = enumFormCloseFrom.START
 
         Call OpenCommPort()
         If m_Connect = False Then
@@ -81,20 +81,20 @@ Public Class FormSendScene
         ' byte 4.
         ret = Form.WriteSceneSetFile(tmpPath, (m_SceneNoSelectIdx + 1))
 
-        ' Only OK and ErrorWriteFile are handled. Any other result ends silently, with no upload
+        ' Only RET_WT_OK and RET_WT_NG are handled. Any other result ends silently, with no upload
         ' and no message.
         Select Case ret
-            Case CommCore.EnumRecv.OK
+            Case RET_WT_OK
                 m_Communication = True
                 Form.InitProgress()
                 m_RestoreProc = enumRestoreProc.PROC_RESTORE_SCENE
                 CommA9k.FormSetting = Me
-                CommA9k.Restore(tmpPath, CType(m_SetData.Mode, Short), 2, CByte(m_SceneNoSelectIdx))
+                CommA9k.Restore(tmpPath, CType(m_SetData.Mode, Short), SETTIMG_MODE_SCENE, CByte(m_SceneNoSelectIdx))
 
                 ' This blocks until the progress dialog closes, so Restore has to be started
                 ' before it.
                 Form.progressbar.ShowDialog()
-            Case CommCore.EnumRecv.ErrorWriteFile
+            Case RET_WT_NG
                 CloseCommPort()
                 Dim strMsg = My.Resources.Key_MessageSceneWriteFileError
                 MessageBox.Show(strMsg, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -102,7 +102,7 @@ Public Class FormSendScene
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
-        m_FormCloseFrom = 5
+        m_FormCloseFrom = enumFormCloseFrom.CLOSE
         Me.Close()
     End Sub
 
@@ -117,7 +117,7 @@ Public Class FormSendScene
         ' Items.Clear in SetSceneSelectionComboBox raises this with index -1. Ignoring it keeps
         ' the stored selection for reloading.
         If cmb.SelectedIndex() < 0 Then Exit Sub
-        iScene = CType(cmb.SelectedIndex(), Integer)
+        iScene = cmb.SelectedIndex()
         '
 
         If m_SceneNoSelectIdx <> iScene Then

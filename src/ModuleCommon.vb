@@ -1304,7 +1304,6 @@ Module ModuleCommon
     End Function
     Public Function GetZmTitle(ByVal rmType As enumRmTypeItem, ByVal rmNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
         Dim resultNo As Integer
         Dim resultMaxNo As Integer
         Dim rm() As String
@@ -1319,19 +1318,14 @@ Module ModuleCommon
 
         ' Fills the resource format with the type name, rmNo and RmNum. Returns Nothing until
         ' m_SetData is loaded.
-        resultString = String.Format(My.Resources.Key_ZmLItem, rm(rmType), rmNo, resultMaxNo)
-
-        Return resultString
+        Return String.Format(My.Resources.Key_ZmLItem, rm(rmType), rmNo, resultMaxNo)
 
     End Function
     Public Function GetZmAdrCurrent(ByVal rmNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
 
         ' rmNo is one-based, so Rms is indexed with rmNo - 1.
-        resultString = String.Format(My.Resources.Key_ZmAdrCurrent, m_SetData.Rms(rmNo - 1).RmId - 1) 'ID=0入れる際は、-1してナサイ
-
-        Return resultString
+        Return String.Format(My.Resources.Key_ZmAdrCurrent, m_SetData.Rms(rmNo - 1).RmId - 1) 'ID=0入れる際は、-1してナサイ
     End Function
     ''' <summary>
     ''' rmNo and SwNo are one-based. Lists the switch's crosspoints that are on, skipping disabled
@@ -1498,23 +1492,17 @@ Module ModuleCommon
     End Function
     Public Function GetZmSlotNo(ByVal slNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
 
         ' slNo is zero-based and shown plus one. This returns Nothing until m_SetData is loaded,
         ' though the text does not use it.
-        resultString = String.Format(My.Resources.Key_ZmSlotNo, slNo + 1)
-
-        Return resultString
+        Return String.Format(My.Resources.Key_ZmSlotNo, slNo + 1)
     End Function
     Public Function GetCommComNo(ByVal comNo As Integer) As String
         If m_SetData Is Nothing Then Return Nothing
-        Dim resultString As String
 
         ' comNo is zero-based and shown plus one. This returns Nothing until m_SetData is loaded,
         ' which makes OpenCommPort fail before that.
-        resultString = String.Format(My.Resources.Key_CommCOM, comNo + 1)
-
-        Return resultString
+        Return String.Format(My.Resources.Key_CommCOM, comNo + 1)
     End Function
     '  Paging CH切替時の処理を行う（OnOffの状態に寄らず処理を行う）
     Public Sub UpdatePagingCh(ByVal idx As Integer)
@@ -1523,7 +1511,7 @@ Module ModuleCommon
         ' inputs and in every SIMULTANEOUS remote switch. At the end, Paging.OnOff is set from
         ' EnabledPagingCh so that both agree.
         Dim i As Integer
-        Dim nValise As Integer = 0
+        Dim nCleared As Integer = 0
         ' A ZP001 input whose trigger is still MAX, which is outside the valid triggers, is set to
         ' ZP.
         If m_SetData.InputSetModule(idx) = enumMODULE.ZP001 AndAlso m_SetData.Pagings(idx) = enumPAGINGTRIGGER.MAX Then
@@ -1536,7 +1524,7 @@ Module ModuleCommon
                 If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                     m_SetData.EnabledOutputCh(i, True) = True Then
                     If m_SetData.Inputs.Item(idx).CrossPoint(i) Then
-                        nValise = nValise + 1
+                        nCleared = nCleared + 1
                     End If
                     m_SetData.Inputs.Item(idx).CrossPoint(i) = False
                 End If
@@ -1558,7 +1546,7 @@ Module ModuleCommon
                                     If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                                        m_SetData.EnabledOutputCh(i, True) = True Then
                                         If m_SetData.Rms(rmCount)(swCount)(idx)(i) Then
-                                            nValise = nValise + 1
+                                            nCleared = nCleared + 1
                                         End If
                                         m_SetData.Rms(rmCount)(swCount)(idx)(i) = False
                                     End If
@@ -1572,7 +1560,7 @@ Module ModuleCommon
                                     If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                                        m_SetData.EnabledOutputCh(i, True) = True Then
                                         If m_SetData.Rms(rmCount)(swCount)(idx)(i) Then
-                                            nValise = nValise + 1
+                                            nCleared = nCleared + 1
                                         End If
                                         m_SetData.Rms(rmCount)(swCount)(idx)(i) = False
                                     End If
@@ -1586,7 +1574,7 @@ Module ModuleCommon
                                     If m_SetData.EnabledInputCh(idx, True, False, True, True) = True AndAlso _
                                        m_SetData.EnabledOutputCh(i, True) = True Then
                                         If m_SetData.Rms(rmCount)(swCount)(idx)(i) Then
-                                            nValise = nValise + 1
+                                            nCleared = nCleared + 1
                                         End If
                                         m_SetData.Rms(rmCount)(swCount)(idx)(i) = False
                                     End If
@@ -1825,21 +1813,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         NG_DATA
         COMPOSITION_NG
         NG_A9000
-        ' Names FormBase reads the ClassCommMng status codes (COM_*) under.
-        FILE_ERR = NG
-        NO_ACK = NORES
-        BUSY = CANCEL
-        VER_ERR = NG_MODE
-        EEPROM_ERR = NG_DATA
-        VOL_ERR = COMPOSITION_NG
-        DEV_ERR = NG_A9000
-    End Enum
-    Public Enum enumBackupKind
-        KIND_ALL = SETTING_MODE_ALL
-    End Enum
-    Public Enum enumRestoreKind
-        KIND_FROMEPROM = SETTING_MODE_ALL
-        KIND_FROMSPEQ = SETTIMG_MODE_SPEQ
     End Enum
     Public Enum enumCOMPDEPTH
         OFF
@@ -2536,9 +2509,6 @@ GETSPEQNUMBER_LOOP_EXIT:
     Public Enum enumMODE
         MATRIX
         MIXER
-        ' Bounds of an input's paging priority that is set (enumPRIORITYPAGING P01..P03).
-        CONSECUTIVE = enumPRIORITYPAGING.P01
-        BROADCAST = enumPRIORITYPAGING.P03
     End Enum
     Public Enum enumMODULE
         D001
@@ -2942,7 +2912,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         MAX
         Start = NO1
         [End] = NO32
-        Sub1 = NO1                                              'PowerOn holds the plain scene index
     End Enum
     Public Enum enumSENSITIVITY
         M10
@@ -3224,14 +3193,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         RM16SW7
         RM16SW8
         MAX
-        CIN_1To_12 = CIN1
-        CIN_9To_12 = CIN12
-        ZMIN_1To_12 = ZMIN1
-        ZMIN_9To_12 = ZMIN12
-        PMG_CONSECUTIVE = ZP_GROUP1                             'paging mode group triggers
-        PMG_BROADCAST = ZP_GROUP8
-        RM_CH1_ASW_01 = RM1SW1
-        RM_CH16_CSW_08 = RM16SW8
     End Enum
     Public Enum TriggerEventConstants
         ZP_Manual = enumTRIGGER.ZP_MANUAL
@@ -3248,13 +3209,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         ERR_OPEN_FILE_MODE = RET_RD_NG_APLMOD
         ERR_USE_NEW_VERSION = RET_RD_NG_VERSION
     End Enum
-    Public Class CommCore
-        ' Results of FormBase.WriteSceneSetFile.
-        Public Enum EnumRecv
-            OK = RET_WT_OK
-            ErrorWriteFile = RET_WT_NG
-        End Enum
-    End Class
     Public Enum enumVOXRELEASETIME
         P01
         P02
