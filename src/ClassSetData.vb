@@ -85,13 +85,6 @@
             SlotModule(idx) = Value
         End Set
     End Property
-    ''' <summary>
-    ''' Slot codes counted by SlotSetModuleCount. OTHER is RC001, the module whose remotes need the
-    ''' remote controller page.
-    ''' </summary>
-    Public Enum enumModuleType
-        OTHER = enumMODULE.RC001
-    End Enum
 
     Public Property Inputs() As ClassInputsData
         Get

@@ -119,12 +119,12 @@ Public Class FormInitWizard
         'set value
         For inidx = 0 To 7
             'Blank set to Power save-mode-----------------------------
-            If m_SetData.InputSetModule(inidx) = ModuleCommon.enumModule.KE _
-                AndAlso m_SetData.Pagings(inidx) = clsPagings.EnumPagingImge.STILL _
+            If m_SetData.InputSetModule(inidx) = ModuleCommon.enumMODULE.ZP001 _
+                AndAlso m_SetData.Pagings(inidx) = enumPRIORITYPAGING.NONE _
                 Then
-                ' A KE input set to STILL is moved to PACKET before UpdatePagingCh runs for that
+                ' A ZP001 input set to NONE is moved to P02 before UpdatePagingCh runs for that
                 ' input, so the channel update sees the new mode.
-                m_SetData.Pagings(inidx) = clsPagings.EnumPagingImge.PACKET
+                m_SetData.Pagings(inidx) = enumPRIORITYPAGING.P02
             Else
             End If
 
@@ -254,9 +254,9 @@ Public Class FormInitWizard
                 ButtonNext.Visible = True
                 ButtonNext.Select()
 
-                ' With no OTHER module in any slot the remote controller page is skipped. Finish
+                ' With no RC001 module in any slot the remote controller page is skipped. Finish
                 ' then takes Next's slot and the title reads (1/1).
-                If m_SetData.SlotSetModuleCount(ClassSetData.enumModuleType.OTHER) > 0 Then
+                If m_SetData.SlotSetModuleCount(enumMODULE.RC001) > 0 Then
 
                     Me.Text = My.Resources.Key_TitleInitWizard & " (1/2)"
                 Else
@@ -335,11 +335,11 @@ Public Class FormInitWizard
         Else
         End If
 
-        ' The first AV input with An001 on and OutputCh other than 8 supplies the monitor group,
+        ' The first AN001 input with An001 on and OutputCh other than 8 supplies the monitor group,
         ' and later matches are ignored. With no match, group stays -1, which never equals an
         ' output index, so no output is excluded.
         For i = 0 To 7
-            If (m_SetData.InputSetModule(i) = ModuleCommon.enumModule.AV _
+            If (m_SetData.InputSetModule(i) = ModuleCommon.enumMODULE.AN001 _
                 And m_SetData.Inputs(i).An001.OnOff = True _
                 And m_SetData.Inputs(i).An001.OutputCh <> 8) Then
                 group = m_SetData.Inputs(i).An001.MonitorOut

@@ -1151,7 +1151,7 @@ err:
 
         With m_SetData.Rms(rmIdx)
             Select Case .RmType.Type
-                Case RmSwitch.enumSw.ZM9012
+                Case enumRmTypeItem.ZM_9012
                     ' ボリュームポジション設定状態確認
                     For i = 0 To ZM_9012_VOLUME_CH_IDX_MAX
                         ' The LED assignment is kept if it points at a position whose VolumeChs is
@@ -1171,7 +1171,7 @@ err:
                             End If
                         Next
                     End If
-                Case RmSwitch.enumSw.ZM9014
+                Case enumRmTypeItem.ZM_9014
                     ' ボリュームポジション設定状態確認
                     For i = 0 To ZM_9014_VOLUME_CH_IDX_MAX
                         If .RmType.Zm9014.AllocVolSel(i) = -1 _
@@ -1205,7 +1205,7 @@ err:
         For j = 0 To RM_NUM_IDX_MAX
             With m_SetData.Rms(j)
                 Select Case .RmType.Type
-                    Case RmSwitch.enumSw.ZM9012
+                    Case enumRmTypeItem.ZM_9012
                         For i = 0 To ZM_9012_VOLUME_CH_IDX_MAX
                             Select Case .RmType.Zm9012.InOutVolumeSelect
                                 Case 0
@@ -1224,7 +1224,7 @@ err:
                         ' The LED assignment is repaired only after the unavailable entries have
                         ' been reset.
                         SetVolumeLevelOn(j)
-                    Case RmSwitch.enumSw.ZM9014
+                    Case enumRmTypeItem.ZM_9014
                         For i = 0 To ZM_9014_VOLUME_CH_IDX_MAX
                             Select Case .RmType.Zm9014.InOutVolumeSelect
                                 Case 0
@@ -1258,7 +1258,7 @@ err:
         For j = 0 To RM_NUM_IDX_MAX
             With m_SetData.Rms(j)
                 Select Case .RmType.Type
-                    Case RmSwitch.enumSw.ZM9011
+                    Case enumRmTypeItem.ZM_9011
                         For i = 0 To ZM_9011_SWITCH_IDX_MAX
                             ' A control-out number is reset to 0 when that channel is no longer
                             ' available after the module change.
@@ -1267,14 +1267,14 @@ err:
                                 .RmType.Zm9011.CoutNo(i) = 0
                             End If
                         Next
-                    Case RmSwitch.enumSw.ZM9013
+                    Case enumRmTypeItem.ZM_9013
                         For i = 0 To ZM_9013_SWITCH_IDX_MAX
                             coutIdx = .RmType.Zm9013.CoutNo(i)
                             If m_SetData.EnabledCoutCh(coutIdx, True) = False Then
                                 .RmType.Zm9013.CoutNo(i) = 0
                             End If
                         Next
-                    Case RmSwitch.enumSw.ZM9014
+                    Case enumRmTypeItem.ZM_9014
                         For i = 0 To ZM_9014_SWITCH_IDX_MAX
                             coutIdx = .RmType.Zm9014.CoutNo(i)
                             If m_SetData.EnabledCoutCh(coutIdx, True) = False Then
