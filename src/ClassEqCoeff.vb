@@ -479,7 +479,7 @@ Public Class ClassEqCoeff
     Private Sub CalcHornEq(ByVal dg As Double, ByVal bp As Boolean, ByRef dat As CoeffData)
         dg = CheckGain(dg)
 
-        Dim debugI As Integer
+        Dim freqIdx As Integer
 
         If dg < 0.5 Or bp Then
             CalcThrough(dat)
@@ -491,10 +491,10 @@ Public Class ClassEqCoeff
 
         ' The Integer conversion rounds to nearest, with halves going to even. For example, dg =
         ' 3.0 gives index 5, which is 19779 Hz.
-        debugI = (dg - 0.5) / 0.5
+        freqIdx = (dg - 0.5) / 0.5
 
-        If debugI < HORNEQ_FREQ.Length Then
-            w0 = HORNEQ_FREQ(debugI)
+        If freqIdx < HORNEQ_FREQ.Length Then
+            w0 = HORNEQ_FREQ(freqIdx)
         End If
 
         ' w0 holds a frequency in Hz here. ga1 is the first-order allpass coefficient for that

@@ -2332,7 +2332,7 @@ NextInput:
     End Sub
 
     Private Sub CheckDataCin(ByVal idx As Integer)
-        Dim cinidx As Integer
+        Dim inidx As Integer
 
         With m_Cins.Item(idx)
             ' Selection 0 to 7 names an input, 8 to 15 an output. A lost input is replaced by the
@@ -2343,9 +2343,9 @@ NextInput:
                     Case 0 To 7
                         If Me.EnabledInputCh(.Selection, True, False, True, True) = False Then
                             .Selection = 8
-                            For cinidx = 0 To 7
-                                If EnabledInputCh(cinidx, True, False, True, True) Then
-                                    .Selection = cinidx
+                            For inidx = 0 To 7
+                                If EnabledInputCh(inidx, True, False, True, True) Then
+                                    .Selection = inidx
                                     Exit For
                                 End If
                             Next
@@ -2385,7 +2385,7 @@ NextInput:
     End Sub
 
     Private Sub CheckDataCout(ByVal idx As Integer)
-        Dim coutidx As Integer
+        Dim inidx As Integer
 
         With m_Couts.Item(idx)
             ' Only Couts with Use 3 carry a Selection, with the same fallbacks as Cins.
@@ -2394,9 +2394,9 @@ NextInput:
                     Case 0 To 7
                         If Me.EnabledInputCh(.Selection, True, False, True, True) = False Then
                             .Selection = 8
-                            For coutidx = 0 To 7
-                                If EnabledInputCh(coutidx, True, False, True, True) Then
-                                    .Selection = coutidx
+                            For inidx = 0 To 7
+                                If EnabledInputCh(inidx, True, False, True, True) Then
+                                    .Selection = inidx
                                     Exit For
                                 End If
                             Next
@@ -2464,7 +2464,7 @@ NextInput:
     End Sub
 
     Private Sub CheckDataZmin(ByVal idx As Integer)
-        Dim zmidx As Integer
+        Dim inidx As Integer
 
         '対象Zminが以下の状態のとき，チェックを行う。
         If idx < 0 Or idx > 11 Then
@@ -2482,9 +2482,9 @@ NextInput:
                 Case 0 To 7
                     If Me.EnabledInputCh(.Selection, True, False, True, True) = False Then
                         .Selection = 8
-                        For zmidx = 0 To 7
-                            If EnabledInputCh(zmidx, True, False, True, True) Then
-                                .Selection = zmidx
+                        For inidx = 0 To 7
+                            If EnabledInputCh(inidx, True, False, True, True) Then
+                                .Selection = inidx
                                 Exit For
                             End If
                         Next
@@ -2506,13 +2506,13 @@ NextInput:
         End If
 
         If m_Paging.OnOff = True Then
-            Dim pagingchs As Integer
+            Dim pagingmdl As Integer
             Dim idx As Integer
 
-            pagingchs = InputSetModule(m_Paging.Input)
+            pagingmdl = InputSetModule(m_Paging.Input)
             ' Zones and the sync out are checked only when the paging input is not on Zp001 and a
             ' trigger is set. Zones hold a Cin plus one, and 12 means no sync out.
-            If pagingchs <> 2 And m_Paging.Trigger <> 0 Then
+            If pagingmdl <> 2 And m_Paging.Trigger <> 0 Then
                 For idx = 0 To 3
                     If m_Paging(idx) <> 0 And EnabledCinCh(m_Paging(idx) - 1, True) = False Then
                         m_Paging(idx) = 0

@@ -108,7 +108,7 @@ Public Class FormInitWizard
     ''' </summary>
     Private Sub ButtonFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFinish.Click
         Dim getUc As System.Windows.Forms.Control = Nothing
-        Dim bAnyCh As Boolean = False
+        Dim bExist As Boolean = False
         Dim i As Integer
         Dim j As Integer
         Dim inidx As Integer
@@ -132,7 +132,7 @@ Public Class FormInitWizard
             UpdatePagingCh(inidx)
         Next
 
-        bAnyCh = ClassWindowManager.GetInstance.GetUserControl("UserControlCrossPoint", 2, getUc)
+        bExist = ClassWindowManager.GetInstance.GetUserControl("UserControlCrossPoint", 2, getUc)
         ' Updates all 8 x 8 input/output cross-points, which is 64 calls.
         For i = 0 To 7
             For j = 0 To 7

@@ -98,12 +98,12 @@ Public Class UserControlModuleSetting
         ' stored module then already equals the selection, so nothing runs a second time.
         If (m_SetData.Modules(oidx) <> wk_sel) Then
 
-            Dim old_trig As Integer
+            Dim old_module As Integer
 
             ' 前処理
             stChNum = GetInputChCount(m_SetData.Modules(oidx))
             address = m_SetData.SlotSetInputChIndex(oidx)
-            old_trig = m_SetData.Modules(oidx)
+            old_module = m_SetData.Modules(oidx)
 
             ' 変換処理
             m_SetData.Modules(oidx) = wk_sel
@@ -160,7 +160,7 @@ Public Class UserControlModuleSetting
                         m_SetData.Pagings(address + i) = 3
                     Next
                     ' ClearInputDucker
-                    Select Case old_trig
+                    Select Case old_module
                         Case 0, 2, 3
                             For i = address To module_max_numb
                                 m_SetData.Inputs.Item(i).Ducker.Clear(7)
@@ -178,7 +178,7 @@ Public Class UserControlModuleSetting
                 ' This applies only when ZP001 is newly fitted. An event bound to this slot's
                 ' first input (1-based, two per slot) loses its input and trigger. For example,
                 ' oidx 1 matches Input 3. The slot's second channel is not matched.
-                If (old_trig <> 2) Then
+                If (old_module <> 2) Then
                     For i = 0 To 31
                         If (m_SetData.Events(i).Input = (oidx * 2) + 1) Then
                             m_SetData.Events(i).Input = 0
@@ -204,7 +204,7 @@ Public Class UserControlModuleSetting
             If (m_ModuleSetting = 0) Then
                 ' The wizard is redrawn only when m_ModuleSetting is 0 and RC001 (code 6) was
                 ' either the old or the new module.
-                If (old_trig = 6) Or (wk_sel = 6) Then
+                If (old_module = 6) Or (wk_sel = 6) Then
                     FormInitWizard.UpdataDisplay()
                 End If
             End If

@@ -799,7 +799,7 @@ Public Class UserControlZm9011
     Public Function ValidateAsignValue() As Boolean
 
         ' クロスポイント選択ボタン
-        Dim cmbFunctions() As System.Windows.Forms.Button = { _
+        Dim btn() As System.Windows.Forms.Button = { _
             Me.ButtonRmCrosspoint1, Me.ButtonRmCrosspoint2, Me.ButtonRmCrosspoint3, Me.ButtonRmCrosspoint4}
         ' スイッチのインデックス
         Dim i As Integer
@@ -820,7 +820,7 @@ Public Class UserControlZm9011
                     If IsValidRmCrosspoints(Me.OwnRmNo, i + 1) = False Then
 
                         ' クロスポイントチェンジのコントロールにフォーカスする
-                        cmbFunctions(i).Focus()
+                        btn(i).Focus()
                         Return False
                     End If
 
