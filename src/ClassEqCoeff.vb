@@ -137,13 +137,11 @@ Public Class ClassEqCoeff
     End Sub
 
     Public Function GetDb(ByVal df As Double) As Double
-        Dim ret As Double = CalcDb(df, m_CoeffData)
-        Return ret
+        Return CalcDb(df, m_CoeffData)
     End Function
 
     Public Function GetPhase(ByVal df As Double) As Double
-        Dim ret As Double = CalcPhase(df, m_CoeffData)
-        Return ret
+        Return CalcPhase(df, m_CoeffData)
     End Function
 
     ''' <summary>

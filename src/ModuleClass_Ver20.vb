@@ -342,7 +342,7 @@ Public Class CD001TOrgCh
         m_ToneBass = src.Tone.Bass
         m_ToneTreble = src.Tone.Treble
         m_Loudness = ToByte(src.Loudness.OnOff)
-        m_EQSW = CType(ToByte(src.Eq.OnOff), Byte)
+        m_EQSW = ToByte(src.Eq.OnOff)
         For iIdx = 0 To 9
             ' Only Gain, Q and Freq are copied into the existing CEQ instances; the instances
             ' themselves are kept.

@@ -405,7 +405,7 @@ Public Class UserControlModuleSetting
                         ' The vertical stroke runs down from the even row and up into the odd row,
                         ' so the two adjacent panels draw one joined line.
                         If left_idx Mod 2 = 0 Then
-                            g.DrawLine(p, 356, 12, 356, CType(sender, Panel).Height)
+                            g.DrawLine(p, 356, 12, 356, curr_panel.Height)
                         Else
                             g.DrawLine(p, 356, 0, 356, 12)
                         End If
