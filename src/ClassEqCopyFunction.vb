@@ -26,14 +26,14 @@ Public Class ClassEqCopyFunction
 
     Public ReadOnly Property EnabledCopy() As Boolean
         Get
-            Return m_Index >= 0 And m_Index <= 11
+            Return m_Index >= 0 And m_Index <= EQ_ITEM_IDX_MAX
         End Get
     End Property
 
     Public ReadOnly Property EnabledPut() As Boolean
         Get
             Dim ret As Boolean = False
-            If m_Index >= 0 And m_Index <= 11 Then
+            If m_Index >= 0 And m_Index <= EQ_ITEM_IDX_MAX Then
                 ret = m_IsCopy
             End If
             Return ret
@@ -54,14 +54,14 @@ Public Class ClassEqCopyFunction
     Private m_CopyData As New ClassEqWorkData
 
     Public Sub Copy()
-        If m_Index >= 0 And m_Index <= 11 Then
+        If m_Index >= 0 And m_Index <= EQ_ITEM_IDX_MAX Then
             m_CopyData.Copy(m_WorkData(m_Index))
             m_IsCopy = True
         End If
     End Sub
 
     Public Sub Put()
-        If m_Index >= 0 And m_Index <= 11 Then
+        If m_Index >= 0 And m_Index <= EQ_ITEM_IDX_MAX Then
             If m_IsCopy Then
                 m_WorkData(m_Index).Copy(m_CopyData)
             End If

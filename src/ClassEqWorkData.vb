@@ -35,16 +35,16 @@ Public Class ClassEqWorkData
             If m_Type <> value Then
                 m_Type = value
                 Select Case m_Type
-                    Case 0 'STEP1
-                    Case 1 'PEQ,STEP2
+                    Case EQITEM_TYPE_THR 'STEP1
+                    Case EQITEM_TYPE_PEQ 'PEQ,STEP2
                         If m_Index >= 0 And m_Index <= 9 Then
                             m_Freq = FREQ_PEQ_DEF(m_Index)
                         End If
                         m_Gain = GAIN_DEF
                         m_Q = Q_DEF
-                    Case 2 'HPF,STEP3
+                    Case EQITEM_TYPE_HPF 'HPF,STEP3
                         m_Freq = FREQ_HPF_DEF
-                    Case 3 'LPF,STEP4
+                    Case EQITEM_TYPE_LPF 'LPF,STEP4
                         m_Freq = FREQ_LPF_DEF
                 End Select
                 m_Enable = False

@@ -4,7 +4,7 @@ Public Class FormCin
     ''' Close source: 0 = closed any other way, 1 = OK, 2 = Cancel. The buttons set it before Close
     ''' so FormClosing can read it.
     ''' </summary>
-    Private m_FormCloseFrom As Integer = 0
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE
 
     Public Sub New()
 
@@ -20,7 +20,7 @@ Public Class FormCin
         Dim bResult As Boolean = True
 
         ' Reset so a value left from an earlier close never skips the prompt.
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         bResult = SerializeSetData(enumSetDataSaveType.SETDATA)
 
@@ -37,9 +37,9 @@ Public Class FormCin
 
             Select Case m_FormCloseFrom
 
-                Case 1 ' data save
+                Case enumFormCloseFrom.OK ' data save
 
-                Case 2 ' data not save
+                Case enumFormCloseFrom.CANCEL ' data not save
                     bBoolResult = DeserializeSetData(enumSetDataSaveType.SETDATA)
 
                 Case Else
@@ -65,14 +65,14 @@ Public Class FormCin
     End Sub
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
 
-        m_FormCloseFrom = 2
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL
 
         Me.Close()
 
     End Sub
     Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOk.Click
 
-        m_FormCloseFrom = 1
+        m_FormCloseFrom = enumFormCloseFrom.OK
 
         FormBase.UpdateDisplay()
 

@@ -3,7 +3,7 @@ Public Class FormCout
     ''' The buttons set this before calling Close, so FormClosing can tell OK (keep) from Cancel
     ''' (restore).
     ''' </summary>
-    Private m_FormCloseFrom As Integer = 0      'ｺｰﾄﾞがｸﾛｰｽﾞされる場所 0:Default 1:OK 2:Cancel
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE      'ｺｰﾄﾞがｸﾛｰｽﾞされる場所 0:Default 1:OK 2:Cancel
     Public Sub New()
 
         ' この呼び出しは、コンポーネント デザイナで必要です。
@@ -26,7 +26,7 @@ Public Class FormCout
         Dim bRet As Boolean = True
 
         'Form ｸﾛｰｽﾞ要因を クリア
-        m_FormCloseFrom = 0
+        m_FormCloseFrom = enumFormCloseFrom.NONE
 
         'データ復元(FORM CLOSE時のｽｸﾘﾌﾟﾄによる書き換えが不要なため)
         bRet = SerializeSetData(enumSetDataSaveType.SETDATA)
@@ -45,10 +45,10 @@ Public Class FormCout
         ' If nothing changed, the dialog closes without a prompt or a restore.
         If bRet = True Then
             Select Case m_FormCloseFrom
-                Case 1
+                Case enumFormCloseFrom.OK
                     '確認ﾒｯｾｰｼﾞは 表示せず
 
-                Case 2
+                Case enumFormCloseFrom.CANCEL
                     'データ復元
                     bResult = DeserializeSetData(enumSetDataSaveType.SETDATA)
                 ' Any close other than OK or Cancel (title bar, Alt+F4) must confirm before the
@@ -77,14 +77,14 @@ Public Class FormCout
     'Cancelボタン
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
         'Form ｸﾛｰｽﾞ要因を "CANCEL" に変更
-        m_FormCloseFrom = 2
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL
 
         Me.Close()
     End Sub
     'OKﾎﾞﾀﾝｸﾘｯｸ
     Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOk.Click
         'Form ｸﾛｰｽﾞ要因を "OK" に変更
-        m_FormCloseFrom = 1
+        m_FormCloseFrom = enumFormCloseFrom.OK
 
         Me.Close()
     End Sub

@@ -7,7 +7,7 @@ Public Class FormInitWizard
     ''' Read by FormClosing to decide whether to keep the edits, restore them, or ask. Code 1 is
     ''' never set in this form.
     ''' </summary>
-    Private m_FormCloseFrom As Integer = 0 ' 0 :NONE, 2 :cancel, 3 :finish
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE ' 0 :NONE, 2 :cancel, 3 :finish
 
     ''' <summary>
     ''' Button slots from left to right. UpdateOperationButton puts Cancel in slot 2 (771) and Next
@@ -44,7 +44,7 @@ Public Class FormInitWizard
         End If
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 0 'NONE
+        m_FormCloseFrom = enumFormCloseFrom.NONE 'NONE
 
     End Sub
 
@@ -56,7 +56,7 @@ Public Class FormInitWizard
         ' During the initial run, Cancel restores the saved settings without asking and without
         ' refreshing the display. Any restore happens only when CheckSerializeSetData reports a
         ' saved copy, and this form never saves one itself.
-        If (m_InitWizardFrom = 0 AndAlso m_FormCloseFrom = 2) Then
+        If (m_InitWizardFrom = 0 AndAlso m_FormCloseFrom = enumFormCloseFrom.CANCEL) Then
             'Initial setting cancelled
             modeCheck = CheckSerializeSetData(enumSetDataSaveType.SETDATA)
             If (modeCheck = True) Then
@@ -67,9 +67,9 @@ Public Class FormInitWizard
             modeCheck = CheckSerializeSetData(enumSetDataSaveType.SETDATA)
             If (modeCheck = True) Then
                 Select Case (m_FormCloseFrom)
-                    Case 3 'finish
+                    Case enumFormCloseFrom.FINISH 'finish
                         Exit Select
-                    Case 2 'cancel
+                    Case enumFormCloseFrom.CANCEL 'cancel
                         retDeserialize = DeserializeSetData(enumSetDataSaveType.SETDATA)
                         FormBase.UpdateDisplay()
                         Exit Select
@@ -98,7 +98,7 @@ Public Class FormInitWizard
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 2 'cancel
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL 'cancel
 
         Me.Close()
     End Sub
@@ -114,7 +114,7 @@ Public Class FormInitWizard
         Dim inidx As Integer
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 3 'finish
+        m_FormCloseFrom = enumFormCloseFrom.FINISH 'finish
 
         'set value
         For inidx = 0 To 7

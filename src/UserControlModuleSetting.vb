@@ -417,8 +417,8 @@ Public Class UserControlModuleSetting
                 If (m_SetData.Outputs.StereoLink(left_idx) = True) And (m_SetData.Outputs.StereoLink(right_idx) = True) Then
                     g.DrawLine(p, 355, 12, 600, 12)
                 End If
-            ' Case 8 is the main frame's entry, and the pair drawn for it is outputs 0 and 1.
-            Case 8
+            ' Case INTERNAL is the main frame's entry, and the pair drawn for it is outputs 0 and 1.
+            Case ModuleCommon.enumMODULE.INTERNAL
                 left_idx = 0
                 right_idx = 1
                 If (m_SetData.EnabledOutputCh(left_idx, True) And m_SetData.EnabledOutputCh(right_idx, True)) Then

@@ -386,8 +386,8 @@ Public Class UserControlZm9011
         ReDim Me.m_PointContact(ZM_POINT_CONTACT_SW_IDX_MAX)
         ' Position 0 is Level and position 1 is Toggle. The stored PointContactSw value is used
         ' directly as SelectedIndex, so this order must not change.
-        Me.m_PointContact(0) = My.Resources.Key_ZmLevel
-        Me.m_PointContact(1) = My.Resources.Key_ZmToggle
+        Me.m_PointContact(ZM_POINT_CONTACT_SW_IDX_LEVEL) = My.Resources.Key_ZmLevel
+        Me.m_PointContact(ZM_POINT_CONTACT_SW_IDX_TOGGLE) = My.Resources.Key_ZmToggle
 
         ' Upper bound 11 makes twelve entries, "1" to "12", the same twelve channels
         ' SetCoutChComboBox checks. The designer's 32 items are replaced by SetCoutChComboBox

@@ -287,17 +287,17 @@ err_proc:
                         Select Case modeNew
                             Case enumZpModeSelect.MANUAL
                             Case enumZpModeSelect.AUTO
-                                m_SetData.Events(paging_idx).Trigger = 3
+                                m_SetData.Events(paging_idx).Trigger = enumTRIGGER.ZP_AUTO
                             Case enumZpModeSelect.GROUP
-                                m_SetData.Events(paging_idx).Trigger = 4
+                                m_SetData.Events(paging_idx).Trigger = enumTRIGGER.ZP_GROUP1
                         End Select
                     Case enumZpModeSelect.AUTO
                         Select Case modeNew
                             Case enumZpModeSelect.MANUAL
-                                m_SetData.Events(paging_idx).Trigger = 2
+                                m_SetData.Events(paging_idx).Trigger = enumTRIGGER.ZP_MANUAL
                             Case enumZpModeSelect.AUTO
                             Case enumZpModeSelect.GROUP
-                                m_SetData.Events(paging_idx).Trigger = 4
+                                m_SetData.Events(paging_idx).Trigger = enumTRIGGER.ZP_GROUP1
                         End Select
                     Case enumZpModeSelect.GROUP
                         Select Case modeNew
@@ -307,7 +307,7 @@ err_proc:
                                 ' cleared to Input 0 and Trigger 0.
                                 For i = 0 To paging_grp_cnt - 1
                                     If i = 0 Then
-                                        m_SetData.Events(paging_idx_group(i)).Trigger = 2
+                                        m_SetData.Events(paging_idx_group(i)).Trigger = enumTRIGGER.ZP_MANUAL
                                     Else
                                         m_SetData.Events(paging_idx_group(i)).Input = 0
                                         m_SetData.Events(paging_idx_group(i)).Trigger = 0
@@ -316,7 +316,7 @@ err_proc:
                             Case enumZpModeSelect.AUTO
                                 For i = 0 To paging_grp_cnt - 1
                                     If i = 0 Then
-                                        m_SetData.Events(paging_idx_group(i)).Trigger = 3
+                                        m_SetData.Events(paging_idx_group(i)).Trigger = enumTRIGGER.ZP_AUTO
                                     Else
                                         m_SetData.Events(paging_idx_group(i)).Input = 0
                                         m_SetData.Events(paging_idx_group(i)).Trigger = 0
@@ -344,9 +344,9 @@ err_proc:
 
         bExist = False
 
-        ' When slot 2 has no module, this panel is not refreshed. The input volume window is
+        ' When no slot holds a ZP001 module, this panel is not refreshed. The input volume window is
         ' shown, the mix view selection is cleared, and Index is reset to 0.
-        If m_SetData.SlotSetModuleCount(2) <= 0 Then
+        If m_SetData.SlotSetModuleCount(enumMODULE.ZP001) <= 0 Then
 
             bExist = ClassWindowManager.GetInstance.GetUserControl("UserControlVolIn", 2, UserControlCh)
             If bExist = True Then
