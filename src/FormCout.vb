@@ -71,7 +71,7 @@ Public Class FormCout
     End Sub
     'ﾌｫｰﾑｸﾛｰｽﾞ後
     Private Sub FormCout_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        'ご指摘No.3 ｺﾝﾄﾛｰﾙの排他設定
+        'ｺﾝﾄﾛｰﾙの排他設定
         UserControlCout1.ExclusiveControl()
     End Sub
     'Cancelボタン
