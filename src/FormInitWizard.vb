@@ -7,7 +7,7 @@ Public Class FormInitWizard
     ''' Read by FormClosing to decide whether to keep the edits, restore them, or ask. Code 1 is
     ''' never set in this form.
     ''' </summary>
-    Private m_FormCloseFrom As Integer = 0 ' 0 :NONE, 2 :cancel, 3 :finish
+    Private m_FormCloseFrom As Integer = enumFormCloseFrom.NONE ' 0 :NONE, 2 :cancel, 3 :finish
 
     ''' <summary>
     ''' Button slots from left to right. UpdateOperationButton puts Cancel in slot 2 (771) and Next
@@ -44,7 +44,7 @@ Public Class FormInitWizard
         End If
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 0 'NONE
+        m_FormCloseFrom = enumFormCloseFrom.NONE 'NONE
 
     End Sub
 
@@ -56,7 +56,7 @@ Public Class FormInitWizard
         ' During the initial run, Cancel restores the saved settings without asking and without
         ' refreshing the display. Any restore happens only when CheckSerializeSetData reports a
         ' saved copy, and this form never saves one itself.
-        If (m_InitWizardFrom = 0 AndAlso m_FormCloseFrom = 2) Then
+        If (m_InitWizardFrom = 0 AndAlso m_FormCloseFrom = enumFormCloseFrom.CANCEL) Then
             'Initial setting cancelled
             modeCheck = CheckSerializeSetData(enumSetDataSaveType.SETDATA)
             If (modeCheck = True) Then
@@ -67,9 +67,9 @@ Public Class FormInitWizard
             modeCheck = CheckSerializeSetData(enumSetDataSaveType.SETDATA)
             If (modeCheck = True) Then
                 Select Case (m_FormCloseFrom)
-                    Case 3 'finish
+                    Case enumFormCloseFrom.FINISH 'finish
                         Exit Select
-                    Case 2 'cancel
+                    Case enumFormCloseFrom.CANCEL 'cancel
                         retDeserialize = DeserializeSetData(enumSetDataSaveType.SETDATA)
                         FormBase.UpdateDisplay()
                         Exit Select
@@ -98,7 +98,7 @@ Public Class FormInitWizard
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 2 'cancel
+        m_FormCloseFrom = enumFormCloseFrom.CANCEL 'cancel
 
         Me.Close()
     End Sub
@@ -108,23 +108,23 @@ Public Class FormInitWizard
     ''' </summary>
     Private Sub ButtonFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFinish.Click
         Dim getUc As System.Windows.Forms.Control = Nothing
-        Dim bAnyCh As Boolean = False
+        Dim bExist As Boolean = False
         Dim i As Integer
         Dim j As Integer
         Dim inidx As Integer
 
         'Set FormCloseFrom Code
-        m_FormCloseFrom = 3 'finish
+        m_FormCloseFrom = enumFormCloseFrom.FINISH 'finish
 
         'set value
         For inidx = 0 To 7
             'Blank set to Power save-mode-----------------------------
-            If m_SetData.InputSetModule(inidx) = ModuleCommon.enumModule.KE _
-                AndAlso m_SetData.Pagings(inidx) = clsPagings.EnumPagingImge.STILL _
+            If m_SetData.InputSetModule(inidx) = ModuleCommon.enumMODULE.ZP001 _
+                AndAlso m_SetData.Pagings(inidx) = enumPRIORITYPAGING.NONE _
                 Then
-                ' A KE input set to STILL is moved to PACKET before UpdatePagingCh runs for that
+                ' A ZP001 input set to NONE is moved to P02 before UpdatePagingCh runs for that
                 ' input, so the channel update sees the new mode.
-                m_SetData.Pagings(inidx) = clsPagings.EnumPagingImge.PACKET
+                m_SetData.Pagings(inidx) = enumPRIORITYPAGING.P02
             Else
             End If
 
@@ -132,7 +132,7 @@ Public Class FormInitWizard
             UpdatePagingCh(inidx)
         Next
 
-        bAnyCh = ClassWindowManager.GetInstance.GetUserControl("UserControlCrossPoint", 2, getUc)
+        bExist = ClassWindowManager.GetInstance.GetUserControl("UserControlCrossPoint", 2, getUc)
         ' Updates all 8 x 8 input/output cross-points, which is 64 calls.
         For i = 0 To 7
             For j = 0 To 7
@@ -254,9 +254,9 @@ Public Class FormInitWizard
                 ButtonNext.Visible = True
                 ButtonNext.Select()
 
-                ' With no OTHER module in any slot the remote controller page is skipped. Finish
+                ' With no RC001 module in any slot the remote controller page is skipped. Finish
                 ' then takes Next's slot and the title reads (1/1).
-                If m_SetData.SlotSetModuleCount(ClassSetData.enumModuleType.OTHER) > 0 Then
+                If m_SetData.SlotSetModuleCount(enumMODULE.RC001) > 0 Then
 
                     Me.Text = My.Resources.Key_TitleInitWizard & " (1/2)"
                 Else
@@ -335,11 +335,11 @@ Public Class FormInitWizard
         Else
         End If
 
-        ' The first AV input with An001 on and OutputCh other than 8 supplies the monitor group,
+        ' The first AN001 input with An001 on and OutputCh other than 8 supplies the monitor group,
         ' and later matches are ignored. With no match, group stays -1, which never equals an
         ' output index, so no output is excluded.
         For i = 0 To 7
-            If (m_SetData.InputSetModule(i) = ModuleCommon.enumModule.AV _
+            If (m_SetData.InputSetModule(i) = ModuleCommon.enumMODULE.AN001 _
                 And m_SetData.Inputs(i).An001.OnOff = True _
                 And m_SetData.Inputs(i).An001.OutputCh <> 8) Then
                 group = m_SetData.Inputs(i).An001.MonitorOut

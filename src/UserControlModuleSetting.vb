@@ -98,12 +98,12 @@ Public Class UserControlModuleSetting
         ' stored module then already equals the selection, so nothing runs a second time.
         If (m_SetData.Modules(oidx) <> wk_sel) Then
 
-            Dim old_trig As Integer
+            Dim old_module As Integer
 
             ' 前処理
             stChNum = GetInputChCount(m_SetData.Modules(oidx))
             address = m_SetData.SlotSetInputChIndex(oidx)
-            old_trig = m_SetData.Modules(oidx)
+            old_module = m_SetData.Modules(oidx)
 
             ' 変換処理
             m_SetData.Modules(oidx) = wk_sel
@@ -160,7 +160,7 @@ Public Class UserControlModuleSetting
                         m_SetData.Pagings(address + i) = 3
                     Next
                     ' ClearInputDucker
-                    Select Case old_trig
+                    Select Case old_module
                         Case 0, 2, 3
                             For i = address To module_max_numb
                                 m_SetData.Inputs.Item(i).Ducker.Clear(7)
@@ -178,7 +178,7 @@ Public Class UserControlModuleSetting
                 ' This applies only when ZP001 is newly fitted. An event bound to this slot's
                 ' first input (1-based, two per slot) loses its input and trigger. For example,
                 ' oidx 1 matches Input 3. The slot's second channel is not matched.
-                If (old_trig <> 2) Then
+                If (old_module <> 2) Then
                     For i = 0 To 31
                         If (m_SetData.Events(i).Input = (oidx * 2) + 1) Then
                             m_SetData.Events(i).Input = 0
@@ -204,7 +204,7 @@ Public Class UserControlModuleSetting
             If (m_ModuleSetting = 0) Then
                 ' The wizard is redrawn only when m_ModuleSetting is 0 and RC001 (code 6) was
                 ' either the old or the new module.
-                If (old_trig = 6) Or (wk_sel = 6) Then
+                If (old_module = 6) Or (wk_sel = 6) Then
                     FormInitWizard.UpdataDisplay()
                 End If
             End If
@@ -405,7 +405,7 @@ Public Class UserControlModuleSetting
                         ' The vertical stroke runs down from the even row and up into the odd row,
                         ' so the two adjacent panels draw one joined line.
                         If left_idx Mod 2 = 0 Then
-                            g.DrawLine(p, 356, 12, 356, CType(sender, Panel).Height)
+                            g.DrawLine(p, 356, 12, 356, curr_panel.Height)
                         Else
                             g.DrawLine(p, 356, 0, 356, 12)
                         End If
@@ -417,8 +417,8 @@ Public Class UserControlModuleSetting
                 If (m_SetData.Outputs.StereoLink(left_idx) = True) And (m_SetData.Outputs.StereoLink(right_idx) = True) Then
                     g.DrawLine(p, 355, 12, 600, 12)
                 End If
-            ' Case 8 is the main frame's entry, and the pair drawn for it is outputs 0 and 1.
-            Case 8
+            ' Case INTERNAL is the main frame's entry, and the pair drawn for it is outputs 0 and 1.
+            Case ModuleCommon.enumMODULE.INTERNAL
                 left_idx = 0
                 right_idx = 1
                 If (m_SetData.EnabledOutputCh(left_idx, True) And m_SetData.EnabledOutputCh(right_idx, True)) Then
@@ -1151,7 +1151,7 @@ err:
 
         With m_SetData.Rms(rmIdx)
             Select Case .RmType.Type
-                Case RmSwitch.enumSw.ZM9012
+                Case enumRmTypeItem.ZM_9012
                     ' ボリュームポジション設定状態確認
                     For i = 0 To ZM_9012_VOLUME_CH_IDX_MAX
                         ' The LED assignment is kept if it points at a position whose VolumeChs is
@@ -1171,7 +1171,7 @@ err:
                             End If
                         Next
                     End If
-                Case RmSwitch.enumSw.ZM9014
+                Case enumRmTypeItem.ZM_9014
                     ' ボリュームポジション設定状態確認
                     For i = 0 To ZM_9014_VOLUME_CH_IDX_MAX
                         If .RmType.Zm9014.AllocVolSel(i) = -1 _
@@ -1205,7 +1205,7 @@ err:
         For j = 0 To RM_NUM_IDX_MAX
             With m_SetData.Rms(j)
                 Select Case .RmType.Type
-                    Case RmSwitch.enumSw.ZM9012
+                    Case enumRmTypeItem.ZM_9012
                         For i = 0 To ZM_9012_VOLUME_CH_IDX_MAX
                             Select Case .RmType.Zm9012.InOutVolumeSelect
                                 Case 0
@@ -1224,7 +1224,7 @@ err:
                         ' The LED assignment is repaired only after the unavailable entries have
                         ' been reset.
                         SetVolumeLevelOn(j)
-                    Case RmSwitch.enumSw.ZM9014
+                    Case enumRmTypeItem.ZM_9014
                         For i = 0 To ZM_9014_VOLUME_CH_IDX_MAX
                             Select Case .RmType.Zm9014.InOutVolumeSelect
                                 Case 0
@@ -1258,7 +1258,7 @@ err:
         For j = 0 To RM_NUM_IDX_MAX
             With m_SetData.Rms(j)
                 Select Case .RmType.Type
-                    Case RmSwitch.enumSw.ZM9011
+                    Case enumRmTypeItem.ZM_9011
                         For i = 0 To ZM_9011_SWITCH_IDX_MAX
                             ' A control-out number is reset to 0 when that channel is no longer
                             ' available after the module change.
@@ -1267,14 +1267,14 @@ err:
                                 .RmType.Zm9011.CoutNo(i) = 0
                             End If
                         Next
-                    Case RmSwitch.enumSw.ZM9013
+                    Case enumRmTypeItem.ZM_9013
                         For i = 0 To ZM_9013_SWITCH_IDX_MAX
                             coutIdx = .RmType.Zm9013.CoutNo(i)
                             If m_SetData.EnabledCoutCh(coutIdx, True) = False Then
                                 .RmType.Zm9013.CoutNo(i) = 0
                             End If
                         Next
-                    Case RmSwitch.enumSw.ZM9014
+                    Case enumRmTypeItem.ZM_9014
                         For i = 0 To ZM_9014_SWITCH_IDX_MAX
                             coutIdx = .RmType.Zm9014.CoutNo(i)
                             If m_SetData.EnabledCoutCh(coutIdx, True) = False Then
