@@ -362,10 +362,6 @@ Module ModuleCommon
     Public Const ZM_POINT_CONTACT_SW_IDX_LEVEL As Integer = enumRmPointContactSw.LEVEL
     Public Const ZM_POINT_CONTACT_SW_IDX_TOGGLE As Integer = enumRmPointContactSw.TOGGLE
 
-    Public Function CUINT8(ByVal value As Integer) As Byte
-        Return CByte(value)
-    End Function
-
     ''' <summary>
     ''' インプットサイズスロット毎
     ''' </summary>
@@ -2520,22 +2516,7 @@ GETSPEQNUMBER_LOOP_EXIT:
         RC001
         NONE
         INTERNAL
-        KE = ZP001
-        AV = AN001
-        eZPOS = ZP001
     End Enum
-    Public Enum ModuleKindNo
-        Bet = enumMODULE.D001
-        ZP = enumMODULE.ZP001
-        ZM = enumMODULE.RC001
-    End Enum
-    Public Class clsPagings
-        ' Paging priority values (enumPRIORITYPAGING) of an input.
-        Public Enum EnumPagingImge
-            PACKET = enumPRIORITYPAGING.P02
-            STILL = enumPRIORITYPAGING.NONE
-        End Enum
-    End Class
     Public Enum enumMONITOROUT
         OUT1
         OUT2
@@ -2843,23 +2824,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         ZM_9013
         ZM_9014
     End Enum
-    Public Class RmSwitch
-        Public Enum enumSw
-            ZM9011 = enumRmTypeItem.ZM_9011
-            ZM9012 = enumRmTypeItem.ZM_9012
-            ZM9013 = enumRmTypeItem.ZM_9013
-            ZM9014 = enumRmTypeItem.ZM_9014
-        End Enum
-    End Class
-    Public Enum RM_SwType9011_Constants
-        Paging = enumRmFactorSelect.PAGING_SWITCH
-    End Enum
-    Public Enum RM_SwType9013_Constants
-        Paging = enumRmFactorSelect.PAGING_SWITCH
-    End Enum
-    Public Enum RM_SwType9014_Constants
-        Paging = enumRmFactorSelect.PAGING_SWITCH
-    End Enum
     Public Enum enumSAMPLETIME
         P10
         P15
@@ -3020,7 +2984,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         MENU
         UNUSED
         FORMBASE = MENU
-        START_REMOTE_HMI = UNUSED
     End Enum
     Public Enum enumTRIGGER
         NONE
@@ -3193,15 +3156,6 @@ GETSPEQNUMBER_LOOP_EXIT:
         RM16SW7
         RM16SW8
         MAX
-    End Enum
-    Public Enum TriggerEventConstants
-        ZP_Manual = enumTRIGGER.ZP_MANUAL
-        CINx1 = enumTRIGGER.CIN1
-        ZminX1 = enumTRIGGER.ZMIN1
-        RmSwTrigger1 = enumTRIGGER.RM1SW1
-    End Enum
-    Public Enum Device01Trigger
-        VOX = enumTRIGGER.VOX
     End Enum
     Public Enum ReadFileError
         ERR_NORMAL = RET_RD_OK

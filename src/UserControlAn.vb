@@ -831,7 +831,7 @@ ANCADJUST_ERROR:
         Dim uc_fishbonemix As UserControlFishBoneMix = Nothing
         Dim existed As Boolean = False
 
-        ' With no module counted for slot 1 this panel is not shown. The VolIn window is shown
+        ' With no AN001 module fitted this panel is not shown. The VolIn window is shown
         ' instead, and Index is reset to 0.
         If m_SetData.SlotSetModuleCount(enumMODULE.AN001) <= 0 Then
             existed = ClassWindowManager.GetInstance.GetUserControl("UserControlVolIn", 2, uc_volin)
