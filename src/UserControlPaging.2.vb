@@ -1,3 +1,0 @@
-Partial Public Class UserControlPaging : Inherits System.Windows.Forms.UserControl
-
-End Class
