@@ -1388,11 +1388,7 @@ Public Class FormBase
                 AdjustFormEnable()
                 sTemp = Reso.key_MessageNoResponse
                 MessageBox.Show(sTemp, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Case enumCOMMRESULT.CANCEL
-                AdjustFormEnable()
-            Case enumCOMMRESULT.NG_MODE
-                AdjustFormEnable()
-            Case enumCOMMRESULT.NG_DATA
+            Case enumCOMMRESULT.CANCEL, enumCOMMRESULT.NG_MODE, enumCOMMRESULT.NG_DATA
                 AdjustFormEnable()
         End Select
 
