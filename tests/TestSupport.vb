@@ -36,6 +36,23 @@ Public Module Ui
         If Not ready.WaitOne(60000) Then Throw New TimeoutException("the UI thread did not start")
         If err IsNot Nothing Then Throw New Exception("the UI thread did not start: " & err.ToString(), err)
         m_Host = host
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf [Stop]
+        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf [Stop]
+    End Sub
+
+    ''' <summary>
+    ''' Ends the UI thread as the tests' domain goes. Mono aborts a thread that is left, and an abort
+    ''' inside drawing makes WinForms close every form, which can hold the run for good.
+    ''' </summary>
+    Private Sub [Stop](sender As Object, e As EventArgs)
+        AddHandler Application.ThreadException, Sub(s, a) Return
+        m_Host.BeginInvoke(New MethodInvoker(Sub()
+                                                 Try
+                                                     Application.ExitThread()
+                                                 Catch ex As Exception
+                                                 End Try
+                                             End Sub))
+        m_Thread.Join(10000)
     End Sub
 
     ''' <summary>
