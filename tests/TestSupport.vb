@@ -37,7 +37,6 @@ Public Module Ui
         If err IsNot Nothing Then Throw New Exception("the UI thread did not start: " & err.ToString(), err)
         m_Host = host
         AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf [Stop]
-        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf [Stop]
     End Sub
 
     ''' <summary>
