@@ -306,9 +306,9 @@ Public Class ClassCommCmdData
             Or ustemp = CMD_EEPWT_REQ _
             Or ustemp = CMD_EEPWT_REP _
             Then
-                uslen = uslen - enumDataIdx.DATA_TOP
+                uslen = Math.Max(uslen - enumDataIdx.DATA_TOP, 0)
             Else
-                uslen = uslen - enumDataIdx.DATA_SLOT_TOP
+                uslen = Math.Max(uslen - enumDataIdx.DATA_SLOT_TOP, 0)
             End If
 
             Return uslen

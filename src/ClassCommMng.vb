@@ -718,7 +718,7 @@ Public Class ClassCommMng
         Select Case m_Proc
             Case enumProc.PROC_RESTORE
                 'EEPROM+SP-EQファイル読込み
-                Restore = ReadBinaryFile(CommA9k.SpEqFilePath, spEqData, spEqSize)
+                Restore = Restore And ReadBinaryFile(CommA9k.SpEqFilePath, spEqData, spEqSize)
 
                 'プログレスバーの最大目盛を合わせる　EEPROM Write & SP-EQ Write
                 CType(CommA9k.FormSetting, FormBase).progressbar.MaxValue = m_CommDataSize + spEqSize
@@ -1281,10 +1281,12 @@ Public Class ClassCommMng
 
                     ' The backup file is written only when the last slot arrives. A failure or
                     ' cancel before that leaves any existing file as it was.
-                    Call WriteEepFile()
-
-                    '終了をA-9000コントロールへ通知
-                    Call CommA9k.OnBackupEnd(COM_END)
+                    If WriteEepFile() Then
+                        '終了をA-9000コントロールへ通知
+                        Call CommA9k.OnBackupEnd(COM_END)
+                    Else
+                        Call CommA9k.OnBackupEnd(COM_NG)
+                    End If
 
 
                     'デバッグ記録
@@ -1822,6 +1824,7 @@ Public Class ClassCommMng
                 Else
                     'asci と　strCmdの文字列が異なっていたら
                     'タイマー待ち
+                    SetTimer(RCV_TIMEOUT_AUTO_SETTING)
                     RcvAutoCommSettingStart = False
 
                 End If
@@ -2892,7 +2895,7 @@ Public Class ClassCommMng
 
 #Region "バイナリファイル読み書き関数"
 
-    Private Function ReadBinaryFile(ByVal fileName As String, ByRef data() As Byte, ByRef size As UShort) As Boolean
+    Private Function ReadBinaryFile(ByVal fileName As String, ByRef data() As Byte, ByRef size As Integer) As Boolean
         'バイナリファイルを読込み
 
         ReadBinaryFile = False
@@ -2922,6 +2925,7 @@ Public Class ClassCommMng
             End While
 
         Catch ex As Exception
+            Return False
 
         Finally
             'ファイルクローズ
@@ -2930,14 +2934,14 @@ Public Class ClassCommMng
             End If
         End Try
 
-        ' Errors while opening or reading are caught. size is the number of bytes read before the
-        ' error, and the result is True either way.
+        ' Errors while opening or reading are caught and give False. size is the number of bytes
+        ' read.
         size = sumLen
         Return True
 
     End Function
 
-    Private Function WriteBinaryFile(ByVal fileName As String, ByVal data() As Byte, ByVal size As UShort) As Boolean
+    Private Function WriteBinaryFile(ByVal fileName As String, ByVal data() As Byte, ByVal size As Integer) As Boolean
         'バイナリファイルを書込み
         '既存ファイルは上書き
 

@@ -9,6 +9,7 @@ Public Class ClassEqData
     Public Sub New()
         For i As Integer = LBound(m_Param) To UBound(m_Param)
             m_Param(i) = New ClassEqParamData
+            m_Param(i).Index = i
         Next
     End Sub
 

@@ -37,6 +37,8 @@ Public Class PanelsEqPagingTests
                    With m_SetData.Inputs.Item(0).D001.Eq
                        Assert.True(.OnOff)
                        Assert.Equal(6, .Item(0).Gain)
+                       ' the unused band 2 is cleared to its own default frequency
+                       Assert.Equal(5, .Item(1).Freq)
                    End With
                    ' the curve dips below the 0 dB line in the middle of the graph
                    Dim pts = DirectCast(GetType(UserControlFilterGraph).GetField("m_Pdats", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(eq.ucFilterGraph), Point())

@@ -82,6 +82,20 @@ Public Class SerialTests
             Assert.Equal(File.ReadAllBytes(Path.Combine(m_FolderTmp, "SetDataAll.bin")), File.ReadAllBytes(sim.Image))
             Assert.Equal(File.ReadAllBytes(Path.Combine(m_FolderTmp, "SpEqData.bin")), File.ReadAllBytes(sim.Image & ".speq"))
             Ui.Run(Sub() m_SetData.Scenes.Item(0).Output(0).SpeakerEq = enumSPEAKEREQ.ALLFLAT)
+            ' a restore file that can't be read ends the restore with NG
+            Dim status = 0
+            Dim restoreEnd As ClassCommA9kCtrl.RestoreEndEventHandler = Sub(s, e, st) status = st
+            Ui.Run(Sub()
+                       AddHandler CommA9k.RestoreEnd, restoreEnd
+                       CommA9k.FormSetting = main
+                       CommA9k.Restore(Path.Combine(sim.Dir, "none.bin"), CType(m_SetData.Mode, Short), CByte(SETTING_MODE_ALL))
+                   End Sub)
+            Ui.WaitFor(Function() status <> 0, 5)
+            Ui.Run(Sub() RemoveHandler CommA9k.RestoreEnd, restoreEnd)
+            Assert.Equal(CInt(enumCOMMRESULT.NG), status)
+            ' an EEPROM write reply has no data
+            Dim reply As New ClassCommCmdData With {.Command = ClassCommCmdData.CMD_EEPWT_REP, .Length = ClassCommCmdData.CMD_SIZE_EEPWT_REP}
+            Assert.Equal(0, CInt(reply.DataSize))
         End Using
     End Sub
 
@@ -101,6 +115,26 @@ Public Class SerialTests
             Assert.True(sim.WaitLog("RX 30 00 0A 00 00 00 00 00 08 00"), "slot 8 was not asked for")
             Assert.True(Ui.WaitFor(Function() Not m_Communication AndAlso main.Enabled), "the download did not end")
             Assert.Equal("MIXER1", Ui.Run(Function() Ui.Panel(Of UserControlFishBoneMix)(1).LabelOutName1.Text))
+            ' a download whose file can't be written ends with NG, not as a success
+            Dim file = Path.Combine(m_FolderTmp, "SetDataAll.bin")
+            Dim status = 0
+            Dim backupEnd As ClassCommA9kCtrl.BackupEndEventHandler = Sub(s, e, st) status = st
+            IO.File.Delete(file)
+            Directory.CreateDirectory(file)
+            Try
+                Ui.Run(Sub()
+                           AddHandler CommA9k.BackupEnd, backupEnd
+                           SerializeSetDataNoEdit(m_SetData)
+                       End Sub)
+                Dim box = Ui.AnswerMessageBox(DialogResult.OK)
+                SimHarness.Later(Sub() main.MenuItemDownload.PerformClick())
+                Assert.True(box.WaitOne(30000), "the failed download showed no message")
+                Ui.WaitFor(Function() status <> 0, 5)
+                Ui.Run(Sub() RemoveHandler CommA9k.BackupEnd, backupEnd)
+                Assert.Equal(CInt(enumCOMMRESULT.NG), status)
+            Finally
+                Directory.Delete(file)
+            End Try
         End Using
     End Sub
 
